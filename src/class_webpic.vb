@@ -1,0 +1,23 @@
+Imports System.Drawing.Image
+Imports System.Net
+
+Public Class class_webpic
+
+    Public Shared Function WebPic(ByVal ImageURL As String) As Bitmap
+
+        ImageURL = Trim(ImageURL)
+        If Not ImageURL.ToLower.StartsWith("http://") Then
+            ImageURL = "http://" & ImageURL
+        End If
+
+        Dim WebClient As New WebClient()
+        Dim MemStream As New System.IO.MemoryStream( _
+           WebClient.DownloadData(ImageURL))
+        Dim ReturnValue As System.Drawing.Bitmap
+        ReturnValue = System.Drawing.Image.FromStream(MemStream)
+
+        Return ReturnValue
+
+    End Function
+
+End Class

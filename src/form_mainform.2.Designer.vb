@@ -1,0 +1,49 @@
+Partial Class form_mainform
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents GrellesLichtToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Blendeffekt1ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Blendeffekt2ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FarbeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents InvertierenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GraustufenToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Graustufe1ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Graustufe2ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator14 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents BildToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FarbeTauschenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents HelligkeitToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents KontrastToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FarbtonToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DrehenToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem8 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem9 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem10 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SpiegelnToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SchärfeToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MehrSchärfeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents UnschärfeToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MehrUnschärfeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PrägenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SepiaToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents VerzerrenVerToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents VerzerrenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents VerpixelnToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents KopierenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents EinfügenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator6 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents OptionenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SprachenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents EnglishToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DeutschToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ZeicheneinstellungenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator12 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents RotToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GrünToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents BlauToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator15 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ExportierenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ByteArrayToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PrintDocument1 As System.Drawing.Printing.PrintDocument
+    Friend WithEvents PrintDialog1 As System.Windows.Forms.PrintDialog
+End Class

@@ -1,0 +1,55 @@
+Partial Class form_mainform
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents PrintPreviewDialog1 As System.Windows.Forms.PrintPreviewDialog
+    Friend WithEvents MobileGeräteToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator19 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents FarbfilterToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ConsoleToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator22 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents LogToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GammaToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MehrToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents WenigerToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator21 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents BenutzerdefiniertToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator23 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents GaussToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SphereToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Usc_pinselauswahl1 As Foto_Editor.usc_pinselauswahl
+    Friend WithEvents ToolStripSeparator3 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents BildToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GIFAnimationToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator8 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ImportierenToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator20 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents GrößeÄndernToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MoireToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SwirlToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SpezialToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TimeMachineToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GrauToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ReflektionToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator18 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents reslbl1 As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents ToolStripSeparator24 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator25 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents Usc_lupe1 As Foto_Editor.usc_lupe
+    Friend WithEvents ToolStripSeparator26 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents SpendenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Usc_toolbox1 As Foto_Editor.usc_toolbox
+    Friend WithEvents ToolStripSeparator7 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents BildeigenschaftenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents BilderÜbertragenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents ToolStripSeparator27 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents zoomlbl1 As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents ToolStripStatusLabel1 As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents zoomoutbut As System.Windows.Forms.ToolStripButton
+    Friend WithEvents zoominbut As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator13 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents PixelateToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents LinkLabel1 As System.Windows.Forms.LinkLabel
+    Friend WithEvents RefreshToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+End Class
