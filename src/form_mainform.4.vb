@@ -137,7 +137,7 @@ Partial Public Class form_mainform
     ''' close again after saving. The close only goes through once speicherpfad is set or bildoffen
     ''' is False.
     ''' </summary>
-    Private Sub hauptfenster_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs)
+    Private Sub hauptfenster_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         'Prüfen, ob alle Bilder gespeichert wurden
         If speicherpfad = "" And bildoffen = True Then
             'Fehler oder nicht gespeichert
@@ -169,8 +169,12 @@ Partial Public Class form_mainform
     ''' Each setup step has its own Try, so one failing step does not skip the rest. Failures are
     ''' dropped without a message.
     ''' </summary>
-    Private Sub hauptfenster_Load(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub hauptfenster_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         'Initialisieren des Programms
+        'Startwerte: Zoom 100 %, Histogramm Mittel, Lupe 40 px
+        zoomvalue = 100
+        histoquality = 1
+        lupefaktor = 40
 
         'Renderer initialisieren
         Try
@@ -281,6 +285,51 @@ Partial Public Class form_mainform
 
 
 #Region "Bild zeichnen & Bild erstellen/öffnen"
+    ''' <summary>
+    ''' Opens the picture file at pfad without keeping it locked. neu = True for a file newly
+    ''' opened (not Restore): it becomes the recent file, gets a layer and a line in the log.
+    ''' </summary>
+    Public Sub bildoeffnen(ByVal pfad As String, ByVal neu As Boolean)
+        Dim ebenenname As String = If(neu, IO.Path.GetFileName(pfad), Nothing)
+        If pfad.EndsWith(".xml") Then
+            'Byte-Array-Export
+            bildanzeigen(New class_xmlreader().ReadXML(pfad), ebenenname)
+        ElseIf pfad.EndsWith(".pbm") Or pfad.EndsWith(".pgm") Then
+            ' pbmcodec draws onto this form itself and leaves the picture in bild. It sizes
+            ' bildanzeige to the file, which AutoSize allows only while no picture is shown.
+            bildanzeige.Image = Nothing
+            If Not New pbmcodec().OpenFile(pfad) Then Exit Sub
+            bildanzeigen(bild, ebenenname)
+        Else
+            Using datei As Image = Image.FromFile(pfad)
+                bildanzeigen(New Bitmap(datei), ebenenname)
+            End Using
+        End If
+        loadPictureInfos(pfad)
+
+        If neu Then
+            My.Settings.zuletztgeopend = pfad
+            zpfadmenuitem.Text = pfad
+            zpfadmenuitem.Enabled = True
+            core.AddLog("Picture opened: " & pfad)
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Shows bmp as the open picture at zoom 100 and enables the commands. With a name it also
+    ''' gets a layer.
+    ''' </summary>
+    Public Sub bildanzeigen(ByVal bmp As Bitmap, Optional ByVal ebenenname As String = Nothing)
+        bildsize = bmp.Size
+        zoomvalue = 100
+        zoomlbl1.Text = "100"
+        bildupdate(bmp, True)
+        Panel1.Visible = True
+        ButtonsAktivieren(True)
+        bildoffen = True
+        If ebenenname IsNot Nothing Then ebenenhandler.ebeneerstellen(New Bitmap(bmp), ebenenname)
+    End Sub
+
     ''' <summary>
     ''' Zoom is reset before the new-image window opens so zooming restarts at 100 percent.
     ''' </summary>

@@ -210,7 +210,7 @@ Partial Public Class form_mainform
     ''' The brackets are needed because Operator is a Visual Basic keyword. Without them this line
     ''' will not compile, so keep them if the field is renamed back or copied.
     ''' </summary>
-    Private histoprocessing As [Operator]
+    Private histoprocessing As New [Operator]
     Public logtext As String
     ''' <summary>
     ''' Starts at 0 until assigned.
@@ -226,17 +226,16 @@ Partial Public Class form_mainform
 
 #Region "Pointer"
     ''' <summary>
-    ''' These helper references are private and stay Nothing until assigned. Any member call on one
-    ''' before that raises NullReferenceException.
+    ''' These helper references are private and created with the form.
     ''' </summary>
-    Private core As class_core
-    Private eventhandler As class_eventhandler
-    Private effekthandler As class_effecthandler
-    Private ebenenhandler As class_ebenenhandler
-    Private sprachhandler As class_sprachhandler
-    Private cursorhandler As class_cursorhandler
-    Private renderer As MenuRenderer.RibbonMenuRenderer
-    Private toolhandler As class_werkzeughandler
+    Private core As New class_core
+    Private eventhandler As New class_eventhandler
+    Private effekthandler As New class_effecthandler
+    Private ebenenhandler As New class_ebenenhandler
+    Private sprachhandler As New class_sprachhandler
+    Private cursorhandler As New class_cursorhandler
+    Private renderer As New MenuRenderer.RibbonMenuRenderer
+    Private toolhandler As New class_werkzeughandler
 
 
 #End Region

@@ -1,0 +1,2 @@
+Public Class form_bildcopy
+End Class

@@ -1,0 +1,2 @@
+Public Class form_colorbalance
+End Class

@@ -1,0 +1,2 @@
+Public Class form_edgedetect
+End Class

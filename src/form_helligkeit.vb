@@ -1,0 +1,2 @@
+Public Class form_helligkeit
+End Class

@@ -1,0 +1,4 @@
+Public Class form_helpdialog
+    Public Sub New(ByVal text As String)
+    End Sub
+End Class

@@ -1,0 +1,2 @@
+Public Class form_imageattributes
+End Class

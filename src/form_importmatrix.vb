@@ -1,0 +1,2 @@
+Public Class form_importmatrix
+End Class

@@ -1,0 +1,2 @@
+Public Class form_linear
+End Class

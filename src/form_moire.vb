@@ -1,0 +1,2 @@
+Public Class form_moire
+End Class

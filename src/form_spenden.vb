@@ -1,0 +1,2 @@
+Public Class form_spenden
+End Class

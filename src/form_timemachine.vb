@@ -1,0 +1,2 @@
+Public Class form_timemachine
+End Class

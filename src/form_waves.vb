@@ -1,0 +1,2 @@
+Public Class form_waves
+End Class

@@ -1,0 +1,3 @@
+Partial Class usc_ColorPalette
+    Inherits System.Windows.Forms.UserControl
+End Class
