@@ -1,4 +1,20 @@
+Imports System.Drawing.Imaging
+
 Public Class class_effecthandler
+
+    ''' <summary>
+    ''' Draws bmp onto itself through a 5 x 5 colour matrix (rows: factors of R, G, B, A, then
+    ''' the offsets). The one colour-matrix routine of the program.
+    ''' </summary>
+    Public Sub MatrixAnwenden(ByVal bmp As Bitmap, ByVal matrix As Single()())
+        Dim attribute As New ImageAttributes
+        attribute.SetColorMatrix(New ColorMatrix(matrix))
+        Using kopie As New Bitmap(bmp), g As Graphics = Graphics.FromImage(bmp)
+            g.CompositingMode = Drawing2D.CompositingMode.SourceCopy
+            g.DrawImage(kopie, New Rectangle(0, 0, bmp.Width, bmp.Height), 0, 0, bmp.Width, bmp.Height, GraphicsUnit.Pixel, attribute)
+        End Using
+    End Sub
+
     Public Sub Invert(ByVal bmp As Bitmap)
     End Sub
     Public Sub Graustufe1(ByVal bmp As Bitmap, ByVal rect As Rectangle)

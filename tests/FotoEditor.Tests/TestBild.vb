@@ -57,4 +57,22 @@ Module TestBild
         End While
         Return bedingung()
     End Function
+
+    ''' <summary>
+    ''' Runs aktion and closes every modal window it opens (message boxes, dialogs) through a timer
+    ''' on the test thread. Gives the titles of the windows closed.
+    ''' </summary>
+    Function MitDialogen(ByVal aktion As Action) As List(Of String)
+        Dim titel As New List(Of String)
+        Using uhr As New Timer With {.Interval = 200}
+            AddHandler uhr.Tick, Sub()
+                                     For Each frm As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                                         If frm.Modal Then titel.Add(frm.Text) : frm.Close()
+                                     Next
+                                 End Sub
+            uhr.Start()
+            aktion()
+        End Using
+        Return titel
+    End Function
 End Module
