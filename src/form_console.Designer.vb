@@ -37,6 +37,7 @@ Partial Class form_console
         Me.TextBox1.ScrollBars = System.Windows.Forms.ScrollBars.Vertical
         Me.TextBox1.Size = New System.Drawing.Size(484, 261)
         Me.TextBox1.TabIndex = 0
+        Me.TextBox1.TabStop = False
         '
         'Timer1
         '

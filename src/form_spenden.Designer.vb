@@ -32,8 +32,8 @@ Partial Class form_spenden
         Me.Label1.Name = "Label1"
         Me.Label1.Size = New System.Drawing.Size(260, 60)
         Me.Label1.TabIndex = 0
-        Me.Label1.Text = "This program is free. If you like it, please support the project: tell others abou" & _
-            "t it, send feedback or make a donation. You find everything on the homepage."
+        Me.Label1.Text = "If you like this program, please support the project: tell others about it, send " & _
+            "feedback or make a donation. You find everything on the homepage."
         '
         'LinkLabel1
         '

@@ -35,6 +35,7 @@ Partial Class form_textwindow
         Me.TextBox1.ScrollBars = System.Windows.Forms.ScrollBars.Vertical
         Me.TextBox1.Size = New System.Drawing.Size(484, 361)
         Me.TextBox1.TabIndex = 0
+        Me.TextBox1.TabStop = False
         '
         'form_textwindow
         '
