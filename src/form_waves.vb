@@ -1,2 +1,21 @@
+Imports AACustomFilters
 Public Class form_waves
+    Dim eventhandler As New class_eventhandler
+    Dim core As New class_core
+
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        core.RestorePicture()
+    End Sub
+
+    Private Sub okbut_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles okbut.Click
+        Try
+            With form_mainform
+                'Wasserwellen, tb1 gibt die Wellenhöhe in Pixeln
+                BitmapFilter.Water(.bild, Convert.ToInt16(tb1.Value), True)
+                .bildupdate(.bild, True)
+            End With
+        Catch
+
+        End Try
+    End Sub
 End Class
