@@ -95,7 +95,8 @@ Namespace AACustomFilters
         ''' <summary>
         ''' Blocks of size x size pixels (smaller at the right and bottom edge) in the mean colour
         ''' of the block. With grid the first row and column of each block but the first ones are
-        ''' drawn black as lines between the blocks.
+        ''' lines between the blocks, in the block colour darkened to three quarters (black lines
+        ''' would leave small blocks nearly black).
         ''' </summary>
         Public Shared Sub Pixelate(ByVal b As Bitmap, ByVal size As Short, ByVal grid As Boolean)
             Dim w As Integer = b.Width, h As Integer = b.Height
@@ -111,14 +112,16 @@ Namespace AACustomFilters
                             Next
                         Next
                     Next
-                    Dim farbe As Integer = 0
+                    Dim farbe As Integer = 0, linie As Integer = 0
                     For k As Integer = 0 To 3
-                        farbe = farbe Or (CInt(summe(k) \ (bw * bh)) << (8 * k))
+                        Dim mittel As Integer = CInt(summe(k) \ (bw * bh))
+                        farbe = farbe Or (mittel << (8 * k))
+                        linie = linie Or (If(k = 3, mittel, mittel * 3 \ 4) << (8 * k))
                     Next
                     For y As Integer = by To by + bh - 1
                         For x As Integer = bx To bx + bw - 1
                             If grid And ((x = bx And bx > 0) Or (y = by And by > 0)) Then
-                                pix(y * w + x) = Color.Black.ToArgb()
+                                pix(y * w + x) = linie
                             Else
                                 pix(y * w + x) = farbe
                             End If

@@ -78,8 +78,10 @@ Public Class VerzerrenTests
                 Assert.Equal(f.bild.GetPixel(5, 5).ToArgb(), f.bild.GetPixel(x, y).ToArgb())
             Next
         Next
-        Assert.Equal(Color.Black.ToArgb(), f.bild.GetPixel(4, 6).ToArgb())
-        Assert.Equal(Color.Black.ToArgb(), f.bild.GetPixel(6, 4).ToArgb())
+        ' Die Gitterlinie hat die Blockfarbe, auf drei Viertel abgedunkelt.
+        Dim c As Color = f.bild.GetPixel(5, 5)
+        Assert.Equal(Color.FromArgb(c.R * 3 \ 4, c.G * 3 \ 4, 75).ToArgb(), f.bild.GetPixel(4, 6).ToArgb())
+        Assert.Equal(f.bild.GetPixel(4, 6).ToArgb(), f.bild.GetPixel(6, 4).ToArgb())
         ' Der schmale Rest am Rand (Spalten 8 und 9, Rot 226 und 255) mittelt nur seine Pixel.
         Assert.Equal(Color.FromArgb(240, 42, 100).ToArgb(), f.bild.GetPixel(9, 1).ToArgb())
     End Sub
