@@ -378,7 +378,7 @@ Partial Public Class form_mainform
 
         Try
             'Bild von Webseite laden
-            bild = class_webpic.WebPic(path)
+            bildanzeigen(class_webpic.WebPic(path), path)
         Catch ex As Exception
             'Entladen
             eventhandler.ShowError("No connection to the internet or wrong path!", ex)
