@@ -75,4 +75,44 @@ Module TestBild
         End Using
         Return titel
     End Function
+
+    ''' <summary>
+    ''' Runs aktion and answers the modal windows it opens in turn with antworten, as a user would
+    ''' in the dialogs Mono draws: a file dialog gets the file name, a folder dialog the folder
+    ''' (unfolded under My Computer), an input box the text; then its OK button. Windows beyond
+    ''' the answers are closed.
+    ''' </summary>
+    Sub MitAntworten(ByVal aktion As Action, ByVal ParamArray antworten() As String)
+        Dim offen As New Queue(Of String)(antworten)
+        Dim gesehen As New HashSet(Of Form)
+        Using uhr As New Timer With {.Interval = 200}
+            AddHandler uhr.Tick, Sub()
+                                     For Each frm As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                                         If Not frm.Modal OrElse Not gesehen.Add(frm) Then Continue For
+                                         If offen.Count = 0 Then frm.Close() Else Antworte(frm, offen.Dequeue())
+                                     Next
+                                 End Sub
+            uhr.Start()
+            aktion()
+        End Using
+    End Sub
+
+    Private Sub Antworte(ByVal frm As Form, ByVal antwort As String)
+        Dim baum As TreeView = frm.Controls.OfType(Of TreeView)().FirstOrDefault()
+        If baum IsNot Nothing Then
+            'Ordner: Ebene um Ebene aufklappen; der Tag eines Knotens ist sein Pfad
+            Dim knoten As TreeNode = baum.Nodes(0).Nodes.Cast(Of TreeNode)().First(Function(k) k.Text = "My Computer")
+            Do
+                knoten.Expand()
+                knoten = knoten.Nodes.Cast(Of TreeNode)().First(Function(k) (antwort & "/").StartsWith(k.Tag.ToString().TrimEnd("/"c) & "/"))
+            Loop Until knoten.Tag.ToString() = antwort
+            baum.SelectedNode = knoten
+        Else
+            'Dateiname (das editierbare Feld des Datei-Dialogs) oder Text der Eingabe
+            Dim feld As Control = frm.Controls.OfType(Of ComboBox)().FirstOrDefault(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown)
+            If feld Is Nothing Then feld = frm.Controls.OfType(Of TextBox)().First()
+            feld.Text = antwort
+        End If
+        CType(frm.AcceptButton, Button).PerformClick()
+    End Sub
 End Module
