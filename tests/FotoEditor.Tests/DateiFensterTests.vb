@@ -74,7 +74,7 @@ Public Class DateiFensterTests
         Dim daten As Byte() = File.ReadAllBytes(ziel)
         Dim inhalt As String = System.Text.Encoding.GetEncoding("ISO-8859-1").GetString(daten)
         Assert.StartsWith("GIF89a", inhalt)
-        Assert.Contains("NETSCAPE2.0" & ChrW(3) & ChrW(1) & ChrW(0) & ChrW(0), inhalt)
+        Assert.Contains("NETSCAPE2.0" & ChrW(3) & ChrW(1) & ChrW(0) & ChrW(0), inhalt, StringComparison.Ordinal)
         ' Jede Bildsteuerung: 250 ms = 25/100 s
         Assert.Equal(3, (inhalt.Length - inhalt.Replace(ChrW(&H21) & ChrW(&HF9) & ChrW(4) & ChrW(0) & ChrW(25) & ChrW(0), "").Length) \ 6)
 
