@@ -1,7 +1,50 @@
+''' <summary>
+''' Rubber band for a rectangle on a PictureBox: while Aktiviert, a left-button drag shows the
+''' rectangle on the screen only (not in the picture), and the release raises CaptureFinished with
+''' the start and end point, which may lie in any order. The rectangle and circle tools of
+''' form_mainform use it.
+''' </summary>
 Public Class class_MouseRulerRect
     Public Aktiviert As Boolean
+    Public Event CaptureFinished As CaptureFishedEventHandlerRect
+
+    ' WithEvents: Nothing in Dispose hängt die Maus-Handler wieder ab
+    Private WithEvents box As PictureBox
+    Private startpunkt As Point
+    Private ziehen As Boolean
+
     Public Sub New(ByVal box As PictureBox)
+        Me.box = box
     End Sub
+
+    Private Sub box_MouseDown(ByVal sender As Object, ByVal e As MouseEventArgs) Handles box.MouseDown
+        If Aktiviert And e.Button = MouseButtons.Left Then
+            startpunkt = e.Location
+            ziehen = True
+        End If
+    End Sub
+
+    Private Sub box_MouseMove(ByVal sender As Object, ByVal e As MouseEventArgs) Handles box.MouseMove
+        If Aktiviert And ziehen And e.Button = MouseButtons.Left Then
+            ' Refresh löscht das Rechteck der letzten Bewegung, dann wird direkt auf den Bildschirm gezeichnet
+            box.Refresh()
+            ' Nach links oder oben gezogen liegt der Endpunkt vor dem Startpunkt
+            Dim rechteck As Rectangle = Rectangle.FromLTRB(Math.Min(startpunkt.X, e.X), Math.Min(startpunkt.Y, e.Y), Math.Max(startpunkt.X, e.X), Math.Max(startpunkt.Y, e.Y))
+            Using g As Graphics = box.CreateGraphics()
+                g.DrawRectangle(Pens.Black, rechteck)
+            End Using
+        End If
+    End Sub
+
+    Private Sub box_MouseUp(ByVal sender As Object, ByVal e As MouseEventArgs) Handles box.MouseUp
+        If Aktiviert And ziehen And e.Button = MouseButtons.Left Then
+            ziehen = False
+            box.Refresh()
+            RaiseEvent CaptureFinished(Me, New CaptureEventArgs(startpunkt, e.Location))
+        End If
+    End Sub
+
     Public Sub Dispose()
+        box = Nothing
     End Sub
 End Class
