@@ -36,6 +36,75 @@ Partial Public Class form_mainform
     End Sub
 
     ''' <summary>
+    ''' End of a drag with the line ruler: the line tool draws the line into the picture, the
+    ''' measuring tool tells its length.
+    ''' </summary>
+    Private Sub _handler_CaptureFinished(ByVal sender As Object, ByVal e As CaptureEventArgs) Handles _handler.CaptureFinished
+        If linieakt = True Then
+            'Linie mit Hauptfarbe und Stiftbreite einzeichnen, wie der Stift
+            p = New Pen(Usc_sidebar1.ColorPalette1.LeftColor, Convert.ToSingle(Usc_sidebar1.we_gr1.Value))
+            grafik.DrawLine(p, e.StartPoint, e.EndPoint)
+            bildupdate(bild, True)
+        ElseIf messen = True Then
+            'Länge der Strecke in Pixeln
+            Dim laenge As Double = Math.Sqrt((e.EndPoint.X - e.StartPoint.X) ^ 2 + (e.EndPoint.Y - e.StartPoint.Y) ^ 2)
+            eventhandler.ShowInfo("Length: " & Math.Round(laenge, 2).ToString() & " Pixel", "Measuring Tool")
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' End of a drag with the rectangle ruler: outline of a rectangle or circle with the pen tool's
+    ''' pen, the gradient variants filled from the left to the right palette colour. A click without
+    ''' a drag draws nothing.
+    ''' </summary>
+    Private Sub _handlerRect_CaptureFinished(ByVal sender As Object, ByVal e As CaptureEventArgs) Handles _handlerRect.CaptureFinished
+        ' Nach links oder oben gezogen liegt der Endpunkt vor dem Startpunkt
+        rechteck = Rectangle.FromLTRB(Math.Min(e.StartPoint.X, e.EndPoint.X), Math.Min(e.StartPoint.Y, e.EndPoint.Y), Math.Max(e.StartPoint.X, e.EndPoint.X), Math.Max(e.StartPoint.Y, e.EndPoint.Y))
+        If rechteck.Width = 0 Or rechteck.Height = 0 Then Exit Sub
+
+        p = New Pen(Usc_sidebar1.ColorPalette1.LeftColor, Convert.ToSingle(Usc_sidebar1.we_gr1.Value))
+        With Usc_sidebar1.ColorPalette1
+            If rechteckakt = True Then
+                If rechteckgradient = True Then
+                    grafik.FillRectangle(New LinearGradientBrush(rechteck, .LeftColor, .RightColor, LinearGradientMode.Horizontal), rechteck)
+                End If
+                grafik.DrawRectangle(p, rechteck)
+            ElseIf kreisakt = True Then
+                kreis = rechteck
+                If kreisgradient = True Then
+                    grafik.FillEllipse(New LinearGradientBrush(kreis, .LeftColor, .RightColor, LinearGradientMode.Horizontal), kreis)
+                End If
+                grafik.DrawEllipse(p, kreis)
+            End If
+        End With
+        bildupdate(bild, True)
+    End Sub
+
+    ''' <summary>
+    ''' End of a drag with the mark ruler, over the part that bildanzeige_MouseDown/MouseMove kept
+    ''' in ausschnX, ausschnY, ausschnWidth and ausschnHeight: cut makes it the picture, mark frames
+    ''' it on the screen and shows it in the sidebar preview.
+    ''' </summary>
+    Private Sub _handlerMark_CaptureFinished(ByVal sender As Object, ByVal e As CaptureEventArgs) Handles _handlerMark.CaptureFinished
+        ' Breite und Höhe sind negativ, wenn nach links oder oben gezogen wurde; nur der Teil im Bild zählt
+        Dim bereich As New Rectangle(Math.Min(ausschnX, ausschnX + ausschnWidth), Math.Min(ausschnY, ausschnY + ausschnHeight), Math.Abs(ausschnWidth), Math.Abs(ausschnHeight))
+        bereich.Intersect(New Rectangle(0, 0, bild.Width, bild.Height))
+        If bereich.Width = 0 Or bereich.Height = 0 Then Exit Sub
+
+        Dim teil As Bitmap = bild.Clone(bereich, bild.PixelFormat)
+        If ausschn = True Then
+            'Ausschnitt wird das Bild
+            bildsize = teil.Size
+            bildupdate(teil, True)
+        ElseIf mark = True Then
+            'Markierung nur auf dem Bildschirm anzeigen, Ausschnitt in die Vorschau
+            markgrafik = bildanzeige.CreateGraphics()
+            markgrafik.DrawRectangle(New Pen(Color.Black) With {.DashStyle = DashStyle.Dash}, bereich)
+            Usc_sidebar1.vorschaupic.Image = teil
+        End If
+    End Sub
+
+    ''' <summary>
     ''' If the background worker is still busy, RunWorkerAsync throws and the empty Catch drops this
     ''' request, leaving the loading indicator shown and the histogram cleared.
     ''' </summary>

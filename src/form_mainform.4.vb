@@ -196,6 +196,13 @@ Partial Public Class form_mainform
             Grafikmodus = SmoothingMode.AntiAlias
         Catch : End Try
 
+        'Farbleiste der Sidebar: Farbe wählen und anzeigen
+        Try
+            AddHandler Usc_sidebar1.colorpic1.MouseDown, AddressOf palettenpic1_MouseDown
+            AddHandler Usc_sidebar1.colorpic1.MouseMove, AddressOf palettenpic1_MouseMove
+            AddHandler Usc_sidebar1.colorpic1.MouseLeave, AddressOf palettenpic1_MouseLeave
+        Catch : End Try
+
         'Letztes Bild aufrufen
         If My.Settings.zuletztgeopend <> "(none)" Then
             ' Only reached when the setting differs from "(none)", the value that means no recent

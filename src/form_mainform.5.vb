@@ -382,6 +382,19 @@ Partial Public Class form_mainform
         End If
     End Sub
 
+    Private Sub bildanzeige_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles bildanzeige.MouseUp
+        'Linke Maustaste losgelassen: Zeichenaktion beenden
+        If e.Button = Windows.Forms.MouseButtons.Left Then
+            zeichnakt = False
+            ' Pen, brush, fill and text drew into bild (fill even replaced it), so display, grafik
+            ' and histogram follow it. The ruler tools change the picture after this, in their own
+            ' finished events, and update it there.
+            If Not (mark Or ausschn Or messen Or linieakt Or rechteckakt Or kreisakt) Then
+                bildupdate(bild, True)
+            End If
+        End If
+    End Sub
+
     Private Sub bildanzeige_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles bildanzeige.MouseLeave
         'Bildanzeige zurücksetzen
         mauskoolbl.Text = "X: 0 | Y: 0"
@@ -390,8 +403,8 @@ Partial Public Class form_mainform
     End Sub
 
     ''' <summary>
-    ''' There is no Handles clause, so this runs only when attached with AddHandler. The same
-    ''' applies to the other two palette handlers.
+    ''' There is no Handles clause: hauptfenster_Load attaches it, and the other two palette
+    ''' handlers, to the sidebar's colour strip (Usc_sidebar1.colorpic1) with AddHandler.
     ''' </summary>
     Private Sub palettenpic1_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
         'Hauptfarbe setzen...
