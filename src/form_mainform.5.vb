@@ -386,9 +386,9 @@ Partial Public Class form_mainform
         'Linke Maustaste losgelassen: Zeichenaktion beenden
         If e.Button = Windows.Forms.MouseButtons.Left Then
             zeichnakt = False
-            ' Pen, brush, fill and text drew into bild (fill even replaced it), so display, grafik
-            ' and histogram follow it. The ruler tools change the picture after this, in their own
-            ' finished events, and update it there.
+            ' Pen, brush, fill and text drew into bild, so display and histogram follow it. The
+            ' ruler tools change the picture after this, in their own finished events, and update
+            ' it there.
             If Not (mark Or ausschn Or messen Or linieakt Or rechteckakt Or kreisakt) Then
                 bildupdate(bild, True)
             End If
