@@ -75,4 +75,43 @@ Module TestBild
         End Using
         Return titel
     End Function
+
+    ''' <summary>
+    ''' Raises a mouse event ("Down", "Move" or "Up") on ctl through the control's own OnMouse...
+    ''' method, so every handler attached to it runs. Until "Up", Control.MouseButtons tells knopf
+    ''' held, as Mono's X driver does while a button is down.
+    ''' </summary>
+    Sub Maus(ByVal ctl As Control, ByVal art As String, ByVal x As Integer, ByVal y As Integer, Optional ByVal knopf As MouseButtons = MouseButtons.Left)
+        Dim flags As Reflection.BindingFlags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static Or Reflection.BindingFlags.Instance
+        GetType(Control).Assembly.GetType("System.Windows.Forms.XplatUIX11").GetField("MouseState", flags).SetValue(Nothing, If(art = "Up", MouseButtons.None, knopf))
+        GetType(Control).GetMethod("OnMouse" & art, flags).Invoke(ctl, New Object() {New MouseEventArgs(knopf, 1, x, y, 0)})
+    End Sub
+
+    ''' <summary>
+    ''' A left-button drag on the main window's picture from (x1, y1) to (x2, y2).
+    ''' </summary>
+    Sub Ziehe(ByVal f As form_mainform, ByVal x1 As Integer, ByVal y1 As Integer, ByVal x2 As Integer, ByVal y2 As Integer)
+        Maus(f.bildanzeige, "Down", x1, y1)
+        Maus(f.bildanzeige, "Move", x2, y2)
+        Maus(f.bildanzeige, "Up", x2, y2)
+    End Sub
+
+    ''' <summary>
+    ''' Like MitDialogen, but gives the texts of the message boxes that aktion shows (Mono keeps a
+    ''' message box's text in its field msgbox_text).
+    ''' </summary>
+    Function Meldungen(ByVal aktion As Action) As List(Of String)
+        Dim texte As New List(Of String)
+        Using uhr As New Timer With {.Interval = 200}
+            AddHandler uhr.Tick, Sub()
+                                     For Each frm As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                                         Dim feld As Reflection.FieldInfo = frm.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                                         If frm.Modal And feld IsNot Nothing Then texte.Add(CStr(feld.GetValue(frm))) : frm.Close()
+                                     Next
+                                 End Sub
+            uhr.Start()
+            aktion()
+        End Using
+        Return texte
+    End Function
 End Module
