@@ -56,7 +56,7 @@ Public Class class_effectfunctions
         System.Runtime.InteropServices.Marshal.Copy(bmData.Scan0, writeBmp, 0, anzahlPixel * 4)
         System.Runtime.InteropServices.Marshal.Copy(bmData.Scan0, readBmp, 0, anzahlPixel * 4)
 
-        For i As Integer = 0 To (bmp.Width - 2) * bmp.Height 'Schleife für Breite (Rand ausschließen lassen)
+        For i As Integer = 0 To (bmp.Height - 2) * bmp.Width - 3 'Schleife von Pixel (1, 1) bis (Breite - 2, Höhe - 2) (Rand ausschließen lassen)
             ' Only bytes 0–2 (blue, green, red in memory order) are filtered, and byte 3 keeps its
             ' copied value. With all weights 1, Teiler 9 and Offset 0, nine bytes of 90 give 90.
             writeBmp(startAdress) = normiere(((readBmp(row0) * Matrix(0, 0) + _
