@@ -161,7 +161,7 @@ Public Class WerkzeugTests
         Assert.Equal(Color.White.ToArgb(), Pixel(f.bildanzeige.Image, 12, 12))
     End Sub
 
-    <Fact(Skip:="class_eventhandler.ShowInfo is still a shell here (issue 4); remove Skip once it shows its message")>
+    <Fact>
     Sub Messen_sagt_die_Laenge_in_Pixeln()
         Dim f As form_mainform = Oeffne(Flach(40, 50, Color.White))
         f.Usc_toolbox1.Button3.PerformClick()
