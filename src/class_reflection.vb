@@ -11,8 +11,8 @@ Public Class class_reflection
         'Neue Höhe des Bildes
         Dim bmpNewHeight As Integer = img.Height + 100
 
-        'Neue Bitmap erstellen
-        Dim bmp As New Bitmap(img.Width, bmpNewHeight, Imaging.PixelFormat.Format64bppPArgb)
+        'Neue Bitmap erstellen (32 bpp: libgdiplus unter Mono kennt kein Format64bppPArgb)
+        Dim bmp As New Bitmap(img.Width, bmpNewHeight, Imaging.PixelFormat.Format32bppPArgb)
 
         'Rechteck für die Gradientfunktion erstellen
         Dim rec As New Rectangle(0, 0, img.Width + 10, bmpNewHeight)

@@ -1,2 +1,26 @@
 Public Class form_colorbalance
+    Dim eventhandler As New class_eventhandler
+    Dim core As New class_core
+    Dim effekthandler As New class_effecthandler
+
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        core.RestorePicture()
+    End Sub
+
+    Private Sub okbut_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles okbut.Click
+        ' Jeder Regler (-100 bis 100) wird nur zu seinem Kanal addiert.
+        Try
+            With form_mainform
+                effekthandler.MatrixAnwenden(.bild, New Single()() { _
+                    New Single() {1, 0, 0, 0, 0}, _
+                    New Single() {0, 1, 0, 0, 0}, _
+                    New Single() {0, 0, 1, 0, 0}, _
+                    New Single() {0, 0, 0, 1, 0}, _
+                    New Single() {tbrot.Value / 255, tbgruen.Value / 255, tbblau.Value / 255, 0, 1}})
+                .bildupdate(.bild, True)
+            End With
+        Catch ex As Exception
+            eventhandler.ShowError(core.errortext, ex)
+        End Try
+    End Sub
 End Class

@@ -14,14 +14,6 @@ Public Class FilterTests
     End Sub
 
     ''' <summary>
-    ''' Each channel may differ by one from the expected value (rounding of the float matrix).
-    ''' </summary>
-    Private Shared Sub Etwa(ByVal r As Integer, ByVal g As Integer, ByVal b As Integer, ByVal ist As Color)
-        Assert.True(Math.Abs(ist.R - r) <= 1 AndAlso Math.Abs(ist.G - g) <= 1 AndAlso Math.Abs(ist.B - b) <= 1,
-                    String.Format("expected ({0}, {1}, {2}), got {3}", r, g, b, ist))
-    End Sub
-
-    ''' <summary>
     ''' A picture of w x h, gray 100 left of x = w / 2 and gray 200 from there on.
     ''' </summary>
     Private Shared Function Kante(ByVal w As Integer, ByVal h As Integer) As Bitmap

@@ -75,4 +75,12 @@ Module TestBild
         End Using
         Return titel
     End Function
+
+    ''' <summary>
+    ''' Each channel may differ by one from the expected value (rounding of the float matrix).
+    ''' </summary>
+    Sub Etwa(ByVal r As Integer, ByVal g As Integer, ByVal b As Integer, ByVal ist As Color)
+        Assert.True(Math.Abs(ist.R - r) <= 1 AndAlso Math.Abs(ist.G - g) <= 1 AndAlso Math.Abs(ist.B - b) <= 1,
+                    String.Format("expected ({0}, {1}, {2}), got {3}", r, g, b, ist))
+    End Sub
 End Module
