@@ -323,13 +323,14 @@ Partial Public Class form_mainform
     End Sub
 
     ''' <summary>
-    ''' Shows bmp as the open picture at zoom 100 and enables the commands. With a name it also
-    ''' gets a layer.
+    ''' Shows bmp as the open picture at zoom 100 with its size in the status bar and enables the
+    ''' commands. With a name it also gets a layer.
     ''' </summary>
     Public Sub bildanzeigen(ByVal bmp As Bitmap, Optional ByVal ebenenname As String = Nothing)
         bildsize = bmp.Size
         zoomvalue = 100
         zoomlbl1.Text = "100"
+        reslbl1.Text = bmp.Width.ToString + " x " + bmp.Height.ToString
         bildupdate(bmp, True)
         Panel1.Visible = True
         ButtonsAktivieren(True)

@@ -21,7 +21,6 @@ Public Class form_neuesbild
         With form_mainform
             .dateipfad = ""
             .bildanzeigen(neuesbild, "Picture1")
-            .reslbl1.Text = neuesbild.Width.ToString & " x " & neuesbild.Height.ToString
         End With
         Me.Close()
     End Sub

@@ -194,6 +194,7 @@ Public Class AdjustmentTests
         Fenster.form_resize.Close()
         Assert.Equal(New Size(20, 10), f.bild.Size)
         Assert.Equal(Color.Red.ToArgb(), f.bild.GetPixel(10, 5).ToArgb())
+        Assert.Equal("20 x 10", f.reslbl1.Text)
         ' Der Zoom geht von der neuen Größe aus.
         f.zoominbut.PerformClick()
         Assert.Equal(New Size(21, 10), f.bild.Size)
