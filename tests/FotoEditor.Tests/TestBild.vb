@@ -60,20 +60,25 @@ Module TestBild
 
     ''' <summary>
     ''' Runs aktion and closes every modal window it opens (message boxes, dialogs) through a timer
-    ''' on the test thread. Gives the titles of the windows closed.
+    ''' on the test thread. Gives the titles of the windows closed and the texts of the message
+    ''' boxes (Mono keeps a message box's text in its field msgbox_text).
     ''' </summary>
     Function MitDialogen(ByVal aktion As Action) As List(Of String)
-        Dim titel As New List(Of String)
+        Dim texte As New List(Of String)
         Using uhr As New Timer With {.Interval = 200}
             AddHandler uhr.Tick, Sub()
                                      For Each frm As Form In Application.OpenForms.Cast(Of Form)().ToList()
-                                         If frm.Modal Then titel.Add(frm.Text) : frm.Close()
+                                         If Not frm.Modal Then Continue For
+                                         texte.Add(frm.Text)
+                                         Dim feld As Reflection.FieldInfo = frm.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                                         If feld IsNot Nothing Then texte.Add(CStr(feld.GetValue(frm)))
+                                         frm.Close()
                                      Next
                                  End Sub
             uhr.Start()
             aktion()
         End Using
-        Return titel
+        Return texte
     End Function
 
     ''' <summary>
@@ -135,25 +140,6 @@ Module TestBild
         Maus(f.bildanzeige, "Move", x2, y2)
         Maus(f.bildanzeige, "Up", x2, y2)
     End Sub
-
-    ''' <summary>
-    ''' Like MitDialogen, but gives the texts of the message boxes that aktion shows (Mono keeps a
-    ''' message box's text in its field msgbox_text).
-    ''' </summary>
-    Function Meldungen(ByVal aktion As Action) As List(Of String)
-        Dim texte As New List(Of String)
-        Using uhr As New Timer With {.Interval = 200}
-            AddHandler uhr.Tick, Sub()
-                                     For Each frm As Form In Application.OpenForms.Cast(Of Form)().ToList()
-                                         Dim feld As Reflection.FieldInfo = frm.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-                                         If frm.Modal And feld IsNot Nothing Then texte.Add(CStr(feld.GetValue(frm))) : frm.Close()
-                                     Next
-                                 End Sub
-            uhr.Start()
-            aktion()
-        End Using
-        Return texte
-    End Function
 
     ''' <summary>
     ''' Each channel may differ by one from the expected value (rounding of the float matrix).

@@ -165,8 +165,8 @@ Public Class WerkzeugTests
     Sub Messen_sagt_die_Laenge_in_Pixeln()
         Dim f As form_mainform = Oeffne(Flach(40, 50, Color.White))
         f.Usc_toolbox1.Button3.PerformClick()
-        Dim texte As List(Of String) = Meldungen(Sub() Ziehe(f, 2, 2, 32, 42))
-        Assert.Contains("50", Assert.Single(texte))
+        Dim texte As List(Of String) = MitDialogen(Sub() Ziehe(f, 2, 2, 32, 42))
+        Assert.Equal({"Measuring Tool", "Length: 50 Pixel"}, texte)
         Assert.Equal(Color.White.ToArgb(), Pixel(f.bild, 17, 22))
     End Sub
 
