@@ -16,6 +16,18 @@ Public Class class_effecthandler
     End Sub
 
     ''' <summary>
+    ''' Adds r, g and b (each -255 to 255) to their channels: brightness and colour balance.
+    ''' </summary>
+    Public Sub Addieren(ByVal bmp As Bitmap, ByVal r As Single, ByVal g As Single, ByVal b As Single)
+        MatrixAnwenden(bmp, New Single()() { _
+            New Single() {1, 0, 0, 0, 0}, _
+            New Single() {0, 1, 0, 0, 0}, _
+            New Single() {0, 0, 1, 0, 0}, _
+            New Single() {0, 0, 0, 1, 0}, _
+            New Single() {r / 255, g / 255, b / 255, 0, 1}})
+    End Sub
+
+    ''' <summary>
     ''' Negative: every channel becomes 255 minus itself, so (10, 20, 30) gives (245, 235, 225).
     ''' </summary>
     Public Sub Invert(ByVal bmp As Bitmap)

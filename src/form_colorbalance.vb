@@ -11,12 +11,7 @@ Public Class form_colorbalance
         ' Jeder Regler (-100 bis 100) wird nur zu seinem Kanal addiert.
         Try
             With form_mainform
-                effekthandler.MatrixAnwenden(.bild, New Single()() { _
-                    New Single() {1, 0, 0, 0, 0}, _
-                    New Single() {0, 1, 0, 0, 0}, _
-                    New Single() {0, 0, 1, 0, 0}, _
-                    New Single() {0, 0, 0, 1, 0}, _
-                    New Single() {tbrot.Value / 255, tbgruen.Value / 255, tbblau.Value / 255, 0, 1}})
+                effekthandler.Addieren(.bild, tbrot.Value, tbgruen.Value, tbblau.Value)
                 .bildupdate(.bild, True)
             End With
         Catch ex As Exception

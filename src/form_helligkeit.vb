@@ -11,13 +11,7 @@ Public Class form_helligkeit
         ' Der Reglerwert (-100 bis 100) wird zu R, G und B addiert; 0 lässt das Bild, wie es ist.
         Try
             With form_mainform
-                Dim wert As Single = tb1.Value / 255
-                effekthandler.MatrixAnwenden(.bild, New Single()() { _
-                    New Single() {1, 0, 0, 0, 0}, _
-                    New Single() {0, 1, 0, 0, 0}, _
-                    New Single() {0, 0, 1, 0, 0}, _
-                    New Single() {0, 0, 0, 1, 0}, _
-                    New Single() {wert, wert, wert, 0, 1}})
+                effekthandler.Addieren(.bild, tb1.Value, tb1.Value, tb1.Value)
                 .bildupdate(.bild, True)
             End With
         Catch ex As Exception
