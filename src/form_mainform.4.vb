@@ -300,7 +300,7 @@ Partial Public Class form_mainform
         Dim ebenenname As String = If(neu, IO.Path.GetFileName(pfad), Nothing)
         If pfad.EndsWith(".xml") Then
             'Byte-Array-Export
-            bildanzeigen(New class_xmlreader().ReadXML(pfad), ebenenname)
+            bildanzeigen(New Bitmap(New class_xmlreader().ReadXML(pfad)), ebenenname)
         ElseIf pfad.EndsWith(".pbm") Or pfad.EndsWith(".pgm") Then
             ' pbmcodec draws onto this form itself and leaves the picture in bild. It sizes
             ' bildanzeige to the file, which AutoSize allows only while no picture is shown.
@@ -324,7 +324,7 @@ Partial Public Class form_mainform
 
     ''' <summary>
     ''' Shows bmp as the open picture at zoom 100 with its size in the status bar and enables the
-    ''' commands. With a name it also gets a layer.
+    ''' commands. With a name it is a new picture: it gets a layer and has no file or save path yet.
     ''' </summary>
     Public Sub bildanzeigen(ByVal bmp As Bitmap, Optional ByVal ebenenname As String = Nothing)
         bildsize = bmp.Size
@@ -335,7 +335,12 @@ Partial Public Class form_mainform
         Panel1.Visible = True
         ButtonsAktivieren(True)
         bildoffen = True
-        If ebenenname IsNot Nothing Then ebenenhandler.ebeneerstellen(New Bitmap(bmp), ebenenname)
+        If ebenenname IsNot Nothing Then
+            ebenenhandler.ebeneerstellen(New Bitmap(bmp), ebenenname)
+            bildpfad = ""
+            bildgroesse = ""
+            speicherpfad = ""
+        End If
     End Sub
 
     ''' <summary>
@@ -374,8 +379,12 @@ Partial Public Class form_mainform
     ''' call it still holds the previous path.
     ''' </summary>
     Private Sub zpfadmenuitem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles zpfadmenuitem.Click
-        bildoeffnen(zpfadmenuitem.Text, True)
-        dateipfad = zpfadmenuitem.Text
+        Try
+            bildoeffnen(zpfadmenuitem.Text, True)
+            dateipfad = zpfadmenuitem.Text
+        Catch ex As Exception
+            eventhandler.ShowError("Cannot open the picture!", ex)
+        End Try
     End Sub
 
     Private Sub AusWebsiteToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AusWebsiteToolStripMenuItem.Click
@@ -386,7 +395,7 @@ Partial Public Class form_mainform
 
         Try
             'Bild von Webseite laden
-            bildanzeigen(class_webpic.WebPic(path), path)
+            bildanzeigen(New Bitmap(class_webpic.WebPic(path)), path)
         Catch ex As Exception
             'Entladen
             eventhandler.ShowError("No connection to the internet or wrong path!", ex)
@@ -560,12 +569,7 @@ Partial Public Class form_mainform
         zoomvalue = 100
 
         'Ebenen leeren
-        For i As Integer = 0 To ebenenanzahl - 1
-            ' Each layer is deleted in its own Try, so one failure does not stop the rest. With
-            ' ebenenanzahl at 0 the loop does not run.
-            Try : ebenenhandler.ebeneloeschen(i) : Catch : End Try
-        Next
-        ' This is reset after the loop even if some deletions failed.
+        Usc_sidebar1.ebenenpanel1.Controls.Clear()
         ebenenanzahl = 0
 
         'Histogram löschen
@@ -634,7 +638,12 @@ Partial Public Class form_mainform
         Try
             System.Diagnostics.Process.Start("http://www.homepage.example")
         Catch ex As Exception
-            MsgBox("Cannot open Homepage!", MsgBoxStyle.Critical, "Error")
+            Try
+                'Mono öffnet Web-Adressen nicht selbst
+                System.Diagnostics.Process.Start("xdg-open", "http://www.homepage.example")
+            Catch
+                MsgBox("Cannot open Homepage!", MsgBoxStyle.Critical, "Error")
+            End Try
         End Try
     End Sub
 

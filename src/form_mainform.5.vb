@@ -172,6 +172,8 @@ Partial Public Class form_mainform
             bildupdate(bild, True)
             ' A 90 or 270 degree turn swaps width and height, for example 800x600 becomes 600x800.
             bild.RotateFlip(RotateFlipType.Rotate90FlipNone)
+            bildsize = New Size(bildsize.Height, bildsize.Width)
+            reslbl1.Text = bild.Width.ToString & " x " & bild.Height.ToString
             bildupdate(bild, True)
         Catch ex As Exception
 
@@ -194,6 +196,8 @@ Partial Public Class form_mainform
         Try
             bildupdate(bild, True)
             bild.RotateFlip(RotateFlipType.Rotate270FlipNone)
+            bildsize = New Size(bildsize.Height, bildsize.Width)
+            reslbl1.Text = bild.Width.ToString & " x " & bild.Height.ToString
             bildupdate(bild, True)
         Catch ex As Exception
 
@@ -204,6 +208,8 @@ Partial Public Class form_mainform
         'Bild spiegeln
         Try
             bildupdate(bild, True)
+            ' libgdiplus spiegelt ein Bild, auf dem schon gezeichnet wurde, nur als Kopie
+            bild = bild.Clone()
             bild.RotateFlip(RotateFlipType.RotateNoneFlipX)
             bildupdate(bild, True)
         Catch ex As Exception

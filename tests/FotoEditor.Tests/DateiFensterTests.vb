@@ -109,8 +109,9 @@ Public Class DateiFensterTests
     Sub Aus_Website_zeigt_das_geladene_Bild()
         Dim f As form_mainform = Haupt()
         f.SchließenToolStripMenuItem.PerformClick()
+        ' Ein GIF hat eine Palette, in die sich nicht zeichnen lässt
         Dim png As New MemoryStream
-        Flach(24, 16, Color.Orange).Save(png, ImageFormat.Png)
+        Flach(24, 16, Color.Red).Save(png, ImageFormat.Gif)
 
         ' Ein eigener Server auf 127.0.0.1, freier Port
         Dim frei As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
@@ -124,7 +125,7 @@ Public Class DateiFensterTests
                 Sub()
                     For i As Integer = 1 To 2
                         Dim anfrage As Net.HttpListenerContext = server.GetContext()
-                        If anfrage.Request.Url.AbsolutePath = "/bild.png" Then
+                        If anfrage.Request.Url.AbsolutePath = "/bild.gif" Then
                             anfrage.Response.OutputStream.Write(png.ToArray(), 0, CInt(png.Length))
                         Else
                             anfrage.Response.StatusCode = 404
@@ -133,9 +134,9 @@ Public Class DateiFensterTests
                     Next
                 End Sub)
 
-            MitAntworten(Sub() f.AusWebsiteToolStripMenuItem.PerformClick(), adresse & "bild.png")
+            MitAntworten(Sub() f.AusWebsiteToolStripMenuItem.PerformClick(), adresse & "bild.gif")
             Assert.Equal(New Size(24, 16), f.bildsize)
-            Assert.Equal(Color.Orange.ToArgb(), CType(f.bildanzeige.Image, Bitmap).GetPixel(3, 3).ToArgb())
+            AehnlicheFarbe(Color.Red, CType(f.bildanzeige.Image, Bitmap).GetPixel(3, 3))
             Assert.True(f.bildoffen)
             Assert.True(f.Usc_toolbox1.Button1.Enabled)
             Assert.Equal(1, f.ebenenanzahl)
@@ -178,6 +179,16 @@ Public Class DateiFensterTests
             Assert.Equal("100 x 60", .lbl_abmessung.Text)
             Assert.Equal("Format32bppArgb", .lbl_format.Text)
             Assert.Equal(f.bild.HorizontalResolution & " x " & f.bild.VerticalResolution & " dpi", .lbl_aufloesung.Text)
+            .Close()
+        End With
+
+        ' Ein neues Bild hat keine Datei
+        f.BildToolStripMenuItem1.PerformClick()
+        Fenster.form_neuesbild.okbut.PerformClick()
+        f.BildeigenschaftenToolStripMenuItem.PerformClick()
+        With Fenster.form_imageattributes
+            Assert.Equal("", .lbl_pfad.Text)
+            Assert.Equal("", .lbl_groesse.Text)
             .Close()
         End With
     End Sub

@@ -25,14 +25,33 @@ Public Class HauptfensterTests
         Assert.True(Warte(Function() f.Usc_sidebar1.histopic1.Image IsNot Nothing))
     End Sub
 
+    ''' <summary>
+    ''' Whether the screen shows about farbe at (x, y) of the picture (JPEG rounds the colours):
+    ''' Mono's PictureBox once drew a 24-bit picture straight from a stream white.
+    ''' </summary>
+    Private Shared Function ZeigtAmSchirm(ByVal f As form_mainform, ByVal x As Integer, ByVal y As Integer, ByVal farbe As Color) As Boolean
+        f.Activate()
+        f.bildanzeige.Refresh()
+        Dim punkt As Point = f.bildanzeige.PointToScreen(New Point(x, y))
+        Using schirm As New Bitmap(1, 1)
+            Using g As Graphics = Graphics.FromImage(schirm)
+                g.CopyFromScreen(punkt, Point.Empty, New Size(1, 1))
+            End Using
+            Dim ist As Color = schirm.GetPixel(0, 0)
+            Return Math.Abs(CInt(ist.R) - farbe.R) <= 8 AndAlso Math.Abs(CInt(ist.G) - farbe.G) <= 8 AndAlso Math.Abs(CInt(ist.B) - farbe.B) <= 8
+        End Using
+    End Function
+
     <Fact>
-    Sub Xml_Export_oeffnet_in_derselben_Groesse()
-        Dim f As form_mainform = Haupt()
-        Dim pfad As String = Path.GetTempFileName() & ".xml"
-        Call New class_xmlwriter().WriteXML(pfad, Flach(40, 25, Color.Red))
-        f.bildoeffnen(pfad, True)
-        Assert.Equal(New Size(40, 25), f.bild.Size)
-        Assert.Equal(New Size(40, 25), f.bildsize)
+    Sub Byte_Array_Export_oeffnet_wie_gespeichert()
+        Dim farbe As Color = Color.FromArgb(200, 30, 60)
+        Dim f As form_mainform = Oeffne(Flach(40, 25, farbe))
+        Dim pfad As String = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N") & ".xml")
+        MitAntworten(Sub() f.ByteArrayToolStripMenuItem.PerformClick(), pfad)
+        f.SchließenToolStripMenuItem.PerformClick()
+        MitAntworten(Sub() f.ÖffnenToolStripMenuItem.PerformClick(), pfad)
+        Assert.Equal("40 x 25", f.reslbl1.Text)
+        Assert.True(Warte(Function() ZeigtAmSchirm(f, 20, 12, farbe)))
     End Sub
 
     <Fact>
@@ -61,11 +80,92 @@ Public Class HauptfensterTests
     Sub Schliessen_leert_Bild_Ebenen_und_Histogramm()
         Dim f As form_mainform = Oeffne(Flach(10, 10, Color.Blue))
         f.SchließenToolStripMenuItem.PerformClick()
+        Oeffne(Flach(10, 10, Color.Red))
+        f.SchließenToolStripMenuItem.PerformClick()
         Assert.Equal(New Size(1, 1), f.bild.Size)
         Assert.Equal(0, f.ebenenanzahl)
+        For Each ebene As Control In f.Usc_sidebar1.ebenenpanel1.Controls
+            Assert.False(ebene.Visible)
+        Next
         Assert.Null(f.Usc_sidebar1.histopic1.Image)
         Assert.False(f.SpeichernToolStripMenuItem.Enabled)
         Assert.False(f.Usc_toolbox1.Button1.Enabled)
         Assert.False(f.bildoffen)
+    End Sub
+
+    ''' <summary>
+    ''' Image -> Turn: the red corner pixel (0, 0) of an 80 x 60 picture goes to (x, y), the status
+    ''' bar shows the turned size, and a zoom step scales from it.
+    ''' </summary>
+    <Theory>
+    <InlineData("ToolStripMenuItem8", 59, 0, 60, 80)>
+    <InlineData("ToolStripMenuItem9", 79, 59, 80, 60)>
+    <InlineData("ToolStripMenuItem10", 0, 79, 60, 80)>
+    Sub Drehen_dreht_Bild_und_Groesse(ByVal item As String, ByVal x As Integer, ByVal y As Integer, ByVal w As Integer, ByVal h As Integer)
+        Dim b As Bitmap = Flach(80, 60, Color.Blue)
+        b.SetPixel(0, 0, Color.Red)
+        Dim f As form_mainform = Oeffne(b)
+        CType(GetType(form_mainform).GetProperty(item, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(f), ToolStripMenuItem).PerformClick()
+        Assert.Equal(Color.Red.ToArgb(), f.bild.GetPixel(x, y).ToArgb())
+        Assert.Equal(w & " x " & h, f.reslbl1.Text)
+        f.zoomoutbut.PerformClick()
+        Assert.Equal(New Size(w * 95 \ 100, h * 95 \ 100), f.bild.Size)
+    End Sub
+
+    <Fact>
+    Sub Spiegeln_spiegelt_waagerecht()
+        Dim b As Bitmap = Flach(30, 20, Color.Blue)
+        b.SetPixel(0, 5, Color.Red)
+        Dim f As form_mainform = Oeffne(b)
+        f.SpiegelnToolStripMenuItem1.PerformClick()
+        Assert.Equal(Color.Red.ToArgb(), f.bild.GetPixel(29, 5).ToArgb())
+        Assert.Equal(Color.Blue.ToArgb(), f.bild.GetPixel(0, 5).ToArgb())
+    End Sub
+
+    ''' <summary>
+    ''' File -> Recently Opened Files opens the file again; once it is deleted, the error is
+    ''' reported and the open picture stays.
+    ''' </summary>
+    <Fact>
+    Sub Zuletzt_geoeffnet_oeffnet_wieder_und_meldet_fehlende_Datei()
+        Dim f As form_mainform = Oeffne(Flach(10, 10, Color.Red))
+        Dim pfad As String = f.dateipfad
+        f.InvertierenToolStripMenuItem.PerformClick()
+        f.zpfadmenuitem.PerformClick()
+        Assert.Equal(Color.Red.ToArgb(), f.bild.GetPixel(5, 5).ToArgb())
+        Assert.Equal(pfad, f.dateipfad)
+
+        f.InvertierenToolStripMenuItem.PerformClick()
+        File.Delete(pfad)
+        Dim texte As List(Of String) = MitDialogen(Sub() f.zpfadmenuitem.PerformClick())
+        Assert.Contains("Error", texte)
+        Assert.Equal(Color.Cyan.ToArgb(), f.bild.GetPixel(5, 5).ToArgb())
+    End Sub
+
+    ''' <summary>
+    ''' Save As writes the picture and keeps its path for Save; a picture opened afterwards has no
+    ''' save path yet, so Save asks for a name and a.png stays as it was.
+    ''' </summary>
+    <Fact>
+    Sub Speichern_unter_und_Speichern_nach_neuem_Oeffnen()
+        Dim ordner As String = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N"))).FullName
+        Dim a As String = Path.Combine(ordner, "a.png"), c As String = Path.Combine(ordner, "c.png")
+        Dim f As form_mainform = Oeffne(Flach(10, 10, Color.Red))
+        MitAntworten(Sub() f.SpeichernAlsToolStripMenuItem.PerformClick(), a)
+        f.InvertierenToolStripMenuItem.PerformClick()
+        f.SpeichernToolStripMenuItem.PerformClick()
+        Using bild As New Bitmap(a)
+            Assert.Equal(Color.Cyan.ToArgb(), bild.GetPixel(5, 5).ToArgb())
+        End Using
+
+        Oeffne(Flach(10, 10, Color.Blue))
+        f.InvertierenToolStripMenuItem.PerformClick()
+        MitAntworten(Sub() f.SpeichernToolStripMenuItem.PerformClick(), c)
+        Using bild As New Bitmap(a)
+            Assert.Equal(Color.Cyan.ToArgb(), bild.GetPixel(5, 5).ToArgb())
+        End Using
+        Using bild As New Bitmap(c)
+            Assert.Equal(Color.Yellow.ToArgb(), bild.GetPixel(5, 5).ToArgb())
+        End Using
     End Sub
 End Class

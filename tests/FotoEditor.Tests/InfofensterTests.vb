@@ -67,4 +67,38 @@ Public Class InfofensterTests
             ueber.Close()
         End Try
     End Sub
+
+    ''' <summary>
+    ''' Help -> Support Project: its link opens the homepage as Help -> Homepage does, through
+    ''' xdg-open where the system cannot open a web address itself. The test's own xdg-open comes
+    ''' first on the PATH and writes down the address.
+    ''' </summary>
+    <Fact>
+    Sub Projekt_unterstuetzen_Link_oeffnet_die_Homepage()
+        Dim f As form_mainform = Haupt()
+        Dim ordner As String = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N"))).FullName
+        Dim protokoll As String = Path.Combine(ordner, "adresse.txt")
+        File.WriteAllText(Path.Combine(ordner, "xdg-open"), "#!/bin/sh" & vbLf & "echo ""$1"" > '" & protokoll & "'" & vbLf)
+        Process.Start("chmod", "+x " & Path.Combine(ordner, "xdg-open")).WaitForExit()
+        Dim alt As String = Environment.GetEnvironmentVariable("PATH")
+        Environment.SetEnvironmentVariable("PATH", ordner & ":" & alt)
+        f.SpendenToolStripMenuItem.PerformClick()
+        Dim spenden As form_spenden = Foto_Editor.My.MyProject.Forms.form_spenden
+        Try
+            Dim texte As List(Of String) = MitDialogen(Sub() GetType(LinkLabel).GetMethod("OnLinkClicked", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(spenden.LinkLabel1, {New LinkLabelLinkClickedEventArgs(spenden.LinkLabel1.Links(0))}))
+            Assert.Empty(texte)
+            Assert.True(Warte(Function() File.Exists(protokoll) AndAlso File.ReadAllText(protokoll).StartsWith("http://")))
+        Finally
+            Environment.SetEnvironmentVariable("PATH", alt)
+            spenden.Close()
+        End Try
+    End Sub
+
+    <Fact>
+    Sub Feedback_Link_nennt_die_Adresse()
+        Dim f As form_mainform = Haupt()
+        Dim texte As List(Of String) = MitDialogen(Sub() GetType(LinkLabel).GetMethod("OnLinkClicked", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f.LinkLabel1, {New LinkLabelLinkClickedEventArgs(f.LinkLabel1.Links(0))}))
+        Assert.Contains("Feedback", texte)
+        Assert.Contains(texte, Function(t) t.Contains("E-Mail: feedback@mail.example"))
+    End Sub
 End Class
