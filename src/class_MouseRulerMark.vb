@@ -13,10 +13,11 @@ Public Class class_MouseRulerMark
     Private WithEvents box As PictureBox
     Private startpunkt As Point
     Private ziehen As Boolean
-    Private rahmen As New Pen(Color.Black) With {.DashStyle = DashStyle.Dash}
+    Private rahmen As New Pen(Color.Black)
 
     Public Sub New(ByVal box As PictureBox)
         Me.box = box
+        rahmen.DashStyle = DashStyle.Dash
     End Sub
 
     Private Sub box_MouseDown(ByVal sender As Object, ByVal e As MouseEventArgs) Handles box.MouseDown

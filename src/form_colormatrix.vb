@@ -15,12 +15,22 @@ Public Class form_colormatrix
     Private Sub okbut_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles okbut.Click
         Try
             Dim zeilen() As String = matrixtxt.Text.Split(New String() {vbCrLf, vbLf}, StringSplitOptions.RemoveEmptyEntries)
-            If zeilen.Length <> 5 Then Throw New FormatException("The matrix needs five lines.")
+            If zeilen.Length <> 5 Then
+                eventhandler.ShowError("Not a valid color matrix!", New FormatException("The matrix needs five lines."))
+                Exit Sub
+            End If
             Dim matrix(4)() As Single
             For i As Integer = 0 To 4
                 Dim werte() As String = zeilen(i).Split(New Char() {" "c, ControlChars.Tab}, StringSplitOptions.RemoveEmptyEntries)
-                If werte.Length <> 5 Then Throw New FormatException("Line " & (i + 1) & " is not five numbers.")
-                matrix(i) = Array.ConvertAll(werte, Function(w) Single.Parse(w, Globalization.CultureInfo.InvariantCulture))
+                If werte.Length <> 5 Then
+                    eventhandler.ShowError("Not a valid color matrix!", New FormatException("Line " & (i + 1) & " is not five numbers."))
+                    Exit Sub
+                End If
+                Dim zeile(4) As Single
+                For j As Integer = 0 To 4
+                    zeile(j) = Single.Parse(werte(j), Globalization.CultureInfo.InvariantCulture)
+                Next
+                matrix(i) = zeile
             Next
             With form_mainform
                 effekthandler.MatrixAnwenden(.bild, matrix)

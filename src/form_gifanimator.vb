@@ -15,7 +15,11 @@ Public Class form_gifanimator
         If SaveFileDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
             Try
                 'GIF-Verzögerung in 1/100 s
-                File.WriteAllBytes(SaveFileDialog1.FileName, gifanimation(lb_bilder.Items.Cast(Of String)().ToArray(), CInt(nud_delay.Value) \ 10))
+                Dim dateien(lb_bilder.Items.Count - 1) As String
+                For i As Integer = 0 To lb_bilder.Items.Count - 1
+                    dateien(i) = lb_bilder.Items(i)
+                Next
+                File.WriteAllBytes(SaveFileDialog1.FileName, gifanimation(dateien, CInt(nud_delay.Value) \ 10))
             Catch ex As Exception
                 eventhandler.ShowError("Could not save the GIF Animation!", ex)
             End Try
@@ -37,7 +41,10 @@ Public Class form_gifanimator
             End Using
 
             ' Byte 10 packt die globale Farbtabelle: Bit 7 vorhanden, Bits 0-2 ihre Größe
-            Dim tabelle As Integer = If((daten(10) And &H80) <> 0, 3 << ((daten(10) And 7) + 1), 0)
+            Dim tabelle As Integer = 0
+            If (daten(10) And &H80) <> 0 Then
+                tabelle = 3 << ((daten(10) And 7) + 1)
+            End If
             If i = 0 Then
                 'Kopf, Bildschirmgröße ohne globale Farbtabelle, NETSCAPE2.0-Schleife (0 = endlos)
                 gif.Write(System.Text.Encoding.ASCII.GetBytes("GIF89a"), 0, 6)

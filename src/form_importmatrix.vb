@@ -26,11 +26,17 @@ Public Class form_importmatrix
         ' Alles wird gelesen, bevor das Bild berührt wird: eine fehlerhafte Datei ändert nichts.
         Try
             Dim zeilen() As String = matrixtxt.Text.Split(New String() {vbCrLf, vbLf}, StringSplitOptions.RemoveEmptyEntries)
-            If zeilen.Length <> 5 Then Throw New FormatException("The file needs three lines of three numbers, the divisor and the offset.")
+            If zeilen.Length <> 5 Then
+                eventhandler.ShowError("Not a valid effect file!", New FormatException("The file needs three lines of three numbers, the divisor and the offset."))
+                Exit Sub
+            End If
             Dim filter As New class_effectfunctions
             For y As Integer = 0 To 2
                 Dim werte() As String = zeilen(y).Split(New Char() {" "c, ControlChars.Tab}, StringSplitOptions.RemoveEmptyEntries)
-                If werte.Length <> 3 Then Throw New FormatException("Line " & (y + 1) & " is not three numbers.")
+                If werte.Length <> 3 Then
+                    eventhandler.ShowError("Not a valid effect file!", New FormatException("Line " & (y + 1) & " is not three numbers."))
+                    Exit Sub
+                End If
                 For x As Integer = 0 To 2
                     filter.Matrix(x, y) = Integer.Parse(werte(x))
                 Next
@@ -38,7 +44,10 @@ Public Class form_importmatrix
             filter.Teiler = Integer.Parse(zeilen(3))
             filter.Offset = Integer.Parse(zeilen(4))
             ' Mit Teiler 0 würfe Execute mitten im Bild und ließe es gesperrt.
-            If filter.Teiler = 0 Then Throw New DivideByZeroException("The divisor must not be 0.")
+            If filter.Teiler = 0 Then
+                eventhandler.ShowError("Not a valid effect file!", New DivideByZeroException("The divisor must not be 0."))
+                Exit Sub
+            End If
             With form_mainform
                 filter.Execute(.bild)
                 .bildupdate(.bild, True)

@@ -99,7 +99,9 @@ Partial Public Class form_mainform
         ElseIf mark = True Then
             'Markierung nur auf dem Bildschirm anzeigen, Ausschnitt in die Vorschau
             markgrafik = bildanzeige.CreateGraphics()
-            markgrafik.DrawRectangle(New Pen(Color.Black) With {.DashStyle = DashStyle.Dash}, bereich)
+            Dim rahmen As New Pen(Color.Black)
+            rahmen.DashStyle = DashStyle.Dash
+            markgrafik.DrawRectangle(rahmen, bereich)
             Usc_sidebar1.vorschaupic.Image = teil
         End If
     End Sub

@@ -297,7 +297,10 @@ Partial Public Class form_mainform
     ''' opened (not Restore): it becomes the recent file, gets a layer and a line in the log.
     ''' </summary>
     Public Sub bildoeffnen(ByVal pfad As String, ByVal neu As Boolean)
-        Dim ebenenname As String = If(neu, IO.Path.GetFileName(pfad), Nothing)
+        Dim ebenenname As String = Nothing
+        If neu Then
+            ebenenname = IO.Path.GetFileName(pfad)
+        End If
         If pfad.EndsWith(".xml") Then
             'Byte-Array-Export
             bildanzeigen(New class_xmlreader().ReadXML(pfad), ebenenname)

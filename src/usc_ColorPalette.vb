@@ -7,17 +7,27 @@ Public Class usc_ColorPalette
     Public LeftColor As Color = Color.Black
     Public RightColor As Color = Color.White
 
-    Private links As New class_ColorPaletteButton(Color.Black) With {.ButtonAssignment = class_ColorPaletteButton.ButtonAssignments.LeftButton, .Rectangle = New Rectangle(1, 1, 24, 25)}
-    Private rechts As New class_ColorPaletteButton(Color.White) With {.ButtonAssignment = class_ColorPaletteButton.ButtonAssignments.RightButton, .Rectangle = New Rectangle(28, 1, 24, 25)}
+    Private links As New class_ColorPaletteButton(Color.Black)
+    Private rechts As New class_ColorPaletteButton(Color.White)
     Private vorgaben As New List(Of class_ColorPaletteButton)
 
     Public Sub New()
         InitializeComponent()
+        With links
+            .ButtonAssignment = class_ColorPaletteButton.ButtonAssignments.LeftButton
+            .Rectangle = New Rectangle(1, 1, 24, 25)
+        End With
+        With rechts
+            .ButtonAssignment = class_ColorPaletteButton.ButtonAssignments.RightButton
+            .Rectangle = New Rectangle(28, 1, 24, 25)
+        End With
 
         'Vorgabefarben in einer Reihe rechts neben L und R
         Dim farben() As Color = {Color.Black, Color.White, Color.Gray, Color.Red, Color.Orange, Color.Yellow, Color.Lime, Color.Green, Color.Cyan, Color.Blue, Color.Magenta, Color.Brown}
         For i As Integer = 0 To farben.Length - 1
-            vorgaben.Add(New class_ColorPaletteButton(farben(i)) With {.Rectangle = New Rectangle(58 + i * 15, 1, 13, 25)})
+            Dim vorgabe As New class_ColorPaletteButton(farben(i))
+            vorgabe.Rectangle = New Rectangle(58 + i * 15, 1, 13, 25)
+            vorgaben.Add(vorgabe)
         Next
     End Sub
 
