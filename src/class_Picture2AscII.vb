@@ -133,9 +133,9 @@ Public Class class_Picture2AscII
                     ' Ähnliche Ideen wie oben; zu diesem Zeitpunkt suchen wir nun quasi 
                     ' aber, die bereits belegten Pixel bzw. Suchen hier nun die Farbwerte
                     ' der Pixel (Nur für Aufgerasterte stellen! nicht für alle!?)
-                    For o As Integer = 0 To yStep
+                    For o As Integer = 0 To yStep - 1
 
-                        For p As Integer = 0 To xStep
+                        For p As Integer = 0 To xStep - 1
                             ' (x, y) itself always passes this test, so pixelCount is at least 1
                             ' before the division below.
                             If x + p < width AndAlso y + o < height Then

@@ -229,7 +229,7 @@ Public Class DateiFensterTests
     Sub Bild_zu_ASCII_schwarz_dunkelstes_Zeichen_weiss_Leerzeichen()
         Dim bmp As Bitmap = Flach(60, 20, Color.White)
         Using g As Graphics = Graphics.FromImage(bmp)
-            g.FillRectangle(Brushes.Black, 0, 0, 30, 20)
+            g.FillRectangle(Brushes.Black, 0, 0, 20, 20)
         End Using
         Dim f As form_mainform = Oeffne(bmp)
         f.BildASCIIToolStripMenuItem.PerformClick()
@@ -238,13 +238,8 @@ Public Class DateiFensterTests
             .nud_zeilen.Value = 2
             .nud_schwelle.Value = 0
             .convertbut.PerformClick()
-            Dim zeilen As String() = .tb_ascii.Text.Split({vbCrLf}, StringSplitOptions.RemoveEmptyEntries)
-            Assert.Equal(2, zeilen.Length)
-            For Each zeile As String In zeilen
-                Assert.Equal(3, zeile.Length)
-                Assert.Equal("M"c, zeile(0))
-                Assert.Equal(" "c, zeile(2))
-            Next
+            ' Die Kante liegt auf der Grenze der Zellen: keine Zelle mittelt die Nachbarzelle mit.
+            Assert.Equal(New String() {"M  ", "M  "}, .tb_ascii.Text.Split({vbCrLf}, StringSplitOptions.RemoveEmptyEntries))
             Assert.Equal(20, .ProgressBar1.Maximum)
 
             Dim ziel As String = Neu("ascii.txt")
