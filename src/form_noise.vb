@@ -17,6 +17,7 @@ Public Class form_noise
         ' The slider is mirrored, so 30 sits under Less; larger values mean wider gaps.
         value = tb1.Value
         farbe = Color.White
+        bildpix = form_mainform.bild
 
         For y As Integer = 0 To bildpix.Height() - 1
             For x As Integer = 0 To bildpix.Width() - 1
@@ -29,13 +30,5 @@ Public Class form_noise
         form_mainform.bild = bildpix
         form_mainform.bildupdate(form_mainform.bild, True)
 
-    End Sub
-
-
-    Private Sub form_verpixeln_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Try
-            bildpix = form_mainform.bild
-        Catch
-        End Try
     End Sub
 End Class

@@ -87,6 +87,20 @@ Public Class VerzerrenTests
     End Sub
 
     <Fact>
+    Sub Rauschen_nimmt_das_beim_Anwenden_offene_Bild()
+        Dim fn As form_noise = Foto_Editor.My.MyProject.Forms.form_noise
+        Dim f As form_mainform = Oeffne(Flach(20, 10, Color.Red))
+        f.VerpixelnToolStripMenuItem.PerformClick()
+        Oeffne(Flach(30, 10, Color.Blue))
+        fn.okbut.PerformClick()
+        fn.Close()
+        Assert.Equal(New Size(30, 10), f.bild.Size)
+        ' Spalte 0 wird weiß, der nächste Punkt liegt frühestens in Spalte 2.
+        Assert.Equal(Color.White.ToArgb(), f.bild.GetPixel(0, 5).ToArgb())
+        Assert.Equal(Color.Blue.ToArgb(), f.bild.GetPixel(1, 5).ToArgb())
+    End Sub
+
+    <Fact>
     Sub Wirbel_dreht_um_die_Mitte_und_behaelt_die_Groesse()
         Dim fs As form_swirl = Foto_Editor.My.MyProject.Forms.form_swirl
         Dim vorher As Bitmap = Verlauf(41, 41)
