@@ -57,38 +57,41 @@ Public Class class_effectfunctions
         System.Runtime.InteropServices.Marshal.Copy(bmData.Scan0, readBmp, 0, anzahlPixel * 4)
 
         For i As Integer = 0 To (bmp.Height - 2) * bmp.Width - 3 'Schleife von Pixel (1, 1) bis (Breite - 2, Höhe - 2) (Rand ausschließen lassen)
-            ' Only bytes 0–2 (blue, green, red in memory order) are filtered, and byte 3 keeps its
-            ' copied value. With all weights 1, Teiler 9 and Offset 0, nine bytes of 90 give 90.
-            writeBmp(startAdress) = normiere(((readBmp(row0) * Matrix(0, 0) + _
-                                                   readBmp(row0 + 4) * Matrix(1, 0) + _
-                                                   readBmp(row0 + 8) * Matrix(2, 0) + _
-                                                   readBmp(row1) * Matrix(0, 1) + _
-                                                   readBmp(row1 + 4) * Matrix(1, 1) + _
-                                                   readBmp(row1 + 8) * Matrix(2, 1) + _
-                                                   readBmp(row2) * Matrix(0, 2) + _
-                                                   readBmp(row2 + 4) * Matrix(1, 2) + _
-                                                   readBmp(row2 + 8) * Matrix(2, 2)) / Teiler) + Offset)
+            ' Die Mitte ist Pixel Breite + 1 + i; Fenster mit der Mitte in der ersten oder letzten Spalte bleiben aus.
+            If (i + 1) Mod bmp.Width <> 0 AndAlso (i + 2) Mod bmp.Width <> 0 Then
+                ' Only bytes 0–2 (blue, green, red in memory order) are filtered, and byte 3 keeps its
+                ' copied value. With all weights 1, Teiler 9 and Offset 0, nine bytes of 90 give 90.
+                writeBmp(startAdress) = normiere(((readBmp(row0) * Matrix(0, 0) + _
+                                                       readBmp(row0 + 4) * Matrix(1, 0) + _
+                                                       readBmp(row0 + 8) * Matrix(2, 0) + _
+                                                       readBmp(row1) * Matrix(0, 1) + _
+                                                       readBmp(row1 + 4) * Matrix(1, 1) + _
+                                                       readBmp(row1 + 8) * Matrix(2, 1) + _
+                                                       readBmp(row2) * Matrix(0, 2) + _
+                                                       readBmp(row2 + 4) * Matrix(1, 2) + _
+                                                       readBmp(row2 + 8) * Matrix(2, 2)) / Teiler) + Offset)
 
-            writeBmp(startAdress + 1) = normiere(((readBmp(row0 + 1) * Matrix(0, 0) + _
-                                       readBmp(row0 + 5) * Matrix(1, 0) + _
-                                       readBmp(row0 + 9) * Matrix(2, 0) + _
-                                       readBmp(row1 + 1) * Matrix(0, 1) + _
-                                       readBmp(row1 + 5) * Matrix(1, 1) + _
-                                       readBmp(row1 + 9) * Matrix(2, 1) + _
-                                       readBmp(row2 + 1) * Matrix(0, 2) + _
-                                       readBmp(row2 + 5) * Matrix(1, 2) + _
-                                       readBmp(row2 + 9) * Matrix(2, 2)) / Teiler) + Offset)
+                writeBmp(startAdress + 1) = normiere(((readBmp(row0 + 1) * Matrix(0, 0) + _
+                                           readBmp(row0 + 5) * Matrix(1, 0) + _
+                                           readBmp(row0 + 9) * Matrix(2, 0) + _
+                                           readBmp(row1 + 1) * Matrix(0, 1) + _
+                                           readBmp(row1 + 5) * Matrix(1, 1) + _
+                                           readBmp(row1 + 9) * Matrix(2, 1) + _
+                                           readBmp(row2 + 1) * Matrix(0, 2) + _
+                                           readBmp(row2 + 5) * Matrix(1, 2) + _
+                                           readBmp(row2 + 9) * Matrix(2, 2)) / Teiler) + Offset)
 
 
-            writeBmp(startAdress + 2) = normiere(((readBmp(row0 + 2) * Matrix(0, 0) + _
-                                       readBmp(row0 + 6) * Matrix(1, 0) + _
-                                       readBmp(row0 + 10) * Matrix(2, 0) + _
-                                       readBmp(row1 + 2) * Matrix(0, 1) + _
-                                       readBmp(row1 + 6) * Matrix(1, 1) + _
-                                       readBmp(row1 + 10) * Matrix(2, 1) + _
-                                       readBmp(row2 + 2) * Matrix(0, 2) + _
-                                       readBmp(row2 + 6) * Matrix(1, 2) + _
-                                       readBmp(row2 + 10) * Matrix(2, 2)) / Teiler) + Offset)
+                writeBmp(startAdress + 2) = normiere(((readBmp(row0 + 2) * Matrix(0, 0) + _
+                                           readBmp(row0 + 6) * Matrix(1, 0) + _
+                                           readBmp(row0 + 10) * Matrix(2, 0) + _
+                                           readBmp(row1 + 2) * Matrix(0, 1) + _
+                                           readBmp(row1 + 6) * Matrix(1, 1) + _
+                                           readBmp(row1 + 10) * Matrix(2, 1) + _
+                                           readBmp(row2 + 2) * Matrix(0, 2) + _
+                                           readBmp(row2 + 6) * Matrix(1, 2) + _
+                                           readBmp(row2 + 10) * Matrix(2, 2)) / Teiler) + Offset)
+            End If
 
             ' All offsets move one pixel (4 bytes) together, so the window and its centre stay
             ' aligned.

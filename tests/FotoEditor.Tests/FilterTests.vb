@@ -78,6 +78,18 @@ Public Class FilterTests
     End Sub
 
     <Fact>
+    Sub Unschaerfe_laesst_den_linken_und_rechten_Rand()
+        Dim b As Bitmap = Flach(20, 12, Color.Red)
+        Using g As Graphics = Graphics.FromImage(b)
+            g.FillRectangle(Brushes.Blue, 10, 0, 10, 12)
+        End Using
+        Dim f As form_mainform = Oeffne(b)
+        Klick(f, "UnschärfeToolStripMenuItem1")
+        Assert.Equal(Color.Red.ToArgb(), f.bild.GetPixel(0, 6).ToArgb())
+        Assert.Equal(Color.Blue.ToArgb(), f.bild.GetPixel(19, 6).ToArgb())
+    End Sub
+
+    <Fact>
     Sub Autom_Optimieren_streckt_jeden_Kanal_auf_0_bis_255()
         Dim b As Bitmap = Flach(10, 10, Color.FromArgb(50, 100, 50))
         b.SetPixel(3, 3, Color.FromArgb(200, 100, 125))
