@@ -82,10 +82,10 @@ Public Class pbmcodec
                         Exit While
                     End If
                     If ColorList.Item(ColorCounter).ToString = "0" Then
-                        CurrentBitmap.SetPixel(CurrentX, CurrentY, Color.FromArgb(255, 0, 0, 0))
+                        CurrentBitmap.SetPixel(CurrentX, CurrentY, Color.FromArgb(255, 255, 255, 255))
                     End If
                     If ColorList.Item(ColorCounter).ToString = "1" Then
-                        CurrentBitmap.SetPixel(CurrentX, CurrentY, Color.FromArgb(255, 255, 255, 255))
+                        CurrentBitmap.SetPixel(CurrentX, CurrentY, Color.FromArgb(255, 0, 0, 0))
                     End If
                     CurrentX = CurrentX + 1
                     ColorCounter = ColorCounter + 1
@@ -153,7 +153,7 @@ Public Class pbmcodec
 
 
             CurrentFile = objReader.ReadToEnd
-            CurrentFile = CurrentFile.Replace(vbCrLf, " ")
+            CurrentFile = CurrentFile.Replace(vbLf, " ")
             objReader.Close()
 
             'The header dimensions must be positive and covered by the pixel values in the file

@@ -39,11 +39,13 @@ Public Class HauptfensterTests
     Sub Pbm_oeffnet()
         Dim f As form_mainform = Haupt()
         Dim pfad As String = Path.GetTempFileName() & ".pbm"
-        File.WriteAllText(pfad, "P1" & vbCrLf & "3 2" & vbCrLf & "0 1 0" & vbCrLf & "1 0 1" & vbCrLf)
+        ' Zeilenenden LF; im Format ist 1 schwarz und 0 weiß.
+        File.WriteAllText(pfad, "P1" & vbLf & "3 2" & vbLf & "0 1 0" & vbLf & "1 0 1" & vbLf)
         f.bildoeffnen(pfad, True)
         Assert.Equal(New Size(3, 2), f.bild.Size)
-        Assert.Equal(Color.Black.ToArgb(), f.bild.GetPixel(0, 0).ToArgb())
-        Assert.Equal(Color.White.ToArgb(), f.bild.GetPixel(1, 0).ToArgb())
+        Assert.Equal(Color.White.ToArgb(), f.bild.GetPixel(0, 0).ToArgb())
+        Assert.Equal(Color.Black.ToArgb(), f.bild.GetPixel(1, 0).ToArgb())
+        Assert.Equal(Color.Black.ToArgb(), f.bild.GetPixel(0, 1).ToArgb())
         Assert.True(f.bildoffen)
     End Sub
 
