@@ -3,16 +3,30 @@ Imports System.Drawing.Imaging
 Public Class class_effecthandler
 
     ''' <summary>
-    ''' Draws bmp onto itself through a 5 x 5 colour matrix (rows: factors of R, G, B, A, then
-    ''' the offsets). The one colour-matrix routine of the program.
+    ''' Runs each pixel of bmp through a 5 x 5 colour matrix (rows: factors of R, G, B, A, then
+    ''' the offsets), each channel clamped to 0-255. The one colour-matrix routine of the program.
     ''' </summary>
     Public Sub MatrixAnwenden(ByVal bmp As Bitmap, ByVal matrix As Single()())
-        Dim attribute As New ImageAttributes
-        attribute.SetColorMatrix(New ColorMatrix(matrix))
-        Using kopie As New Bitmap(bmp), g As Graphics = Graphics.FromImage(bmp)
-            g.CompositingMode = Drawing2D.CompositingMode.SourceCopy
-            g.DrawImage(kopie, New Rectangle(0, 0, bmp.Width, bmp.Height), 0, 0, bmp.Width, bmp.Height, GraphicsUnit.Pixel, attribute)
-        End Using
+        ' Bytes je Pixel: B, G, R, A; Kanal k der Matrix (R, G, B, A) liegt bei Byte lage(k).
+        Dim lage() As Integer = {2, 1, 0, 3}
+        Dim alt(3) As Single
+        Dim daten As BitmapData = bmp.LockBits(New Rectangle(0, 0, bmp.Width, bmp.Height), ImageLockMode.ReadWrite, PixelFormat.Format32bppArgb)
+        Dim bytes(daten.Stride * bmp.Height - 1) As Byte
+        Runtime.InteropServices.Marshal.Copy(daten.Scan0, bytes, 0, bytes.Length)
+        For i As Integer = 0 To bytes.Length - 4 Step 4
+            For k As Integer = 0 To 3
+                alt(k) = bytes(i + lage(k))
+            Next
+            For j As Integer = 0 To 3
+                Dim wert As Single = matrix(4)(j) * 255
+                For k As Integer = 0 To 3
+                    wert += alt(k) * matrix(k)(j)
+                Next
+                bytes(i + lage(j)) = CByte(Math.Max(0, Math.Min(255, Math.Round(wert))))
+            Next
+        Next
+        Runtime.InteropServices.Marshal.Copy(bytes, 0, daten.Scan0, bytes.Length)
+        bmp.UnlockBits(daten)
     End Sub
 
     ''' <summary>

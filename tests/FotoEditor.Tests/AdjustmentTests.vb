@@ -31,14 +31,14 @@ Public Class AdjustmentTests
     End Function
 
     <Fact>
-    Sub Helligkeit_plus_50_hellt_Mittelgrau_auf()
-        Dim f As form_mainform = Oeffne(Flach(10, 10, Color.FromArgb(128, 128, 128)))
+    Sub Helligkeit_minus_30_dunkelt_ab_und_bleibt_bei_0()
+        Dim f As form_mainform = Oeffne(Flach(10, 10, Color.FromArgb(10, 20, 240)))
         f.HelligkeitToolStripMenuItem.PerformClick()
-        Fenster.form_helligkeit.tb1.Value = 50
+        Fenster.form_helligkeit.tb1.Value = -30
         Fenster.form_helligkeit.okbut.PerformClick()
         Fenster.form_helligkeit.Close()
-        Etwa(178, 178, 178, f.bild.GetPixel(5, 5))
-        Etwa(178, 178, 178, CType(f.bildanzeige.Image, Bitmap).GetPixel(5, 5))
+        Etwa(0, 0, 210, f.bild.GetPixel(5, 5))
+        Etwa(0, 0, 210, CType(f.bildanzeige.Image, Bitmap).GetPixel(5, 5))
     End Sub
 
     <Fact>
