@@ -30,7 +30,7 @@ Public Class HauptfensterTests
     ''' Mono's PictureBox once drew a 24-bit picture straight from a stream white.
     ''' </summary>
     Private Shared Function ZeigtAmSchirm(ByVal f As form_mainform, ByVal x As Integer, ByVal y As Integer, ByVal farbe As Color) As Boolean
-        f.Activate()
+        f.BringToFront()
         f.bildanzeige.Refresh()
         Dim punkt As Point = f.bildanzeige.PointToScreen(New Point(x, y))
         Using schirm As New Bitmap(1, 1)
