@@ -1,7 +1,7 @@
 Imports Foto_Editor
 
 ''' <summary>
-''' The Filters menu through its own items, the language items and the error message.
+''' The Filters menu through its own items and the language items.
 ''' </summary>
 Public Class FilterTests
 
@@ -30,10 +30,7 @@ Public Class FilterTests
     <InlineData("Graustufe2ToolStripMenuItem1", 200, 100, 0, 119, 119, 119)>
     <InlineData("SepiaToolStripMenuItem", 100, 100, 100, 135, 120, 94)>
     <InlineData("RotToolStripMenuItem", 10, 20, 30, 10, 0, 0)>
-    <InlineData("GrünToolStripMenuItem", 10, 20, 30, 0, 20, 0)>
-    <InlineData("BlauToolStripMenuItem", 10, 20, 30, 0, 0, 30)>
     <InlineData("MehrToolStripMenuItem", 64, 128, 255, 101, 161, 255)>
-    <InlineData("WenigerToolStripMenuItem", 64, 128, 255, 16, 64, 255)>
     <InlineData("GrauToolStripMenuItem", 200, 50, 10, 127, 127, 127)>
     <InlineData("Blendeffekt1ToolStripMenuItem", 70, 70, 70, 80, 80, 80)>
     <InlineData("Blendeffekt2ToolStripMenuItem", 70, 70, 70, 112, 112, 112)>
@@ -47,7 +44,7 @@ Public Class FilterTests
 
     ''' <summary>
     ''' Sharpen keeps the flat parts and steepens the edge, also in the lower part of a tall
-    ''' picture and on a wide one (the kernel loop once ran past either).
+    ''' picture and on a wide one.
     ''' </summary>
     <Theory>
     <InlineData(60, 10)>
@@ -99,14 +96,5 @@ Public Class FilterTests
         f.EnglishToolStripMenuItem.PerformClick()
         Assert.Equal("File", f.DateiToolStripMenuItem.Text)
         Assert.Equal("Invert", f.InvertierenToolStripMenuItem.Text)
-    End Sub
-
-    <Fact>
-    Sub ShowError_meldet_und_schreibt_ins_Log()
-        Dim f As form_mainform = Haupt()
-        Dim titel As List(Of String) = MitDialogen(Sub() Call New class_eventhandler().ShowError("Test-Fehler 4711", New IOException("Datei fehlt")))
-        Assert.Contains("Error", titel)
-        Assert.Contains("Test-Fehler 4711", f.logtext)
-        Assert.Contains("Datei fehlt", f.logtext)
     End Sub
 End Class

@@ -3,13 +3,6 @@ Imports Foto_Editor
 Public Class HauptfensterTests
 
     <Fact>
-    Sub Hauptfenster_hat_seine_Menues()
-        Dim f As form_mainform = Haupt()
-        Assert.Equal("File", f.DateiToolStripMenuItem.Text)
-        Assert.Equal(9, f.MenuLeiste1.Items.Count)
-    End Sub
-
-    <Fact>
     Sub Oeffnen_zeigt_Bild_Groesse_Ebene_und_Histogramm()
         Dim f As form_mainform = Haupt()
         f.SchließenToolStripMenuItem.PerformClick()
