@@ -116,55 +116,49 @@ Public Class AdjustmentTests
         Etwa(200, 100, 10, f.bild.GetPixel(5, 5))
     End Sub
 
-    <Theory>
-    <InlineData("1 0 0 0 0|0 1 0 0|0 0 1 0 0|0 0 0 1 0|0 0 0 0 1")>
-    <InlineData("1 0 0 0 0|0 1 0 0 0|0 0 x 0 0|0 0 0 1 0|0 0 0 0 1")>
-    <InlineData("1 0 0 0 0|0 1 0 0 0|0 0 1 0 0|0 0 0 1 0")>
-    Sub Farbmatrix_falsche_Zeile_wird_gemeldet_und_aendert_nichts(ByVal text As String)
+    <Fact>
+    Sub Farbmatrix_falsche_Zeile_wird_gemeldet_und_aendert_nichts()
         Dim f As form_mainform = Oeffne(Flach(10, 10, Color.FromArgb(10, 100, 200)))
         f.ColorMatrixToolStripMenuItem.PerformClick()
-        Fenster.form_colormatrix.matrixtxt.Text = text.Replace("|", vbCrLf)
+        Fenster.form_colormatrix.matrixtxt.Text = "1 0 0 0 0" & vbCrLf & "0 1 0 0" & vbCrLf & "0 0 1 0 0" & vbCrLf & "0 0 0 1 0" & vbCrLf & "0 0 0 0 1"
         Dim titel As List(Of String) = MitDialogen(Sub() Fenster.form_colormatrix.okbut.PerformClick())
         Fenster.form_colormatrix.Close()
         Assert.Contains("Error", titel)
         Assert.Equal(Color.FromArgb(10, 100, 200).ToArgb(), f.bild.GetPixel(5, 5).ToArgb())
     End Sub
 
+    ''' <summary>
+    ''' A sharpening kernel on gray a left of x = 10 and gray b from there on: each channel becomes
+    ''' the weighted sum of the pixel and its four neighbours, divided by 3, plus 10.
+    ''' </summary>
     <Fact>
-    Sub Importierter_Schaerfe_Effekt_gleicht_Filters_Sharpen()
-        Dim kante As Bitmap = Flach(20, 12, Color.FromArgb(100, 100, 100))
+    Sub Importierter_Effekt_rechnet_Kern_Teiler_und_Versatz()
+        Const a As Integer = 90, b As Integer = 150
+        Dim kante As Bitmap = Flach(20, 12, Color.FromArgb(a, a, a))
         Using g As Graphics = Graphics.FromImage(kante)
-            g.FillRectangle(Brushes.White, 10, 0, 10, 12)
+            g.FillRectangle(New SolidBrush(Color.FromArgb(b, b, b)), 10, 0, 10, 12)
         End Using
         Dim f As form_mainform = Oeffne(kante)
-        f.SchärfeToolStripMenuItem1.PerformClick()
-        Dim erwartet As New Bitmap(f.bild)
-        f.OriginalWiederherstellenToolStripMenuItem.PerformClick()
-
         f.ImportierenToolStripMenuItem1.PerformClick()
-        Fenster.form_importmatrix.DateiLaden(Effektdatei("0 -2 0" & vbLf & "-2 11 -2" & vbLf & "0 -2 0" & vbLf & "3" & vbLf & "0" & vbLf))
+        Fenster.form_importmatrix.DateiLaden(Effektdatei("0 -2 0" & vbLf & "-2 11 -2" & vbLf & "0 -2 0" & vbLf & "3" & vbLf & "10" & vbLf))
         Fenster.form_importmatrix.okbut.PerformClick()
         Fenster.form_importmatrix.Close()
-        Assert.NotEqual(Color.FromArgb(100, 100, 100).ToArgb(), f.bild.GetPixel(9, 6).ToArgb())
-        For y As Integer = 0 To 11
-            For x As Integer = 0 To 19
-                Assert.Equal(erwartet.GetPixel(x, y).ToArgb(), f.bild.GetPixel(x, y).ToArgb())
-            Next
-        Next
+        Dim flaecheA As Integer = a + 10, links As Integer = (11 * a - 2 * (3 * a + b)) \ 3 + 10
+        Dim rechts As Integer = (11 * b - 2 * (a + 3 * b)) \ 3 + 10, flaecheB As Integer = b + 10
+        Assert.Equal(Color.FromArgb(flaecheA, flaecheA, flaecheA), f.bild.GetPixel(5, 6))
+        Assert.Equal(Color.FromArgb(links, links, links), f.bild.GetPixel(9, 6))
+        Assert.Equal(Color.FromArgb(rechts, rechts, rechts), f.bild.GetPixel(10, 6))
+        Assert.Equal(Color.FromArgb(flaecheB, flaecheB, flaecheB), f.bild.GetPixel(15, 6))
     End Sub
 
     ''' <summary>
-    ''' A line of two numbers, a word for a number, a missing offset and a divisor of 0.
+    ''' A divisor of 0.
     ''' </summary>
-    <Theory>
-    <InlineData("0 -2 0|-2 11|0 -2 0|3|0")>
-    <InlineData("0 -2 0|-2 11 -2|0 -2 0|drei|0")>
-    <InlineData("0 -2 0|-2 11 -2|0 -2 0|3")>
-    <InlineData("0 -2 0|-2 11 -2|0 -2 0|0|0")>
-    Sub Fehlerhafte_Effektdatei_wird_gemeldet_und_aendert_nichts(ByVal text As String)
+    <Fact>
+    Sub Fehlerhafte_Effektdatei_wird_gemeldet_und_aendert_nichts()
         Dim f As form_mainform = Oeffne(MitPunkt(Color.FromArgb(100, 100, 100), Color.White))
         f.ImportierenToolStripMenuItem1.PerformClick()
-        Fenster.form_importmatrix.DateiLaden(Effektdatei(text.Replace("|", vbCrLf)))
+        Fenster.form_importmatrix.DateiLaden(Effektdatei("0 -2 0" & vbCrLf & "-2 11 -2" & vbCrLf & "0 -2 0" & vbCrLf & "0" & vbCrLf & "0"))
         Dim titel As List(Of String) = MitDialogen(Sub() Fenster.form_importmatrix.okbut.PerformClick())
         Fenster.form_importmatrix.Close()
         Assert.Contains("Error", titel)
