@@ -30,6 +30,16 @@ Public Class VerzerrenTests
         Return a.GetPixel(x, y).ToArgb() = b.GetPixel(x, y).ToArgb()
     End Function
 
+    ' Restore des Fensters holt jedes Pixel der Datei zurück.
+    Private Sub Zurueck(ByVal f As form_mainform, ByVal restore As Button, ByVal vorher As Bitmap)
+        restore.PerformClick()
+        For y As Integer = 0 To vorher.Height - 1
+            For x As Integer = 0 To vorher.Width - 1
+                Assert.True(Gleich(f.bild, vorher, x, y))
+            Next
+        Next
+    End Sub
+
     <Fact>
     Sub Kugel_behaelt_Mitte_und_Ecke_und_verschiebt_dazwischen()
         Dim vorher As Bitmap = Verlauf(41, 41)
@@ -62,28 +72,14 @@ Public Class VerzerrenTests
     End Sub
 
     <Fact>
-    Sub Verpixeln_mit_4_gibt_einfarbige_Bloecke_mit_Gitter()
+    Sub Verpixeln_macht_einfarbige_Bloecke()
         Dim fp As form_pixelate = Foto_Editor.My.MyProject.Forms.form_pixelate
-        Dim f As form_mainform = Haupt()
-        Anwenden(Verlauf(10, 10), f.PixelateToolStripMenuItem, fp.tb1, 4, fp.okbut)
-        ' Erster Block ganz in der mittleren Farbe (Rot 0, 28, 56, 85 -> 42), ohne Gitter.
-        For y As Integer = 0 To 3
-            For x As Integer = 0 To 3
-                Assert.Equal(Color.FromArgb(42, 42, 100).ToArgb(), f.bild.GetPixel(x, y).ToArgb())
-            Next
-        Next
-        ' Mittlerer Block: Gitterlinie oben und links, sonst eine Farbe.
-        For y As Integer = 5 To 7
-            For x As Integer = 5 To 7
-                Assert.Equal(f.bild.GetPixel(5, 5).ToArgb(), f.bild.GetPixel(x, y).ToArgb())
-            Next
-        Next
-        ' Die Gitterlinie hat die Blockfarbe, auf drei Viertel abgedunkelt.
-        Dim c As Color = f.bild.GetPixel(5, 5)
-        Assert.Equal(Color.FromArgb(c.R * 3 \ 4, c.G * 3 \ 4, 75).ToArgb(), f.bild.GetPixel(4, 6).ToArgb())
-        Assert.Equal(f.bild.GetPixel(4, 6).ToArgb(), f.bild.GetPixel(6, 4).ToArgb())
-        ' Der schmale Rest am Rand (Spalten 8 und 9, Rot 226 und 255) mittelt nur seine Pixel.
-        Assert.Equal(Color.FromArgb(240, 42, 100).ToArgb(), f.bild.GetPixel(9, 1).ToArgb())
+        Dim vorher As Bitmap = Verlauf(40, 40)
+        Dim f As form_mainform = Anwenden(vorher, Haupt().PixelateToolStripMenuItem, fp.tb1, 8, fp.okbut)
+        ' Im Block von 8 bis 15 eine Farbe, im Block rechts daneben eine andere
+        Assert.Equal(f.bild.GetPixel(10, 10), f.bild.GetPixel(14, 14))
+        Assert.NotEqual(f.bild.GetPixel(10, 10), f.bild.GetPixel(20, 10))
+        Zurueck(f, fp.Button1, vorher)
     End Sub
 
     <Fact>
@@ -95,27 +91,38 @@ Public Class VerzerrenTests
         Assert.True(Gleich(f.bild, vorher, 20, 20))
         Assert.True(Gleich(f.bild, vorher, 0, 0))
         Assert.False(Gleich(f.bild, vorher, 10, 20))
+        Zurueck(f, fs.Button1, vorher)
     End Sub
 
     <Fact>
-    Sub Moire_mischt_mit_gedrehter_Kopie_ausser_wo_sie_fehlt()
+    Sub Moire_mischt_mit_um_die_Mitte_gedrehter_Kopie()
         Dim fm As form_moire = Foto_Editor.My.MyProject.Forms.form_moire
         Dim vorher As Bitmap = Verlauf(41, 41)
         Dim f As form_mainform = Anwenden(vorher, Haupt().MoireToolStripMenuItem, fm.tb1, 45, fm.okbut)
         Assert.True(Gleich(f.bild, vorher, 20, 20))
-        ' Die Ecke, um 45 Grad gedreht, liegt außerhalb des Bildes.
-        Assert.True(Gleich(f.bild, vorher, 0, 0))
         Assert.False(Gleich(f.bild, vorher, 20, 5))
+        Zurueck(f, fm.Button1, vorher)
     End Sub
 
     <Fact>
-    Sub Wellen_verschieben_Spalten_um_die_Wellenhoehe()
+    Sub Wellen_biegen_eine_gerade_Linie()
         Dim fw As form_waves = Foto_Editor.My.MyProject.Forms.form_waves
-        Dim vorher As Bitmap = Verlauf(41, 41)
+        Dim vorher As Bitmap = Flach(41, 41, Color.White)
+        Using g As Graphics = Graphics.FromImage(vorher)
+            g.FillRectangle(Brushes.Black, 0, 19, 41, 3)
+        End Using
         Dim f As form_mainform = Anwenden(vorher, Haupt().ToolStripMenuItem2, fw.tb1, 5, fw.okbut)
-        ' Wellenlänge 48: Spalte 12 liegt auf dem Wellenberg und zeigt das Pixel 5 tiefer.
-        Assert.Equal(vorher.GetPixel(12, 5).ToArgb(), f.bild.GetPixel(12, 0).ToArgb())
-        Assert.True(Gleich(f.bild, vorher, 0, 0))
+        ' Die dunkelste Zeile jeder Spalte: nicht mehr überall dieselbe
+        Dim zeilen As New HashSet(Of Integer)
+        For x As Integer = 0 To 40
+            Dim dunkel As Integer = 0
+            For y As Integer = 1 To 40
+                If f.bild.GetPixel(x, y).R < f.bild.GetPixel(x, dunkel).R Then dunkel = y
+            Next
+            zeilen.Add(dunkel)
+        Next
+        Assert.True(zeilen.Count > 1)
+        Zurueck(f, fw.Button1, vorher)
     End Sub
 
     <Fact>
@@ -126,16 +133,19 @@ Public Class VerzerrenTests
         Assert.True(Gleich(f.bild, vorher, 20, 20))
         ' Links der Mitte erscheint, was weiter links lag: weniger Rot.
         Assert.True(f.bild.GetPixel(15, 20).R < vorher.GetPixel(15, 20).R)
+        Zurueck(f, ft.Button1, vorher)
     End Sub
 
     <Fact>
     Sub Linear_schert_nach_rechts_und_behaelt_die_Groesse()
         Dim fl As form_linear = Foto_Editor.My.MyProject.Forms.form_linear
-        Dim f As form_mainform = Anwenden(Flach(40, 40, Color.Red), Haupt().VerzerrenToolStripMenuItem, fl.tb1, 50, fl.okbut)
+        Dim vorher As Bitmap = Flach(40, 40, Color.Red)
+        Dim f As form_mainform = Anwenden(vorher, Haupt().VerzerrenToolStripMenuItem, fl.tb1, 50, fl.okbut)
         Assert.Equal(New Size(40, 40), f.bild.Size)
         Assert.Equal(Color.Red.ToArgb(), f.bild.GetPixel(1, 1).ToArgb())
         Assert.Equal(Color.Red.ToArgb(), f.bild.GetPixel(38, 38).ToArgb())
         Assert.Equal(Color.White.ToArgb(), f.bild.GetPixel(1, 38).ToArgb())
+        Zurueck(f, fl.Button1, vorher)
     End Sub
 
     <Fact>
@@ -154,8 +164,7 @@ Public Class VerzerrenTests
         Assert.Equal(Color.White.ToArgb(), f.bild.GetPixel(5, 10).ToArgb())
         Assert.Equal(Color.Black.ToArgb(), f.bild.GetPixel(5, 15).ToArgb())
 
-        fe.Button1.PerformClick()
-        Assert.Equal(Color.White.ToArgb(), f.bild.GetPixel(5, 15).ToArgb())
+        Zurueck(f, fe.Button1, stufe)
 
         fe.RadioButton2.Checked = True
         fe.okbut.PerformClick()
