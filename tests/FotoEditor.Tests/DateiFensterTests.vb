@@ -183,17 +183,17 @@ Public Class DateiFensterTests
     End Sub
 
     <Fact>
-    Sub Schliessen_fragt_nach_dem_Speichern()
-        ' Ohne offenes Bild schließt das Hauptfenster ohne Frage; danach gibt Haupt() ein neues.
+    Sub Beenden_fragt_nach_dem_Speichern()
+        ' Ohne offenes Bild schließt Beenden das Hauptfenster ohne Frage; danach gibt Haupt() ein neues.
         Dim f As form_mainform = Haupt()
         f.SchließenToolStripMenuItem.PerformClick()
         Warte(Function() Not f.bildinfobg1.IsBusy)
-        f.Close()
+        f.BeendenToolStripMenuItem.PerformClick()
         Assert.True(f.IsDisposed)
         f = Oeffne(Flach(30, 20, Color.Yellow))
         Dim frage As Func(Of form_speichern) = Function()
                                                    Warte(Function() Not f.bildinfobg1.IsBusy)
-                                                   f.Close()
+                                                   f.BeendenToolStripMenuItem.PerformClick()
                                                    Return Application.OpenForms.OfType(Of form_speichern)().Single()
                                                End Function
 
@@ -213,7 +213,7 @@ Public Class DateiFensterTests
             Assert.Equal(New Size(30, 20), bild.Size)
         End Using
         Assert.False(f.IsDisposed)
-        f.Close()
+        f.BeendenToolStripMenuItem.PerformClick()
         Assert.True(f.IsDisposed)
 
         ' Nicht speichern schließt das Hauptfenster

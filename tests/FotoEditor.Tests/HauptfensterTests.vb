@@ -6,7 +6,14 @@ Public Class HauptfensterTests
     Sub Oeffnen_zeigt_Bild_Groesse_Ebene_und_Histogramm()
         Dim f As form_mainform = Haupt()
         f.SchließenToolStripMenuItem.PerformClick()
-        Oeffne(Flach(30, 20, Color.FromArgb(10, 200, 30)))
+        ' In einem eigenen Ordner: Monos Dialog öffnet sonst das große, bewegte /tmp und hängt mitunter
+        Dim ordner As String = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N"))).FullName
+        Dim pfad As String = Path.Combine(ordner, "bild.png")
+        Flach(30, 20, Color.FromArgb(10, 200, 30)).Save(pfad, Imaging.ImageFormat.Png)
+        f.bildoeffnen1.InitialDirectory = ordner
+        Warte(Function() Not f.bildinfobg1.IsBusy)
+        MitAntworten(Sub() f.ÖffnenToolStripMenuItem.PerformClick(), pfad)
+        Assert.Equal(pfad, f.dateipfad)
         Assert.Equal("30 x 20", f.reslbl1.Text)
         Assert.Equal(Color.FromArgb(10, 200, 30).ToArgb(), CType(f.bildanzeige.Image, Bitmap).GetPixel(5, 5).ToArgb())
         Assert.True(f.bildoffen)
