@@ -1,0 +1,80 @@
+Imports Foto_Editor
+
+''' <summary>
+''' The sidebar: the preview's slots from the picture's context menu, the layers and the
+''' histogram's quality menu.
+''' </summary>
+Public Class SeitenleisteTests
+
+    <Fact>
+    Sub Slots_1_bis_5_parken_jeder_sein_Bild()
+        Dim f As form_mainform = Haupt()
+        Dim slots As ToolStripMenuItem() = {f.Slot1ToolStripMenuItem1, f.Slot2ToolStripMenuItem1, f.Slot3ToolStripMenuItem1, f.Slot4ToolStripMenuItem1, f.Slot5ToolStripMenuItem}
+        Dim plaetze As PictureBox() = {f.Usc_sidebar1.pic1, f.Usc_sidebar1.pic2, f.Usc_sidebar1.pic3, f.Usc_sidebar1.pic4, f.Usc_sidebar1.pic5}
+        Dim farben As Color() = {Color.Red, Color.Lime, Color.Blue, Color.Yellow, Color.Purple}
+        For i As Integer = 0 To 4
+            Oeffne(Flach(10, 10, farben(i)))
+            slots(i).PerformClick()
+        Next
+        For i As Integer = 0 To 4
+            Assert.Equal(farben(i).ToArgb(), CType(plaetze(i).BackgroundImage, Bitmap).GetPixel(5, 5).ToArgb())
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Each picture opened gets an entry with its picture and file name; pressing the mouse on it
+    ''' marks it.
+    ''' </summary>
+    <Fact>
+    Sub Ebenen_zeigen_jedes_geoeffnete_Bild_mit_Namen()
+        Dim f As form_mainform = Oeffne(Flach(10, 10, Color.Teal))
+        Dim liste As Control.ControlCollection = f.Usc_sidebar1.ebenenpanel1.Controls
+        Dim ebene As usc_ebene = CType(liste(liste.Count - 1), usc_ebene)
+        Assert.Equal(Path.GetFileName(f.dateipfad), ebene.Label1.Text)
+        Assert.Equal(Color.Teal.ToArgb(), CType(ebene.PictureBox1.BackgroundImage, Bitmap).GetPixel(5, 5).ToArgb())
+        Maus(ebene.Label1, "Down", 2, 2)
+        Assert.Equal(Color.DeepSkyBlue, ebene.BackColor)
+        Maus(ebene.Label1, "Up", 2, 2)
+        Assert.Equal(Color.LightSkyBlue, ebene.BackColor)
+    End Sub
+
+    ''' <summary>
+    ''' Whether the histogram shows a bar at column x of its picture or next to it.
+    ''' </summary>
+    Private Shared Function Balken(ByVal f As form_mainform, ByVal x As Integer) As Boolean
+        Dim histo As Bitmap = f.Usc_sidebar1.histopic1.Image
+        If histo Is Nothing Then Return False
+        For i As Integer = Math.Max(x - 1, 0) To x + 1
+            If histo.GetPixel(i, histo.Height - 1).A > 100 Then Return True
+        Next
+        Return False
+    End Function
+
+    ''' <summary>
+    ''' Stripes of one pixel, black and white: High counts every pixel of the 480 x 60 picture,
+    ''' only black and white; Middle counts a copy half as wide, all gray.
+    ''' </summary>
+    <Fact>
+    Sub Histogramm_Qualitaet_Hoch_und_Mittel()
+        Dim streifen As Bitmap = Flach(480, 60, Color.Black)
+        For x As Integer = 1 To 479 Step 2
+            For y As Integer = 0 To 59
+                streifen.SetPixel(x, y, Color.White)
+            Next
+        Next
+        Dim f As form_mainform = Oeffne(streifen)
+        Dim mitte As Integer = f.Usc_sidebar1.histopic1.Width \ 2
+        With f.Usc_sidebar1
+            .HighToolStripMenuItem.PerformClick()
+            Warte(Function() Not f.bildinfobg1.IsBusy)
+            .aktbut1.PerformClick()
+            Assert.True(Warte(Function() Balken(f, 0)))
+            Assert.False(Balken(f, mitte))
+            .MiddleToolStripMenuItem.PerformClick()
+            Warte(Function() Not f.bildinfobg1.IsBusy)
+            .aktbut1.PerformClick()
+            Assert.True(Warte(Function() Balken(f, mitte)))
+            Assert.False(Balken(f, 0))
+        End With
+    End Sub
+End Class
