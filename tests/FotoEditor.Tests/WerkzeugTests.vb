@@ -223,6 +223,46 @@ Public Class WerkzeugTests
         Assert.Equal(Muster().GetPixel(5, 2).ToArgb(), Pixel(lupe, 0, 0))
     End Sub
 
+    ''' <summary>
+    ''' The magnifier's + and - buttons widen and narrow the area it shows by 10 pixels; it is
+    ''' dragged with the left mouse button.
+    ''' </summary>
+    <Fact>
+    Sub Lupe_zeigt_mehr_oder_weniger_und_laesst_sich_ziehen()
+        Dim f As form_mainform = Oeffne(Muster())
+        f.Usc_toolbox1.Button13.PerformClick()
+        With f.Usc_lupe1
+            .zoominbut1.PerformClick()
+            Maus(f.bildanzeige, "Move", 30, 27, MouseButtons.None)
+            Assert.Equal(New Size(50, 50), .PictureBox1.BackgroundImage.Size)
+            Assert.Equal(Muster().GetPixel(5, 2).ToArgb(), Pixel(.PictureBox1.BackgroundImage, 0, 0))
+            .zoomoutbut1.PerformClick()
+            .zoomoutbut1.PerformClick()
+            Maus(f.bildanzeige, "Move", 20, 17, MouseButtons.None)
+            Assert.Equal(New Size(30, 30), .PictureBox1.BackgroundImage.Size)
+            Assert.Equal(Muster().GetPixel(5, 2).ToArgb(), Pixel(.PictureBox1.BackgroundImage, 0, 0))
+            .zoominbut1.PerformClick()
+
+            Dim ort As Point = .Location
+            Maus(f.Usc_lupe1, "Down", 5, 5)
+            Maus(f.Usc_lupe1, "Move", 15, 10)
+            Maus(f.Usc_lupe1, "Up", 15, 10)
+            Assert.Equal(New Point(ort.X + 10, ort.Y + 5), .Location)
+        End With
+    End Sub
+
+    ''' <summary>
+    ''' Add Color in the picture's context menu takes the colour under the mouse pointer.
+    ''' </summary>
+    <Fact>
+    Sub Farbe_hinzufuegen_nimmt_die_Farbe_unter_dem_Mauszeiger()
+        Dim f As form_mainform = Oeffne(Muster())
+        Assert.True(Warte(Function() f.fertiggeladen))
+        Maus(f.bildanzeige, "Move", 30, 20, MouseButtons.None)
+        f.FarbeVerwendenToolStripMenuItem.PerformClick()
+        Assert.Equal(Muster().GetPixel(30, 20).ToArgb(), f.Usc_sidebar1.ColorPalette1.LeftColor.ToArgb())
+    End Sub
+
     <Fact>
     Sub Cursor_schaltet_das_Werkzeug_ab()
         Dim f As form_mainform = Weiss(40, 20)
@@ -230,6 +270,16 @@ Public Class WerkzeugTests
         f.MausToolStripMenuItem.PerformClick()
         Ziehe(f, 5, 10, 35, 10)
         Assert.Equal(Color.White.ToArgb(), Pixel(f.bild, 20, 10))
+    End Sub
+
+    <Fact>
+    Sub Farbleiste_links_setzt_die_Hauptfarbe()
+        Dim f As form_mainform = Haupt()
+        For Each x As Integer In {20, 150}
+            Maus(f.Usc_sidebar1.colorpic1, "Down", x, 7)
+            Maus(f.Usc_sidebar1.colorpic1, "Up", x, 7)
+            Assert.Equal(Foto_Editor.My.Resources.farbpalette.GetPixel(x, 7).ToArgb(), f.Usc_sidebar1.ColorPalette1.LeftColor.ToArgb())
+        Next
     End Sub
 
     <Fact>
