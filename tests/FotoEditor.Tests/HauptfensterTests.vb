@@ -46,7 +46,8 @@ Public Class HauptfensterTests
     Sub Byte_Array_Export_oeffnet_wie_gespeichert()
         Dim farbe As Color = Color.FromArgb(200, 30, 60)
         Dim f As form_mainform = Oeffne(Flach(40, 25, farbe))
-        Dim pfad As String = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N") & ".xml")
+        ' Ein eigener Ordner: der Datei-Dialog öffnet im zuletzt benutzten
+        Dim pfad As String = Path.Combine(Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N"))).FullName, "bild.xml")
         MitAntworten(Sub() f.ByteArrayToolStripMenuItem.PerformClick(), pfad)
         f.SchließenToolStripMenuItem.PerformClick()
         MitAntworten(Sub() f.ÖffnenToolStripMenuItem.PerformClick(), pfad)
@@ -125,14 +126,20 @@ Public Class HauptfensterTests
     End Sub
 
     ''' <summary>
-    ''' File -> Recently Opened Files opens the file again; once it is deleted, the error is
-    ''' reported and the open picture stays.
+    ''' File -> Recently Opened Files, as the start sets it from My.Settings, opens that file; once
+    ''' it is deleted, the error is reported and the open picture stays.
     ''' </summary>
     <Fact>
     Sub Zuletzt_geoeffnet_oeffnet_wieder_und_meldet_fehlende_Datei()
-        Dim f As form_mainform = Oeffne(Flach(10, 10, Color.Red))
-        Dim pfad As String = f.dateipfad
-        f.InvertierenToolStripMenuItem.PerformClick()
+        Dim pfad As String = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N") & ".png")
+        Flach(10, 10, Color.Red).Save(pfad, Imaging.ImageFormat.Png)
+        ' Ohne offenes Bild schließt das Hauptfenster; Haupt() gibt dann ein neu gestartetes
+        Dim f As form_mainform = Haupt()
+        f.SchließenToolStripMenuItem.PerformClick()
+        Warte(Function() Not f.bildinfobg1.IsBusy)
+        Foto_Editor.My.Settings.zuletztgeopend = pfad
+        f.Close()
+        f = Haupt()
         f.zpfadmenuitem.PerformClick()
         Assert.Equal(Color.Red.ToArgb(), f.bild.GetPixel(5, 5).ToArgb())
         Assert.Equal(pfad, f.dateipfad)

@@ -294,4 +294,35 @@ Public Class WerkzeugTests
         Assert.Equal(Color.Orange.ToArgb(), f.Usc_sidebar1.ColorPalette1.LeftColor.ToArgb())
         Assert.Equal(Color.Purple.ToArgb(), f.Usc_sidebar1.ColorPalette1.RightColor.ToArgb())
     End Sub
+
+    ''' <summary>
+    ''' Pixels of bmp that are neither red nor white: the shades anti-aliasing adds at a slanted line.
+    ''' </summary>
+    Private Shared Function Zwischentoene(ByVal bmp As Bitmap) As Integer
+        Dim anzahl As Integer = 0
+        For y As Integer = 0 To bmp.Height - 1
+            For x As Integer = 0 To bmp.Width - 1
+                Dim c As Integer = bmp.GetPixel(x, y).ToArgb()
+                If c <> Color.Red.ToArgb() AndAlso c <> Color.White.ToArgb() Then anzahl += 1
+            Next
+        Next
+        Return anzahl
+    End Function
+
+    <Fact>
+    Sub Zeichenoptionen_schalten_die_Kantenglaettung()
+        Dim f As form_mainform = Weiss(40, 40)
+        f.ZeicheneinstellungenToolStripMenuItem.PerformClick()
+        Foto_Editor.My.MyProject.Forms.form_zeichneneinst.RadioButton4.Checked = True
+        Foto_Editor.My.MyProject.Forms.form_zeichneneinst.Button1.PerformClick()
+        f.LinieToolStripMenuItem.PerformClick()
+        Ziehe(f, 2, 5, 37, 30)
+        Assert.Equal(0, Zwischentoene(f.bild))
+
+        f.ZeicheneinstellungenToolStripMenuItem.PerformClick()
+        Foto_Editor.My.MyProject.Forms.form_zeichneneinst.RadioButton1.Checked = True
+        Foto_Editor.My.MyProject.Forms.form_zeichneneinst.Button1.PerformClick()
+        Ziehe(f, 2, 30, 37, 5)
+        Assert.NotEqual(0, Zwischentoene(f.bild))
+    End Sub
 End Class
