@@ -1,7 +1,8 @@
 ''' <summary>
 ''' Rubber band for a line on a PictureBox: while Aktiviert, a left-button drag shows the line on
 ''' the screen only (not in the picture), and the release raises CaptureFinished with the start and
-''' end point. The line tool and the measuring tool of form_mainform use it.
+''' end point. The line tool and the measuring tool of form_mainform use it; class_MouseRulerRect
+''' and class_MouseRulerMark draw their own shape and raise their own event.
 ''' </summary>
 Public Class class_MouseRuler
     Public Aktiviert As Boolean
@@ -25,10 +26,10 @@ Public Class class_MouseRuler
 
     Private Sub box_MouseMove(ByVal sender As Object, ByVal e As MouseEventArgs) Handles box.MouseMove
         If Aktiviert And ziehen And e.Button = MouseButtons.Left Then
-            ' Refresh löscht die Linie der letzten Bewegung, dann wird direkt auf den Bildschirm gezeichnet
+            ' Refresh löscht die Form der letzten Bewegung, dann wird direkt auf den Bildschirm gezeichnet
             box.Refresh()
             Using g As Graphics = box.CreateGraphics()
-                g.DrawLine(Pens.Black, startpunkt, e.Location)
+                Zeichnen(g, startpunkt, e.Location)
             End Using
         End If
     End Sub
@@ -37,8 +38,22 @@ Public Class class_MouseRuler
         If Aktiviert And ziehen And e.Button = MouseButtons.Left Then
             ziehen = False
             box.Refresh()
-            RaiseEvent CaptureFinished(Me, New CaptureEventArgs(startpunkt, e.Location))
+            Fertig(New CaptureEventArgs(startpunkt, e.Location))
         End If
+    End Sub
+
+    ''' <summary>
+    ''' Draws the rubber band from start to ende on the screen: here the line.
+    ''' </summary>
+    Protected Overridable Sub Zeichnen(ByVal g As Graphics, ByVal start As Point, ByVal ende As Point)
+        g.DrawLine(Pens.Black, start, ende)
+    End Sub
+
+    ''' <summary>
+    ''' Raises the CaptureFinished event of the class at hand.
+    ''' </summary>
+    Protected Overridable Sub Fertig(ByVal e As CaptureEventArgs)
+        RaiseEvent CaptureFinished(Me, e)
     End Sub
 
     Public Sub Dispose()

@@ -1,50 +1,23 @@
 ''' <summary>
-''' Rubber band for a rectangle on a PictureBox: while Aktiviert, a left-button drag shows the
-''' rectangle on the screen only (not in the picture), and the release raises CaptureFinished with
-''' the start and end point, which may lie in any order. The rectangle and circle tools of
-''' form_mainform use it.
+''' Rubber band for a rectangle on a PictureBox: the drag of class_MouseRuler, showing the rectangle
+''' on the screen only (not in the picture); the release raises CaptureFinished with the start and
+''' end point, which may lie in any order. The rectangle and circle tools of form_mainform use it.
 ''' </summary>
 Public Class class_MouseRulerRect
-    Public Aktiviert As Boolean
-    Public Event CaptureFinished As CaptureFishedEventHandlerRect
-
-    ' WithEvents: Nothing in Dispose hängt die Maus-Handler wieder ab
-    Private WithEvents box As PictureBox
-    Private startpunkt As Point
-    Private ziehen As Boolean
+    Inherits class_MouseRuler
+    Public Shadows Event CaptureFinished As CaptureFishedEventHandlerRect
+    Protected rahmen As Pen = Pens.Black
 
     Public Sub New(ByVal box As PictureBox)
-        Me.box = box
+        MyBase.New(box)
     End Sub
 
-    Private Sub box_MouseDown(ByVal sender As Object, ByVal e As MouseEventArgs) Handles box.MouseDown
-        If Aktiviert And e.Button = MouseButtons.Left Then
-            startpunkt = e.Location
-            ziehen = True
-        End If
+    Protected Overrides Sub Zeichnen(ByVal g As Graphics, ByVal start As Point, ByVal ende As Point)
+        ' Nach links oder oben gezogen liegt der Endpunkt vor dem Startpunkt
+        g.DrawRectangle(rahmen, Rectangle.FromLTRB(Math.Min(start.X, ende.X), Math.Min(start.Y, ende.Y), Math.Max(start.X, ende.X), Math.Max(start.Y, ende.Y)))
     End Sub
 
-    Private Sub box_MouseMove(ByVal sender As Object, ByVal e As MouseEventArgs) Handles box.MouseMove
-        If Aktiviert And ziehen And e.Button = MouseButtons.Left Then
-            ' Refresh löscht das Rechteck der letzten Bewegung, dann wird direkt auf den Bildschirm gezeichnet
-            box.Refresh()
-            ' Nach links oder oben gezogen liegt der Endpunkt vor dem Startpunkt
-            Dim rechteck As Rectangle = Rectangle.FromLTRB(Math.Min(startpunkt.X, e.X), Math.Min(startpunkt.Y, e.Y), Math.Max(startpunkt.X, e.X), Math.Max(startpunkt.Y, e.Y))
-            Using g As Graphics = box.CreateGraphics()
-                g.DrawRectangle(Pens.Black, rechteck)
-            End Using
-        End If
-    End Sub
-
-    Private Sub box_MouseUp(ByVal sender As Object, ByVal e As MouseEventArgs) Handles box.MouseUp
-        If Aktiviert And ziehen And e.Button = MouseButtons.Left Then
-            ziehen = False
-            box.Refresh()
-            RaiseEvent CaptureFinished(Me, New CaptureEventArgs(startpunkt, e.Location))
-        End If
-    End Sub
-
-    Public Sub Dispose()
-        box = Nothing
+    Protected Overrides Sub Fertig(ByVal e As CaptureEventArgs)
+        RaiseEvent CaptureFinished(Me, e)
     End Sub
 End Class
