@@ -303,7 +303,7 @@ Partial Public Class form_mainform
         End If
         If pfad.EndsWith(".xml") Then
             'Byte-Array-Export
-            bildanzeigen(New Bitmap(New class_xmlreader().ReadXML(pfad)), ebenenname)
+            bildanzeigen(New class_xmlreader().ReadXML(pfad), ebenenname)
         ElseIf pfad.EndsWith(".pbm") Or pfad.EndsWith(".pgm") Then
             ' pbmcodec draws onto this form itself and leaves the picture in bild. It sizes
             ' bildanzeige to the file, which AutoSize allows only while no picture is shown.
@@ -311,8 +311,8 @@ Partial Public Class form_mainform
             If Not New pbmcodec().OpenFile(pfad) Then Exit Sub
             bildanzeigen(bild, ebenenname)
         Else
-            Using datei As Image = Image.FromFile(pfad)
-                bildanzeigen(New Bitmap(datei), ebenenname)
+            Using datei As New Bitmap(pfad)
+                bildanzeigen(datei, ebenenname)
             End Using
         End If
         loadPictureInfos(pfad)
@@ -326,10 +326,14 @@ Partial Public Class form_mainform
     End Sub
 
     ''' <summary>
-    ''' Shows bmp as the open picture at zoom 100 with its size in the status bar and enables the
-    ''' commands. With a name it is a new picture: it gets a layer and has no file or save path yet.
+    ''' Shows a copy of bmp as the open picture at zoom 100 with its size in the status bar and
+    ''' enables the commands. With a name it is a new picture: it gets a layer and has no file or
+    ''' save path yet.
     ''' </summary>
     Public Sub bildanzeigen(ByVal bmp As Bitmap, Optional ByVal ebenenname As String = Nothing)
+        ' Eine eigene 32-bit-Kopie: Mono zeigt ein aus einem Stream gelesenes 24-bit-Bild weiß,
+        ' in ein Bild mit Palette (GIF) lässt sich nicht zeichnen, und die Datei bleibt frei.
+        bmp = New Bitmap(bmp)
         bildsize = bmp.Size
         zoomvalue = 100
         zoomlbl1.Text = "100"
@@ -398,7 +402,7 @@ Partial Public Class form_mainform
 
         Try
             'Bild von Webseite laden
-            bildanzeigen(New Bitmap(class_webpic.WebPic(path)), path)
+            bildanzeigen(class_webpic.WebPic(path), path)
         Catch ex As Exception
             'Entladen
             eventhandler.ShowError("No connection to the internet or wrong path!", ex)

@@ -14,8 +14,7 @@ Public Class form_resize
                 ' Unter Mono (libgdiplus) hat ein neues Bitmap 0 dpi, und das SetResolution mit dem
                 ' Wert des Quellbildes wirft dann; Windows gibt 96 dpi.
                 If .bild.HorizontalResolution = 0 Then .bild.SetResolution(96, 96)
-                ' Als 32-bpp-Kopie: das 24-bpp-Bild von ScaleByPercent zeichnet Mono weiß.
-                .bildanzeigen(New Bitmap(zoom.ScaleByPercent(.bild, prozentnud.Value)))
+                .bildanzeigen(zoom.ScaleByPercent(.bild, prozentnud.Value))
             End With
         Catch ex As Exception
             eventhandler.ShowError(core.errortext, ex)
