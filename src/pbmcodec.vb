@@ -174,8 +174,8 @@ Public Class pbmcodec
             'Create a new bitmap with the file dimentions
             CurrentBitmap = New Bitmap(ImageWidth, ImageHeight)
 
-            'End it off by calling the loop to draw
-            DrawToCanvas()
+            'End it off by calling the loop to draw; a value it cannot draw (above 255) fails the file
+            If Not DrawToCanvas() Then Return False
         Catch
             PurgeGlobalData()
             Return False

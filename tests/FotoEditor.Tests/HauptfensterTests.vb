@@ -69,6 +69,24 @@ Public Class HauptfensterTests
         Assert.True(f.bildoffen)
     End Sub
 
+    ''' <summary>
+    ''' pbmcodec reads only the plain P1 and P2 with values up to 255; File -> Open of a raw P4 file
+    ''' or of a 16-bit value leaves the open picture shown as it was, with its layer.
+    ''' </summary>
+    <Theory>
+    <InlineData("roh.pbm", "P4" & vbLf & "8 1" & vbLf & "0")>
+    <InlineData("hoch.pgm", "P2" & vbLf & "1 1" & vbLf & "65535" & vbLf & "65535" & vbLf)>
+    Sub Abgelehnte_Pbm_laesst_das_offene_Bild(ByVal name As String, ByVal inhalt As String)
+        Dim f As form_mainform = Oeffne(Flach(30, 20, Color.Red))
+        Dim ebenen As Integer = f.ebenenanzahl
+        Dim pfad As String = Path.Combine(Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N"))).FullName, name)
+        File.WriteAllText(pfad, inhalt)
+        MitAntworten(Sub() f.ÖffnenToolStripMenuItem.PerformClick(), pfad)
+        Assert.Equal(New Size(30, 20), f.bildanzeige.Size)
+        Assert.Equal(Color.Red.ToArgb(), CType(f.bildanzeige.Image, Bitmap).GetPixel(5, 5).ToArgb())
+        Assert.Equal(ebenen, f.ebenenanzahl)
+    End Sub
+
     <Fact>
     Sub Wiederherstellen_holt_die_Pixel_der_Datei_zurueck()
         Dim f As form_mainform = Oeffne(Flach(10, 10, Color.Blue))
