@@ -606,11 +606,19 @@ Partial Public Class form_mainform
         End Try
     End Sub
 
+    ' The clipboard format of the program's own pictures (Copy and Paste)
+    Private Const bildformat As String = "Foto_Editor.Bild"
+
     Private Sub KopierenToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KopierenToolStripMenuItem.Click
         Try
             ' Setting the clipboard can throw while another process holds it open. That case only
-            ' shows a message.
-            Clipboard.SetImage(bild)
+            ' shows a message. Mono's X11 clipboard carries no image, so a copy of the picture also
+            ' goes under the program's own format, which Paste reads where GetImage gives nothing.
+            ' Mono keeps that object itself, and the effects change bild in place.
+            Dim daten As New DataObject()
+            daten.SetImage(bild)
+            daten.SetData(bildformat, New Bitmap(bild))
+            Clipboard.SetDataObject(daten, True)
         Catch ex As Exception
             MsgBox("Cannot save picture in Clipboard!", MsgBoxStyle.Critical, "Error")
         End Try
@@ -620,8 +628,12 @@ Partial Public Class form_mainform
         ' Checking first keeps bild from being set to Nothing when the clipboard holds no image.
         If Clipboard.ContainsImage() = True Then
             Try
-                bild = Clipboard.GetImage()
-                bildupdate(bild, True)
+                Dim eingefuegt As Image = Clipboard.GetImage()
+                If eingefuegt Is Nothing Then eingefuegt = Clipboard.GetData(bildformat)
+                If eingefuegt IsNot Nothing Then
+                    bild = eingefuegt
+                    bildupdate(bild, True)
+                End If
             Catch : End Try
         End If
     End Sub

@@ -195,4 +195,25 @@ Public Class HauptfensterTests
             Assert.Equal(Color.Yellow.ToArgb(), bild.GetPixel(5, 5).ToArgb())
         End Using
     End Sub
+
+    ''' <summary>
+    ''' Edit -> Copy, Negative, Edit -> Paste shows the copied picture and Save As writes it; a
+    ''' second Paste after another change gives it again.
+    ''' </summary>
+    <Fact>
+    Sub Einfuegen_bringt_das_kopierte_Bild()
+        Dim ziel As String = Path.Combine(Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N"))).FullName, "kopie.png")
+        Dim f As form_mainform = Oeffne(Flach(10, 10, Color.Red))
+        f.KopierenToolStripMenuItem.PerformClick()
+        f.InvertierenToolStripMenuItem.PerformClick()
+        f.EinfügenToolStripMenuItem.PerformClick()
+        Assert.Equal(Color.Red.ToArgb(), CType(f.bildanzeige.Image, Bitmap).GetPixel(5, 5).ToArgb())
+        MitAntworten(Sub() f.SpeichernAlsToolStripMenuItem.PerformClick(), ziel)
+        Using bild As New Bitmap(ziel)
+            Assert.Equal(Color.Red.ToArgb(), bild.GetPixel(5, 5).ToArgb())
+        End Using
+        f.InvertierenToolStripMenuItem.PerformClick()
+        f.EinfügenToolStripMenuItem.PerformClick()
+        Assert.Equal(Color.Red.ToArgb(), f.bild.GetPixel(5, 5).ToArgb())
+    End Sub
 End Class
