@@ -449,28 +449,30 @@ Partial Public Class form_mainform
                 With bildspeichern1
                     'Bild speichern, falls datei oeffnen dialog nicht abgebrochen wurde
                     If .ShowDialog() = Windows.Forms.DialogResult.OK AndAlso .FileName <> "" Then
-                        ' The format is chosen from the ending of the name, compared
-                        ' case-sensitively, so only lower-case extensions pick a format.
-                        If .FileName.EndsWith(".bmp") = True Then
+                        ' The format is chosen from the ending of the name in any case. An
+                        ' unknown ending writes nothing and is reported.
+                        If .FileName.ToLower.EndsWith(".bmp") = True Then
                             bild.Save(.FileName, Drawing.Imaging.ImageFormat.Bmp)
-                        ElseIf .FileName.EndsWith(".jpg") = True Or .FileName.EndsWith(".jpeg") = True Then
+                        ElseIf .FileName.ToLower.EndsWith(".jpg") = True Or .FileName.ToLower.EndsWith(".jpeg") = True Then
                             bild.Save(.FileName, Drawing.Imaging.ImageFormat.Jpeg)
-                        ElseIf .FileName.EndsWith(".png") = True Then
+                        ElseIf .FileName.ToLower.EndsWith(".png") = True Then
                             bild.Save(.FileName, Drawing.Imaging.ImageFormat.Png)
-                        ElseIf .FileName.EndsWith(".gif") = True Then
+                        ElseIf .FileName.ToLower.EndsWith(".gif") = True Then
                             bild.Save(.FileName, Drawing.Imaging.ImageFormat.Gif)
-                        ElseIf .FileName.EndsWith(".emf") = True Then
+                        ElseIf .FileName.ToLower.EndsWith(".emf") = True Then
                             bild.Save(.FileName, Drawing.Imaging.ImageFormat.Emf)
-                        ElseIf .FileName.EndsWith(".wmf") = True Then
+                        ElseIf .FileName.ToLower.EndsWith(".wmf") = True Then
                             bild.Save(.FileName, Drawing.Imaging.ImageFormat.Wmf)
-                        ElseIf .FileName.EndsWith(".tif") = True Or .FileName.EndsWith(".tiff") = True Then
+                        ElseIf .FileName.ToLower.EndsWith(".tif") = True Or .FileName.ToLower.EndsWith(".tiff") = True Then
                             bild.Save(.FileName, Drawing.Imaging.ImageFormat.Tiff)
-                        ElseIf .FileName.EndsWith(".exif") = True Then
+                        ElseIf .FileName.ToLower.EndsWith(".exif") = True Then
                             bild.Save(.FileName, Drawing.Imaging.ImageFormat.Exif)
-                        ElseIf .FileName.EndsWith(".ico") = True Then
+                        ElseIf .FileName.ToLower.EndsWith(".ico") = True Then
                             bild.Save(.FileName, Drawing.Imaging.ImageFormat.Icon)
+                        Else
+                            Throw New NotSupportedException(.FileName)
                         End If
-                        ' This is set whenever a name was confirmed. From then on the close check
+                        ' This is set once the picture was written. From then on the close check
                         ' lets the form close, and later saves skip the dialog.
                         speicherpfad = .FileName
                     End If
@@ -480,23 +482,23 @@ Partial Public Class form_mainform
             End Try
         Else
             Try
-                If speicherpfad.EndsWith(".bmp") = True Then
+                If speicherpfad.ToLower.EndsWith(".bmp") = True Then
                     bild.Save(speicherpfad, Drawing.Imaging.ImageFormat.Bmp)
-                ElseIf speicherpfad.EndsWith(".jpg") = True Or speicherpfad.EndsWith(".jpeg") = True Then
+                ElseIf speicherpfad.ToLower.EndsWith(".jpg") = True Or speicherpfad.ToLower.EndsWith(".jpeg") = True Then
                     bild.Save(speicherpfad, Drawing.Imaging.ImageFormat.Jpeg)
-                ElseIf speicherpfad.EndsWith(".png") = True Then
+                ElseIf speicherpfad.ToLower.EndsWith(".png") = True Then
                     bild.Save(speicherpfad, Drawing.Imaging.ImageFormat.Png)
-                ElseIf speicherpfad.EndsWith(".gif") = True Then
+                ElseIf speicherpfad.ToLower.EndsWith(".gif") = True Then
                     bild.Save(speicherpfad, Drawing.Imaging.ImageFormat.Gif)
-                ElseIf speicherpfad.EndsWith(".emf") = True Then
+                ElseIf speicherpfad.ToLower.EndsWith(".emf") = True Then
                     bild.Save(speicherpfad, Drawing.Imaging.ImageFormat.Emf)
-                ElseIf speicherpfad.EndsWith(".wmf") = True Then
+                ElseIf speicherpfad.ToLower.EndsWith(".wmf") = True Then
                     bild.Save(speicherpfad, Drawing.Imaging.ImageFormat.Wmf)
-                ElseIf speicherpfad.EndsWith(".tif") = True Or speicherpfad.EndsWith(".tiff") = True Then
+                ElseIf speicherpfad.ToLower.EndsWith(".tif") = True Or speicherpfad.ToLower.EndsWith(".tiff") = True Then
                     bild.Save(speicherpfad, Drawing.Imaging.ImageFormat.Tiff)
-                ElseIf speicherpfad.EndsWith(".exif") = True Then
+                ElseIf speicherpfad.ToLower.EndsWith(".exif") = True Then
                     bild.Save(speicherpfad, Drawing.Imaging.ImageFormat.Exif)
-                ElseIf speicherpfad.EndsWith(".ico") = True Then
+                ElseIf speicherpfad.ToLower.EndsWith(".ico") = True Then
                     bild.Save(speicherpfad, Drawing.Imaging.ImageFormat.Icon)
 
                 End If
@@ -512,7 +514,7 @@ Partial Public Class form_mainform
 
     ''' <summary>
     ''' Shared save-as routine for any Bitmap. It always returns Nothing, so callers only get its
-    ''' side effects. It has no .ico branch.
+    ''' side effects. An unknown ending writes nothing, is reported and records no path.
     ''' </summary>
     Public Function bildspeichern(ByVal speicherbild As Bitmap)
         Try
@@ -523,22 +525,26 @@ Partial Public Class form_mainform
                 .FileName = "Picture1"
                 'Bild speichern, falls datei oeffnen dialog nicht abgebrochen wurde
                 If .ShowDialog() = Windows.Forms.DialogResult.OK AndAlso .FileName <> "" Then
-                    If .FileName.EndsWith(".bmp") = True Then
+                    If .FileName.ToLower.EndsWith(".bmp") = True Then
                         speicherbild.Save(.FileName, Drawing.Imaging.ImageFormat.Bmp)
-                    ElseIf .FileName.EndsWith(".jpg") = True Or .FileName.EndsWith(".jpeg") = True Then
+                    ElseIf .FileName.ToLower.EndsWith(".jpg") = True Or .FileName.ToLower.EndsWith(".jpeg") = True Then
                         speicherbild.Save(.FileName, Drawing.Imaging.ImageFormat.Jpeg)
-                    ElseIf .FileName.EndsWith(".png") = True Then
+                    ElseIf .FileName.ToLower.EndsWith(".png") = True Then
                         speicherbild.Save(.FileName, Drawing.Imaging.ImageFormat.Png)
-                    ElseIf .FileName.EndsWith(".gif") = True Then
+                    ElseIf .FileName.ToLower.EndsWith(".gif") = True Then
                         speicherbild.Save(.FileName, Drawing.Imaging.ImageFormat.Gif)
-                    ElseIf .FileName.EndsWith(".emf") = True Then
+                    ElseIf .FileName.ToLower.EndsWith(".emf") = True Then
                         speicherbild.Save(.FileName, Drawing.Imaging.ImageFormat.Emf)
-                    ElseIf .FileName.EndsWith(".wmf") = True Then
+                    ElseIf .FileName.ToLower.EndsWith(".wmf") = True Then
                         speicherbild.Save(.FileName, Drawing.Imaging.ImageFormat.Wmf)
-                    ElseIf .FileName.EndsWith(".tif") = True Or .FileName.EndsWith(".tiff") = True Then
+                    ElseIf .FileName.ToLower.EndsWith(".tif") = True Or .FileName.ToLower.EndsWith(".tiff") = True Then
                         speicherbild.Save(.FileName, Drawing.Imaging.ImageFormat.Tiff)
-                    ElseIf .FileName.EndsWith(".exif") = True Then
+                    ElseIf .FileName.ToLower.EndsWith(".exif") = True Then
                         speicherbild.Save(.FileName, Drawing.Imaging.ImageFormat.Exif)
+                    ElseIf .FileName.ToLower.EndsWith(".ico") = True Then
+                        speicherbild.Save(.FileName, Drawing.Imaging.ImageFormat.Icon)
+                    Else
+                        Throw New NotSupportedException(.FileName)
                     End If
                     ' Recording the path here also counts as saved work for the close check and
                     ' makes Speichern reuse this path.

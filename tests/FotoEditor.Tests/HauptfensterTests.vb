@@ -197,6 +197,25 @@ Public Class HauptfensterTests
     End Sub
 
     ''' <summary>
+    ''' Save As picks the format from an ending in capitals too; an unknown ending writes nothing,
+    ''' and Save then asks for a name again.
+    ''' </summary>
+    <Fact>
+    Sub Speichern_unter_mit_grosser_und_unbekannter_Endung()
+        Dim ordner As String = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N"))).FullName
+        Dim f As form_mainform = Oeffne(Flach(10, 10, Color.Red))
+        MitAntworten(Sub() f.SpeichernAlsToolStripMenuItem.PerformClick(), Path.Combine(ordner, "A.PNG"))
+        Using bild As Image = Image.FromFile(Path.Combine(ordner, "A.PNG"))
+            Assert.Equal(Imaging.ImageFormat.Png, bild.RawFormat)
+        End Using
+
+        Oeffne(Flach(10, 10, Color.Blue))
+        MitAntworten(Sub() f.SpeichernAlsToolStripMenuItem.PerformClick(), Path.Combine(ordner, "b.xyz"))
+        Assert.Equal(1, Directory.GetFiles(ordner).Length)
+        Assert.NotEmpty(MitDialogen(Sub() f.SpeichernToolStripMenuItem.PerformClick()))
+    End Sub
+
+    ''' <summary>
     ''' Edit -> Copy, Negative, Edit -> Paste shows the copied picture and Save As writes it; a
     ''' second Paste after another change gives it again.
     ''' </summary>
