@@ -66,7 +66,9 @@ Public Class pbmcodec
                     If CurrentY = form_mainform.bildanzeige.Height Then
                         Exit While
                     End If
-                    CurrentBitmap.SetPixel(CurrentX, CurrentY, Color.FromArgb(255, Val(ColorList.Item(ColorCounter).ToString), Val(ColorList.Item(ColorCounter).ToString), Val(ColorList.Item(ColorCounter).ToString)))
+                    'Scaled from 0..ImageMaxGreyValue to 0..255
+                    Dim Grey As Integer = CInt(Val(ColorList.Item(ColorCounter).ToString) * 255 / ImageMaxGreyValue)
+                    CurrentBitmap.SetPixel(CurrentX, CurrentY, Color.FromArgb(255, Grey, Grey, Grey))
                     CurrentX = CurrentX + 1
                     ColorCounter = ColorCounter + 1
                 End While
@@ -107,6 +109,7 @@ Public Class pbmcodec
     ''' <param name="FilePath">The Path to the file</param>
     ''' <returns>Returns true on success</returns>
     Public Function OpenFile(ByVal FilePath As String) As Boolean
+        Dim objReader As System.IO.StreamReader = Nothing
         Try
             'Reset all global variables stored in this class streamreader for file
             If FilePath = "" Then
@@ -117,7 +120,7 @@ Public Class pbmcodec
             End If
             CurrentFilePath = FilePath
             'Begin geting the file supposedly we haven't throw an error yet.
-            Dim objReader As New System.IO.StreamReader(FilePath)
+            objReader = New System.IO.StreamReader(FilePath)
             'Purge all existing global data in this class
             PurgeGlobalData()
             'Fisrt Deterime which type of file we have, this is pretty much an array of attributes the first is always the file type
@@ -138,7 +141,7 @@ Public Class pbmcodec
             While CurrentLine.StartsWith("#")
                 CurrentLine = objReader.ReadLine
             End While
-            Dim CurrentLineSplit() = CurrentLine.Split(" "c)
+            Dim CurrentLineSplit() = CurrentLine.Split(New Char() {" "c, vbTab(0)}, StringSplitOptions.RemoveEmptyEntries)
             ImageHeight = Val(CurrentLineSplit(1))
             ImageWidth = Val(CurrentLineSplit(0))
             If ImageType = "P2" Then 'If P2 theres another line value for the max pixel value, this doesn't apply to p1, the one and nly line is commented out.
@@ -153,7 +156,7 @@ Public Class pbmcodec
 
 
             CurrentFile = objReader.ReadToEnd
-            CurrentFile = CurrentFile.Replace(vbLf, " ")
+            CurrentFile = CurrentFile.Replace(vbLf, " ").Replace(vbTab, " ")
             objReader.Close()
 
             'The header dimensions must be positive and covered by the pixel values in the file
@@ -174,9 +177,10 @@ Public Class pbmcodec
             'Create a new bitmap with the file dimentions
             CurrentBitmap = New Bitmap(ImageWidth, ImageHeight)
 
-            'End it off by calling the loop to draw; a value it cannot draw (above 255) fails the file
+            'End it off by calling the loop to draw; a value it cannot draw (above the maximum) fails the file
             If Not DrawToCanvas() Then Return False
         Catch
+            If objReader IsNot Nothing Then objReader.Close()
             PurgeGlobalData()
             Return False
         End Try

@@ -67,15 +67,23 @@ Public Class HauptfensterTests
         Assert.Equal(Color.Black.ToArgb(), f.bild.GetPixel(1, 0).ToArgb())
         Assert.Equal(Color.Black.ToArgb(), f.bild.GetPixel(0, 1).ToArgb())
         Assert.True(f.bildoffen)
+
+        ' Grau bis 15, Breite und Höhe mit zwei Leerzeichen, Werte mit Tabulator getrennt
+        File.WriteAllText(pfad, "P2" & vbLf & "2  1" & vbLf & "15" & vbLf & "15" & vbTab & "5" & vbLf)
+        f.bildoeffnen(pfad, True)
+        Assert.Equal(New Size(2, 1), f.bild.Size)
+        Assert.Equal(Color.FromArgb(255, 255, 255).ToArgb(), f.bild.GetPixel(0, 0).ToArgb())
+        Assert.Equal(Color.FromArgb(85, 85, 85).ToArgb(), f.bild.GetPixel(1, 0).ToArgb())
     End Sub
 
     ''' <summary>
-    ''' pbmcodec reads only the plain P1 and P2 with values up to 255; File -> Open of a raw P4 file
-    ''' or of a 16-bit value leaves the open picture shown as it was, with its layer.
+    ''' pbmcodec reads only the plain P1 and P2 with values up to their maximum; File -> Open of a
+    ''' raw P4 file or of a value above the maximum leaves the open picture shown as it was, with
+    ''' its layer.
     ''' </summary>
     <Theory>
     <InlineData("roh.pbm", "P4" & vbLf & "8 1" & vbLf & "0")>
-    <InlineData("hoch.pgm", "P2" & vbLf & "1 1" & vbLf & "65535" & vbLf & "65535" & vbLf)>
+    <InlineData("hoch.pgm", "P2" & vbLf & "1 1" & vbLf & "15" & vbLf & "16" & vbLf)>
     Sub Abgelehnte_Pbm_laesst_das_offene_Bild(ByVal name As String, ByVal inhalt As String)
         Dim f As form_mainform = Oeffne(Flach(30, 20, Color.Red))
         Dim ebenen As Integer = f.ebenenanzahl
