@@ -14,6 +14,7 @@ Public Class class_xmlreader
         bytes = System.Convert.FromBase64String(s)
         ms = New System.IO.MemoryStream(bytes)
         returnbild = New Bitmap(ms)
+        rxr.Close()
         Return returnbild
     End Function
 End Class

@@ -12,6 +12,8 @@ Public Class class_xmlwriter
         pictureBitmap.Save(pictureStream, System.Drawing.Imaging.ImageFormat.Jpeg)
         Dim pictureData As Byte()
         pictureData = pictureStream.ToArray()
+        pictureStream.Dispose()
+        pictureBitmap.Dispose()
         Dim encdata As String = System.Convert.ToBase64String(pictureData)
         Dim gesamt As String = ""
         Do

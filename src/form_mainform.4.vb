@@ -416,20 +416,21 @@ Partial Public Class form_mainform
     End Sub
 
     ''' <summary>
-    ''' Any exception from the dialog or the writer is swallowed without a message.
+    ''' A cancelled dialog writes nothing; a failure of the dialog or the writer is reported.
     ''' </summary>
     Private Sub ByteArrayToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ByteArrayToolStripMenuItem.Click
         Try
             Dim speicherdialog As New SaveFileDialog
             With speicherdialog
                 .Filter = "Byte-Array (*.xml)|*.xml"
-                .ShowDialog()
+                If .ShowDialog() <> Windows.Forms.DialogResult.OK Then Exit Sub
 
                 'Bild speichern
                 Dim xmlwriter As New class_xmlwriter
                 xmlwriter.WriteXML(.FileName, bild)
             End With
         Catch
+            MsgBox(core.errortext, MsgBoxStyle.Exclamation, "Error")
         End Try
     End Sub
 

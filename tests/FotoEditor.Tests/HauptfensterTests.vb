@@ -53,6 +53,12 @@ Public Class HauptfensterTests
         MitAntworten(Sub() f.ÖffnenToolStripMenuItem.PerformClick(), pfad)
         Assert.Equal("40 x 25", f.reslbl1.Text)
         Assert.True(Warte(Function() ZeigtAmSchirm(f, 20, 12, farbe)))
+
+        ' Die geöffnete Datei ist wieder frei: ein zweiter Export überschreibt sie
+        f.InvertierenToolStripMenuItem.PerformClick()
+        MitAntworten(Sub() f.ByteArrayToolStripMenuItem.PerformClick(), pfad, "OK")
+        Dim zurueck As Color = New class_xmlreader().ReadXML(pfad).GetPixel(20, 12)
+        Assert.True(Math.Abs(55 - CInt(zurueck.R)) <= 8 AndAlso Math.Abs(225 - CInt(zurueck.G)) <= 8, zurueck.ToString())
     End Sub
 
     <Fact>

@@ -84,8 +84,8 @@ Module TestBild
     ''' <summary>
     ''' Runs aktion and answers the modal windows it opens in turn with antworten, as a user would
     ''' in the dialogs Mono draws: a file dialog gets the file name, a folder dialog the folder
-    ''' (unfolded under My Computer), an input box the text; then its OK button. Windows beyond
-    ''' the answers are closed.
+    ''' (unfolded under My Computer), an input box the text, a message box nothing; then its OK
+    ''' button. Windows beyond the answers are closed.
     ''' </summary>
     Sub MitAntworten(ByVal aktion As Action, ByVal ParamArray antworten() As String)
         Dim offen As New Queue(Of String)(antworten)
@@ -115,10 +115,11 @@ Module TestBild
         Else
             'Dateiname (das editierbare Feld des Datei-Dialogs) oder Text der Eingabe
             Dim feld As Control = frm.Controls.OfType(Of ComboBox)().FirstOrDefault(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown)
-            If feld Is Nothing Then feld = frm.Controls.OfType(Of TextBox)().First()
-            feld.Text = antwort
+            If feld Is Nothing Then feld = frm.Controls.OfType(Of TextBox)().FirstOrDefault()
+            If feld IsNot Nothing Then feld.Text = antwort
         End If
-        CType(frm.AcceptButton, Button).PerformClick()
+        ' Erst nach diesem Tick: eine Rückfrage des Fensters (Überschreiben?) bekommt so ihren eigenen
+        frm.BeginInvoke(New MethodInvoker(AddressOf CType(frm.AcceptButton, Button).PerformClick))
     End Sub
 
     ''' <summary>
