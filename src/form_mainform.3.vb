@@ -148,6 +148,8 @@ Partial Public Class form_mainform
     ''' </summary>
     Public Sub bildupdate(ByVal bildauswahl As Bitmap, Optional ByVal histo As Boolean = True)
         bild = bildauswahl
+        zoomquelle = Nothing
+        If grafik IsNot Nothing Then grafik.Dispose()
         grafik = System.Drawing.Graphics.FromImage(bild)
         bildanzeige.Image = bildauswahl
         Usc_sidebar1.vorschaupic.Image = bildauswahl

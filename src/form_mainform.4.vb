@@ -225,13 +225,15 @@ Partial Public Class form_mainform
         Dim neuebreite As Integer = Convert.ToInt16(bildsize.Width / 100 * zoomvalue)
         Dim neuehöhe As Integer = Convert.ToInt16(bildsize.Height / 100 * zoomvalue)
 
-        'Bildgröße skalieren
-        bild = New Bitmap(bild, neuebreite, neuehöhe)
+        'Bildgröße skalieren, immer aus dem Bild bei 100 Prozent
+        Dim quelle As Bitmap = If(zoomquelle, bild)
+        bild = New Bitmap(quelle, neuebreite, neuehöhe)
 
         'Zoomlabel updaten
         zoomlbl1.Text = zoomvalue
         'Bild updaten
         bildupdate(bild, True)
+        zoomquelle = quelle
         'bildanzeige zentrieren
         bildanzeige.Location = core.CenterImage(bild, Panel1)
 
@@ -250,13 +252,15 @@ Partial Public Class form_mainform
         Dim neuebreite As Integer = Convert.ToInt16(bildsize.Width / 100 * zoomvalue)
         Dim neuehöhe As Integer = Convert.ToInt16(bildsize.Height / 100 * zoomvalue)
 
-        'Bildgröße skalieren
-        bild = New Bitmap(bild, neuebreite, neuehöhe)
+        'Bildgröße skalieren, immer aus dem Bild bei 100 Prozent
+        Dim quelle As Bitmap = If(zoomquelle, bild)
+        bild = New Bitmap(quelle, neuebreite, neuehöhe)
 
         'Zoomlabel updaten
         zoomlbl1.Text = zoomvalue
         'Bild updaten
         bildupdate(bild, True)
+        zoomquelle = quelle
         'bildanzeige zentrieren
         bildanzeige.Location = core.CenterImage(bild, Panel1)
 

@@ -63,6 +63,11 @@ Partial Public Class form_mainform
     ''' </summary>
     Public bildsize As Size
     ''' <summary>
+    ''' The picture at 100 percent while it is zoomed: each zoom step scales from it. Any other
+    ''' bildupdate drops it, so a changed picture is scaled from then on.
+    ''' </summary>
+    Public zoomquelle As Bitmap
+    ''' <summary>
     ''' Strings start as Nothing, not as an empty string. Use String.IsNullOrEmpty to test for "no
     ''' path".
     ''' </summary>

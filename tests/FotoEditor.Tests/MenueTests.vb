@@ -77,6 +77,18 @@ Public Class MenueTests
         Assert.Equal(New Size(20, 10), f.bild.Size)
         Assert.Equal("50", f.zoomlbl1.Text)
         Assert.Equal(Color.Red.ToArgb(), f.bild.GetPixel(10, 5).ToArgb())
+
+        ' Zurück auf 100: jede Stufe rechnet aus dem Bild bei 100, die Streifen bleiben scharf
+        Dim streifen As Bitmap = Flach(40, 20, Color.Black)
+        For x As Integer = 0 To 39 Step 2
+            streifen.SetPixel(x, 10, Color.White)
+        Next
+        Oeffne(streifen)
+        For i As Integer = 1 To 8
+            If i <= 4 Then f.zoomoutbut.PerformClick() Else f.zoominbut.PerformClick()
+        Next
+        Assert.Equal(Color.White.ToArgb(), f.bild.GetPixel(20, 10).ToArgb())
+        Assert.Equal(Color.Black.ToArgb(), f.bild.GetPixel(21, 10).ToArgb())
     End Sub
 
     <Fact>
