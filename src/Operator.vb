@@ -30,6 +30,7 @@ Public Class [Operator]
         Dim Imgsize As New Size(200, 100)
         Dim bildgröße As New Size(form_mainform.bild.Size)
         Dim i As Integer
+        Dim altesbild As Bitmap = bmpimg
 
         'Ins Bild wird anhand der Qualität belegt 
         If form_mainform.histoquality = 0 Then
@@ -58,6 +59,8 @@ Public Class [Operator]
             End If
             bmpimg = New Bitmap(bmp, ImgHeightMax)
         End If
+        'Die vorige Arbeitskopie freigeben, wenn sie ersetzt wurde
+        If altesbild IsNot Nothing AndAlso altesbild IsNot bmpimg Then altesbild.Dispose()
 
         ' The counts and maxVal are cleared so calcHisto starts from zero for the new image.
         For i = 0 To 255
@@ -131,5 +134,6 @@ Public Class [Operator]
         Next
 
         drawHistogram = New Bitmap(bmp, width, height)
+        bmp.Dispose()
     End Function
 End Class

@@ -107,14 +107,18 @@ Partial Public Class form_mainform
     End Sub
 
     ''' <summary>
-    ''' If the background worker is still busy, RunWorkerAsync throws and the empty Catch drops this
-    ''' request, leaving the loading indicator shown and the histogram cleared.
+    ''' If the background worker is still busy, its end (bildinfobg1_RunWorkerCompleted) runs this
+    ''' again for the current picture.
     ''' </summary>
     Public Sub loadhistogram()
 
         Try
             Usc_sidebar1.loadpicbox1.Visible = True
             Usc_sidebar1.histopic1.Image = Nothing
+            If bildinfobg1.IsBusy Then
+                histogrammnachholen = True
+                Exit Sub
+            End If
 
             ' The image must be handed over before the worker starts so that it computes the
             ' current picture.

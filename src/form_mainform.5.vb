@@ -484,6 +484,12 @@ Partial Public Class form_mainform
         ' starts anyway.
         fertiggeladen = True 'Bild fertig geladen
         Usc_sidebar1.loadpicbox1.Visible = False 'Ladeanzeigebild ausblenden
+
+        'Hat sich das Bild während der Rechnung geändert, jetzt dessen Histogramm
+        If histogrammnachholen Then
+            histogrammnachholen = False
+            loadhistogram()
+        End If
     End Sub
 
     Private Sub FarbeVerwendenToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FarbeVerwendenToolStripMenuItem.Click

@@ -77,6 +77,10 @@ Partial Public Class form_mainform
     ''' </summary>
     Public bildoffen As Boolean
     Public fertiggeladen As Boolean
+    ''' <summary>
+    ''' Set when a picture changed while the histogram worker was busy; its end starts it again.
+    ''' </summary>
+    Private histogrammnachholen As Boolean
 
     ''' <summary>
     ''' Starts at 0 until assigned.

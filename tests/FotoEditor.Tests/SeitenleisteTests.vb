@@ -77,4 +77,20 @@ Public Class SeitenleisteTests
             Assert.False(Balken(f, 0))
         End With
     End Sub
+
+    ''' <summary>
+    ''' A picture opened while the histogram of the one before is still being computed gets its
+    ''' own histogram once that is done.
+    ''' </summary>
+    <Fact>
+    Sub Histogramm_des_waehrend_der_Rechnung_geoeffneten_Bildes()
+        Dim f As form_mainform = Oeffne(Flach(200, 100, Color.White))
+        Dim schwarz As String = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N") & ".png")
+        Flach(10, 10, Color.Black).Save(schwarz, Imaging.ImageFormat.Png)
+        Assert.True(f.bildinfobg1.IsBusy)
+        f.bildoeffnen(schwarz, True)
+        Assert.True(Warte(Function() Not f.bildinfobg1.IsBusy AndAlso Balken(f, 0)))
+        Assert.False(Balken(f, f.Usc_sidebar1.histopic1.Width - 2))
+        Assert.False(f.Usc_sidebar1.loadpicbox1.Visible)
+    End Sub
 End Class

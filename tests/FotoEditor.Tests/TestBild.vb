@@ -38,7 +38,7 @@ Module TestBild
         Dim pfad As String = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N") & ".png")
         bmp.Save(pfad, Imaging.ImageFormat.Png)
         Dim f As form_mainform = Haupt()
-        ' Solange der Histogramm-Worker noch rechnet, verwirft loadhistogram den neuen Auftrag.
+        ' Erst wenn das Histogramm des Bildes davor fertig ist: dann rechnet der Worker gleich dieses.
         Warte(Function() Not f.bildinfobg1.IsBusy)
         f.dateipfad = pfad
         f.bildoeffnen(pfad, True)
