@@ -10,11 +10,11 @@ Public Class class_ebenenhandler
         Try
             With form_mainform
                 .Usc_sidebar1.ebenenpanel1.Controls.Add(New usc_ebene(ebenenbild, ebenenname))
-                If .ebenenanzahl > 0 Then
-                    ' ebenenanzahl is the count before this add, so it indexes the new panel while
-                    ' it matches the Controls count. Panels stack 55 px apart, so the third sits
-                    ' at y 110. The first keeps its default location.
-                    .Usc_sidebar1.ebenenpanel1.Controls(.ebenenanzahl).Location = New Point(0, 55 * .ebenenanzahl)
+                ' The new panel is the last in Controls, after any hidden by ebeneloeschen. Panels
+                ' stack 55 px apart, so the third sits at y 110. The first keeps its default location.
+                Dim neue As Integer = .Usc_sidebar1.ebenenpanel1.Controls.Count - 1
+                If neue > 0 Then
+                    .Usc_sidebar1.ebenenpanel1.Controls(neue).Location = New Point(0, 55 * neue)
                 End If
                 .ebenenanzahl += 1
             End With

@@ -447,6 +447,7 @@ Partial Public Class form_mainform
             'RGB-Wert des Mauszeigers ausrechnen  und anzeigen
             Dim farbenbild As Bitmap = My.Resources.farbpalette
             Dim mauscolor As Color = farbenbild.GetPixel(e.X, e.Y)
+            farbenbild.Dispose()
 
             Usc_sidebar1.rgblbl1.Text = "RGB: " & mauscolor.R & ", " & mauscolor.G & ", " & mauscolor.B
             Usc_sidebar1.rgblbl1.Refresh()

@@ -76,18 +76,19 @@ Public Class usc_sidebar
         vorschaupic.BackgroundImage = My.Resources.transparent_pic
     End Sub
     Private Sub BenutzerdefFarbeToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BenutzerdefFarbeToolStripMenuItem.Click
-        'Öffne Farbdialog und fülle Hintergrund mit der gewählten Farbe
-        TransparentToolStripMenuItem.Checked = False
-        BenutzerdefFarbeToolStripMenuItem.Checked = True
-        ' The background image is drawn over BackColor, so it must be removed for the chosen
-        ' colour to show.
-        vorschaupic.BackgroundImage = Nothing
+        'Öffne Farbdialog und fülle Hintergrund mit der gewählten Farbe; Abbrechen lässt alles, wie es war
+        Using frm As New ColorDialog()
+            If frm.ShowDialog() <> DialogResult.OK Then Exit Sub
+            TransparentToolStripMenuItem.Checked = False
+            BenutzerdefFarbeToolStripMenuItem.Checked = True
+            ' The background image is drawn over BackColor, so it must be removed for the chosen
+            ' colour to show.
+            vorschaupic.BackgroundImage = Nothing
 
-        Dim frm As New ColorDialog()
-        With frm
-            .ShowDialog()
-            vorschaupic.BackColor = .Color
-        End With
+            With frm
+                vorschaupic.BackColor = .Color
+            End With
+        End Using
     End Sub
 
     Private Sub Slot1ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Slot1ToolStripMenuItem.Click
@@ -124,9 +125,11 @@ Public Class usc_sidebar
         ' and e.Y can be negative or past the bitmap edge, where GetPixel throws. colorpic1 is
         ' AutoSize, so control coordinates map one to one onto bitmap pixels.
         If e.X < 0 OrElse e.Y < 0 OrElse e.X >= bild.Width OrElse e.Y >= bild.Height Then
+            bild.Dispose()
             Exit Sub
         End If
         Dim Farbe As Color = bild.GetPixel(e.X, e.Y)
+        bild.Dispose()
         farbepic1.BackColor = Farbe
         rgblbl1.Text = Farbe.R.ToString & ", " & Farbe.G.ToString & ", " & Farbe.B.ToString
     End Sub

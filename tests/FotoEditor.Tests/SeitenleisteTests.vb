@@ -36,6 +36,31 @@ Public Class SeitenleisteTests
         Assert.Equal(Color.DeepSkyBlue, ebene.BackColor)
         Maus(ebene.Label1, "Up", 2, 2)
         Assert.Equal(Color.LightSkyBlue, ebene.BackColor)
+
+        ' Eine gelöschte Ebene wird nur verborgen; die nächste kommt unter die letzte
+        f.SchließenToolStripMenuItem.PerformClick()
+        For i As Integer = 1 To 3
+            Oeffne(Flach(10, 10, Color.Teal))
+        Next
+        Call New class_ebenenhandler().ebeneloeschen(1, False)
+        Oeffne(Flach(10, 10, Color.Teal))
+        Dim sichtbar As List(Of Control) = liste.Cast(Of Control)().Where(Function(c) c.Visible).ToList()
+        Assert.Equal(3, sichtbar.Count)
+        Assert.Equal(3, sichtbar.Select(Function(c) c.Top).Distinct().Count())
+    End Sub
+
+    ''' <summary>
+    ''' Background -> Color of the preview, cancelled: the transparent background stays.
+    ''' </summary>
+    <Fact>
+    Sub Hintergrundfarbe_abgebrochen_laesst_den_Hintergrund()
+        With Haupt().Usc_sidebar1
+            .TransparentToolStripMenuItem.PerformClick()
+            MitDialogen(Sub() .BenutzerdefFarbeToolStripMenuItem.PerformClick())
+            Assert.True(.TransparentToolStripMenuItem.Checked)
+            Assert.False(.BenutzerdefFarbeToolStripMenuItem.Checked)
+            Assert.NotNull(.vorschaupic.BackgroundImage)
+        End With
     End Sub
 
     ''' <summary>
