@@ -14,25 +14,33 @@ Public Class class_update
     End Sub
 
     Public Sub StartUpdate()
+        Dim fs As FileStream = Nothing
+        Dim response As WebResponse = Nothing
         Try
 
 
             Dim request As WebRequest = WebRequest.Create(link)
-            Dim response = request.GetResponse()
+            response = request.GetResponse()
             Dim rstream As Stream = response.GetResponseStream
             Dim reader As New BinaryReader(rstream)
-            Dim fs As New FileStream(ziel, FileMode.Create)
+            fs = New FileStream(ziel, FileMode.Create)
             Dim b As Long
 
+            'Ohne Längenangabe (chunked) bis zum Ende des Streams
+            If response.ContentLength < 0 Then
+                rstream.CopyTo(fs)
+            End If
             For b = 1 To response.ContentLength
                 fs.WriteByte(reader.ReadByte)
             Next
 
             fs.Flush()
             fs.Close()
+            response.Close()
             erfolgreich = True
         Catch ex As Exception
-
+            If fs IsNot Nothing Then fs.Close()
+            If response IsNot Nothing Then response.Close()
         End Try
     End Sub
 

@@ -6,7 +6,7 @@ Public Class class_webpic
     Public Shared Function WebPic(ByVal ImageURL As String) As Bitmap
 
         ImageURL = Trim(ImageURL)
-        If Not ImageURL.ToLower.StartsWith("http://") Then
+        If Not ImageURL.ToLower.StartsWith("http://") And Not ImageURL.ToLower.StartsWith("https://") Then
             ImageURL = "http://" & ImageURL
         End If
 

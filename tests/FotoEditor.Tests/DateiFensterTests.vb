@@ -146,6 +146,46 @@ Public Class DateiFensterTests
             Assert.Equal(New Size(24, 16), f.bild.Size)
             Assert.True(antworten.Wait(5000))
         End Using
+
+        ' Eine https-Adresse geht als solche an ihren Server: der erste Satz ist der TLS-Handshake (22)
+        Dim tls As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+        tls.Start()
+        Dim erstesByte As Threading.Tasks.Task(Of Integer) = Threading.Tasks.Task.Run(
+            Function()
+                Using verbindung As Net.Sockets.TcpClient = tls.AcceptTcpClient()
+                    Return verbindung.GetStream().ReadByte()
+                End Using
+            End Function)
+        MitAntworten(Sub() f.AusWebsiteToolStripMenuItem.PerformClick(), "https://127.0.0.1:" & CType(tls.LocalEndpoint, Net.IPEndPoint).Port & "/bild.gif")
+        tls.Stop()
+        Assert.True(erstesByte.Wait(5000) AndAlso erstesByte.Result = 22)
+    End Sub
+
+    ''' <summary>
+    ''' class_update writes the whole download, also when the server sends no length (chunked).
+    ''' </summary>
+    <Fact>
+    Sub Update_schreibt_auch_ohne_Laengenangabe_alles()
+        Dim frei As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+        frei.Start()
+        Dim adresse As String = "http://127.0.0.1:" & CType(frei.LocalEndpoint, Net.IPEndPoint).Port & "/"
+        frei.Stop()
+        Dim ziel As String = Neu("update.bin")
+        Using server As New Net.HttpListener
+            server.Prefixes.Add(adresse)
+            server.Start()
+            Dim antwort As Threading.Tasks.Task = Threading.Tasks.Task.Run(
+                Sub()
+                    Dim anfrage As Net.HttpListenerContext = server.GetContext()
+                    anfrage.Response.SendChunked = True
+                    anfrage.Response.OutputStream.Write(New Byte() {1, 2, 3, 4, 5}, 0, 5)
+                    anfrage.Response.Close()
+                End Sub)
+            Dim update As New class_update(adresse & "neu.bin", ziel)
+            update.StartUpdate()
+            Assert.True(antwort.Wait(5000))
+        End Using
+        Assert.Equal(New Byte() {1, 2, 3, 4, 5}, File.ReadAllBytes(ziel))
     End Sub
 
     <Fact>
