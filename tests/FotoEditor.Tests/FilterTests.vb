@@ -76,14 +76,16 @@ Public Class FilterTests
 
     <Fact>
     Sub Unschaerfe_laesst_den_linken_und_rechten_Rand()
-        Dim b As Bitmap = Flach(20, 12, Color.Red)
+        ' Mehr als doppelt so breit wie hoch: das Fenster läuft nicht über das Bild hinaus
+        Dim b As Bitmap = Flach(30, 12, Color.Red)
         Using g As Graphics = Graphics.FromImage(b)
-            g.FillRectangle(Brushes.Blue, 10, 0, 10, 12)
+            g.FillRectangle(Brushes.Blue, 15, 0, 15, 12)
         End Using
         Dim f As form_mainform = Oeffne(b)
         Klick(f, "UnschärfeToolStripMenuItem1")
         Assert.Equal(Color.Red.ToArgb(), f.bild.GetPixel(0, 6).ToArgb())
-        Assert.Equal(Color.Blue.ToArgb(), f.bild.GetPixel(19, 6).ToArgb())
+        Assert.Equal(Color.Blue.ToArgb(), f.bild.GetPixel(29, 6).ToArgb())
+        Assert.True(f.bild.GetPixel(14, 6).R > 0 AndAlso f.bild.GetPixel(14, 6).B > 0)
     End Sub
 
     <Fact>
