@@ -27,6 +27,9 @@ Public Class class_deutsch
             .ZuletztGeöffnetToolStripMenuItem.Text = "Zuletzt geöffnet..."
             .ImportierenToolStripMenuItem.Text = "Importieren"
             .AusWebsiteToolStripMenuItem.Text = "Aus Website..."
+            .ExportierenToolStripMenuItem.Text = "Exportieren"
+            .MobileGeräteToolStripMenuItem.Text = "Mobile Geräte"
+
             .SpeichernToolStripMenuItem.Text = "Speichern"
             .SpeichernAlsToolStripMenuItem.Text = "Speichern Als..."
             .DruckenToolStripMenuItem.Text = "Drucken"
@@ -94,12 +97,14 @@ Public Class class_deutsch
             .HomepageToolStripMenuItem.Text = "Homepage"
             .ÜberToolStripMenuItem.Text = "Über..."
 
+            'Sizebarcontrols
+            .Usc_pinselauswahl1.titellabel1.Text = "Pinsel"
+
         End With
     End Sub
 End Class
 ''' <summary>
-''' English counterpart of class_deutsch. It writes the same items in the same order, plus a few
-''' that only this class sets.
+''' English counterpart of class_deutsch. It writes the same items in the same order.
 ''' </summary>
 Public Class class_englisch
     Sub SetLanguage()
@@ -124,8 +129,7 @@ Public Class class_englisch
             .ZuletztGeöffnetToolStripMenuItem.Text = "Recent Files..."
             .ImportierenToolStripMenuItem.Text = "Import"
             .AusWebsiteToolStripMenuItem.Text = "From Website..."
-            ' Export, Mobile Devices and the brush panel title below are assigned only here.
-            ' class_deutsch does not set them, so they show whatever text was last given to them.
+            ' Export, Mobile Devices and the brush panel title below are set in class_deutsch too.
             .ExportierenToolStripMenuItem.Text = "Export"
             .MobileGeräteToolStripMenuItem.Text = "Mobile Devices"
 
@@ -172,9 +176,9 @@ Public Class class_englisch
             .GrellesLichtToolStripMenuItem.Text = "Brighten"
             .Blendeffekt1ToolStripMenuItem.Text = "Brighten 1"
             .Blendeffekt2ToolStripMenuItem.Text = "Brighten 2"
-            .VerzerrenVerToolStripMenuItem.Text = "Verzerren"
-            .VerzerrenToolStripMenuItem.Text = "Verzerren"
-            .VerpixelnToolStripMenuItem.Text = "Verpixeln"
+            .VerzerrenVerToolStripMenuItem.Text = "Skew"
+            .VerzerrenToolStripMenuItem.Text = "Linear"
+            .VerpixelnToolStripMenuItem.Text = "Noise"
             .PrägenToolStripMenuItem.Text = "Emboss"
             .ColorMatrixToolStripMenuItem.Text = "Color Matrix"
             .HelligkeitToolStripMenuItem.Text = "Brightness"
