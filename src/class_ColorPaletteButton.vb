@@ -23,8 +23,10 @@ Public Class class_ColorPaletteButton
         Dim b As New SolidBrush(Color)
 
         graphics.FillRectangle(b, Rectangle)
+        b.Dispose()
         Dim p As New Pen(System.Drawing.Color.Black)
         graphics.DrawRectangle(p, Rectangle)
+        p.Dispose()
 
         ' The letter is drawn only when the button is assigned to a mouse button, in the top-left
         ' corner.
@@ -33,6 +35,8 @@ Public Class class_ColorPaletteButton
 
             If ButtonAssignment = ButtonAssignments.RightButton Then
                 strButtonText = "R"
+            Else
+                strButtonText = "L"
             End If
 
             ' The text is white when any channel is below 100, otherwise black. Example: (200,
@@ -44,6 +48,8 @@ Public Class class_ColorPaletteButton
             End If
 
             graphics.DrawString(strButtonText, objFont, b, Rectangle.Left, Rectangle.Top)
+            b.Dispose()
+            objFont.Dispose()
         End If
 
     End Sub

@@ -193,10 +193,10 @@ Public Class class_Picture2AscII
     ''' </summary>
     ''' <param name="fileName">The Filename to Save to.</param>
     Public Sub Save(ByVal fileName As String)
-        ' StreamWriter(path) overwrites an existing file and writes UTF-8.
-        Dim writer As StreamWriter = New StreamWriter(fileName)
-        writer.Write(ToString())
-        writer.Close()
+        ' StreamWriter(path) overwrites an existing file and writes UTF-8; Using closes it on failure too.
+        Using writer As StreamWriter = New StreamWriter(fileName)
+            writer.Write(ToString())
+        End Using
     End Sub
 
     ''' <summary>

@@ -44,6 +44,7 @@ Public Class class_reflection
             g.FillRectangle(pUp, recReflectHeight)
 
         End Using
+        pUp.Dispose()
 
         Return bmp
 

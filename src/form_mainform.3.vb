@@ -11,13 +11,16 @@ Partial Public Class form_mainform
     Public WithEvents _handlerMark As class_MouseRulerMark 'Deklaration von Eventhandler
     ''' <summary>
     ''' Only "beide", "handler" and "handlerRect" do anything, and _handlerMark is never disposed
-    ''' here. Exceptions such as a handler being Nothing are swallowed; with "beide", a failure on
-    ''' _handler skips _handlerRect.
+    ''' here. Exceptions such as a handler being Nothing are swallowed; with "beide", each handler
+    ''' is disposed on its own.
     ''' </summary>
     Public Sub HandlerDispose(ByVal wert As String)
         If wert = "beide" Then
             Try
                 _handler.Dispose()
+            Catch
+            End Try
+            Try
                 _handlerRect.Dispose()
             Catch
             End Try

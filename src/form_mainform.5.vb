@@ -318,6 +318,7 @@ Partial Public Class form_mainform
             If zeichn = True Then 'Pixel einzeichnen
                 'Zeichenaktion aktiv! Linie einzeichnen...
 
+                If p IsNot Nothing Then p.Dispose()
                 p = New Pen(Usc_sidebar1.ColorPalette1.LeftColor, Convert.ToSingle(Usc_sidebar1.we_gr1.Value)) 'Pen definieren
                 ' Each move draws a segment from the previous point. Moving startpunkt on
                 ' afterwards joins the segments into one continuous stroke. Pen width comes from
@@ -357,12 +358,18 @@ Partial Public Class form_mainform
             ' The source area is copied 1:1 into a bitmap of the same size. Parts that lie outside
             ' the picture stay transparent.
             lupegrafik.DrawImage(bild2, 0, 0, lupepunkt, GraphicsUnit.Pixel)
+            lupegrafik.Dispose()
+            bild2.Dispose()
 
+            Dim altelupe As Image = Usc_lupe1.PictureBox1.BackgroundImage
             Usc_lupe1.PictureBox1.BackgroundImage = lupebmp 'Lupe darstellen
+            If altelupe IsNot Nothing Then altelupe.Dispose()
             Usc_lupe1.Refresh()
 
             'GDI+-Grafiken nach GDI übertragen...
-            bildanzeige.CreateGraphics.DrawRectangle(Pens.White, lupepunkt) 'Ecken der Lupe anzeigen
+            Using rahmen As Graphics = bildanzeige.CreateGraphics
+                rahmen.DrawRectangle(Pens.White, lupepunkt) 'Ecken der Lupe anzeigen
+            End Using
         End If
 
         ' Pixel readout waits until the histogram worker has finished and set this flag.

@@ -110,7 +110,7 @@ Public Class usc_ImageViewer
                 ' current one.
                 Me.mPreviousImage = mMyBitmap.GetThumbnailImage(160, 100, mMyCallBack, IntPtr.Zero)
                 picPreviousImage.Image = Me.mPreviousImage
-                mMyBitmap = Nothing
+                mMyBitmap.Dispose()
                 mMyCallBack = Nothing
                 Me.mPreviousImage = Nothing
             Catch mException As Exception
@@ -126,11 +126,13 @@ Public Class usc_ImageViewer
                 mMyBitmap = New Bitmap(Me.mImageList.Item(Me.mImagePosition).ToString)
                 Me.mCurrentImage = mMyBitmap.GetThumbnailImage(320, 200, mMyCallBack, IntPtr.Zero)
                 Me.picCurrentImage.Image = Me.mCurrentImage
-                mMyBitmap = Nothing
+                mMyBitmap.Dispose()
                 Me.mCurrentImage = Nothing
                 mMyCallBack = Nothing
             Catch mException As Exception
             End Try
+        Else
+            Me.picCurrentImage.Image = Nothing
         End If
 
         ' Only an index up to Count-2 has a successor; at the last picture the next box is
@@ -144,7 +146,7 @@ Public Class usc_ImageViewer
                 mMyBitmap = New Bitmap(Me.mImageList.Item(Me.mImagePosition + 1).ToString)
                 Me.mNextImage = mMyBitmap.GetThumbnailImage(160, 100, mMyCallBack, IntPtr.Zero)
                 Me.picNextImage.Image = Me.mNextImage
-                mMyBitmap = Nothing
+                mMyBitmap.Dispose()
                 mMyCallBack = Nothing
                 Me.mNextImage = Nothing
             Catch mException As Exception
