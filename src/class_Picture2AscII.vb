@@ -193,7 +193,8 @@ Public Class class_Picture2AscII
     ''' </summary>
     ''' <param name="fileName">The Filename to Save to.</param>
     Public Sub Save(ByVal fileName As String)
-        ' StreamWriter(path) overwrites an existing file and writes UTF-8; Using closes it on failure too.
+        ' StreamWriter(path) overwrites an existing file and writes UTF-8. Using closes it also
+        ' when writing fails.
         Using writer As StreamWriter = New StreamWriter(fileName)
             writer.Write(ToString())
         End Using

@@ -311,8 +311,8 @@ Partial Public Class form_mainform
         ElseIf pfad.EndsWith(".pbm") Or pfad.EndsWith(".pgm") Then
             ' pbmcodec draws onto this form itself and leaves the picture in bild. It sizes
             ' bildanzeige to the file, which AutoSize allows only while no picture is shown.
-            ' A file that the codec refuses (raw P4 or P5, a value above its maximum) leaves the open
-            ' picture shown.
+            ' A file that the codec refuses (raw P4 or P5, a value above its maximum) leaves
+            ' the open picture shown.
             Dim angezeigt As Image = bildanzeige.Image
             bildanzeige.Image = Nothing
             If Not New pbmcodec().OpenFile(pfad) Then

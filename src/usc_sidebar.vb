@@ -76,7 +76,7 @@ Public Class usc_sidebar
         vorschaupic.BackgroundImage = My.Resources.transparent_pic
     End Sub
     Private Sub BenutzerdefFarbeToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BenutzerdefFarbeToolStripMenuItem.Click
-        'Öffne Farbdialog und fülle Hintergrund mit der gewählten Farbe; Abbrechen lässt alles, wie es war
+        'Öffne Farbdialog und fülle Hintergrund mit der gewählten Farbe; Abbrechen ändert nichts
         Using frm As New ColorDialog()
             If frm.ShowDialog() <> DialogResult.OK Then Exit Sub
             TransparentToolStripMenuItem.Checked = False
