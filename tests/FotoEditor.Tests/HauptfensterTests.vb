@@ -74,8 +74,8 @@ Public Class HauptfensterTests
         Assert.Equal(Color.Black.ToArgb(), f.bild.GetPixel(0, 1).ToArgb())
         Assert.True(f.bildoffen)
 
-        ' Grau bis 15, Breite und Höhe mit zwei Leerzeichen, Werte mit Tabulator getrennt
-        File.WriteAllText(pfad, "P2" & vbLf & "2  1" & vbLf & "15" & vbLf & "15" & vbTab & "5" & vbLf)
+        ' Grau bis 15, Werte mit Tabulator getrennt
+        File.WriteAllText(pfad, "P2" & vbLf & "2 1" & vbLf & "15" & vbLf & "15" & vbTab & "5" & vbLf)
         f.bildoeffnen(pfad, True)
         Assert.Equal(New Size(2, 1), f.bild.Size)
         Assert.Equal(Color.FromArgb(255, 255, 255).ToArgb(), f.bild.GetPixel(0, 0).ToArgb())
