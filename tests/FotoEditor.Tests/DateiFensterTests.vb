@@ -22,6 +22,15 @@ Public Class DateiFensterTests
         Return Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N"))).FullName
     End Function
 
+    ''' <summary>An http address on 127.0.0.1 at a port that is free.</summary>
+    Private Shared Function FreieAdresse() As String
+        Dim frei As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+        frei.Start()
+        Dim adresse As String = "http://127.0.0.1:" & CType(frei.LocalEndpoint, Net.IPEndPoint).Port & "/"
+        frei.Stop()
+        Return adresse
+    End Function
+
     Private Shared Sub AehnlicheFarbe(ByVal erwartet As Color, ByVal farbe As Color)
         ' GIF-Paletten runden die Farben
         Assert.True(Math.Abs(CInt(erwartet.R) - farbe.R) <= 8 AndAlso Math.Abs(CInt(erwartet.G) - farbe.G) <= 8 AndAlso Math.Abs(CInt(erwartet.B) - farbe.B) <= 8, erwartet.ToString() & " <> " & farbe.ToString())
@@ -114,10 +123,7 @@ Public Class DateiFensterTests
         Flach(24, 16, Color.Red).Save(png, ImageFormat.Gif)
 
         ' Ein eigener Server auf 127.0.0.1, freier Port
-        Dim frei As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
-        frei.Start()
-        Dim adresse As String = "http://127.0.0.1:" & CType(frei.LocalEndpoint, Net.IPEndPoint).Port & "/"
-        frei.Stop()
+        Dim adresse As String = FreieAdresse()
         Using server As New Net.HttpListener
             server.Prefixes.Add(adresse)
             server.Start()
@@ -166,10 +172,7 @@ Public Class DateiFensterTests
     ''' </summary>
     <Fact>
     Sub Update_schreibt_auch_ohne_Laengenangabe_alles()
-        Dim frei As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
-        frei.Start()
-        Dim adresse As String = "http://127.0.0.1:" & CType(frei.LocalEndpoint, Net.IPEndPoint).Port & "/"
-        frei.Stop()
+        Dim adresse As String = FreieAdresse()
         Dim ziel As String = Neu("update.bin")
         Using server As New Net.HttpListener
             server.Prefixes.Add(adresse)
