@@ -1,5 +1,4 @@
 Imports System.Drawing.Drawing2D
-Imports Graphics.Core
 
 Partial Public Class form_mainform
     Inherits System.Windows.Forms.Form

@@ -1,5 +1,4 @@
 Imports System.Drawing.Drawing2D
-Imports Graphics.Core
 
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Public Class form_mainform
