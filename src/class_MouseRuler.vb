@@ -6,7 +6,7 @@
 ''' </summary>
 Public Class class_MouseRuler
     Public Aktiviert As Boolean
-    Public Event CaptureFinished As CaptureFishedEventHandler
+    Public Event CaptureFinished As CaptureFinishedEventHandler
 
     ' WithEvents: Nothing in Dispose hängt die Maus-Handler wieder ab
     Private WithEvents box As PictureBox

@@ -7,7 +7,7 @@ Imports System.Drawing.Drawing2D
 ''' </summary>
 Public Class class_MouseRulerMark
     Inherits class_MouseRulerRect
-    Public Shadows Event CaptureFinished As CaptureFishedEventHandlerMark
+    Public Shadows Event CaptureFinished As CaptureFinishedEventHandlerMark
 
     Public Sub New(ByVal box As PictureBox)
         MyBase.New(box)

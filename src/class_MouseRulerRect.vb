@@ -5,7 +5,7 @@
 ''' </summary>
 Public Class class_MouseRulerRect
     Inherits class_MouseRuler
-    Public Shadows Event CaptureFinished As CaptureFishedEventHandlerRect
+    Public Shadows Event CaptureFinished As CaptureFinishedEventHandlerRect
     Protected rahmen As Pen = Pens.Black
 
     Public Sub New(ByVal box As PictureBox)
