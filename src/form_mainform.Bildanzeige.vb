@@ -77,7 +77,7 @@ Partial Public Class form_mainform
         form_linear.Show()
     End Sub
 
-    Private Sub VerpixelnToolStripMenuItem_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles VerpixelnToolStripMenuItem.Click
+    Private Sub VerpixelnToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles VerpixelnToolStripMenuItem.Click
         form_noise.Show()
     End Sub
 
@@ -85,7 +85,7 @@ Partial Public Class form_mainform
         form_timemachine.Show()
     End Sub
 
-    Private Sub PixelateToolStripMenuItem_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PixelateToolStripMenuItem.Click
+    Private Sub PixelateToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PixelateToolStripMenuItem.Click
         form_pixelate.Show()
     End Sub
 

@@ -704,7 +704,7 @@ Partial Public Class form_mainform
         form_farbfilter.Show()
     End Sub
 
-    Private Sub InvertierenToolStripMenuItem_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InvertierenToolStripMenuItem.Click
+    Private Sub InvertierenToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InvertierenToolStripMenuItem.Click
         Try
             'Bild updaten
             bildupdate(bild, True)
@@ -798,9 +798,9 @@ Partial Public Class form_mainform
     End Sub
 
     ''' <summary>
-    ''' This handler serves MehrSchärfeToolStripMenuItem and applies Sharpen twice in a row.
+    ''' Applies Sharpen twice in a row.
     ''' </summary>
-    Private Sub UnschärfeToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MehrSchärfeToolStripMenuItem.Click
+    Private Sub MehrSchärfeToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MehrSchärfeToolStripMenuItem.Click
         Try
             'Bild updaten
             bildupdate(bild, True)

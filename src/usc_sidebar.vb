@@ -63,7 +63,7 @@ Public Class usc_sidebar
         form_mainform.bild = vorschaupic.Image
         form_mainform.bildupdate(form_mainform.bild, True)
     End Sub
-    Private Sub ToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles vorschaubildspeichern.Click
+    Private Sub vorschaubildspeichern_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles vorschaubildspeichern.Click
         'Öffne Speicherdialog
         form_mainform.bildspeichern(vorschaupic.Image)
     End Sub
@@ -171,7 +171,7 @@ Public Class usc_sidebar
         form_mainform.bild = pic3.BackgroundImage
         form_mainform.bildupdate(form_mainform.bild, True)
     End Sub
-    Private Sub ToolStripMenuItem1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem1.Click
+    Private Sub ToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem1.Click
         form_mainform.bild = pic4.BackgroundImage
         form_mainform.bildupdate(form_mainform.bild, True)
     End Sub
