@@ -143,7 +143,7 @@ Partial Public Class form_mainform
         Me.PixelateToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.PrägenToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.GrauToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.EdgeDectectToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.EdgeDetectToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.HorizontalToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripSeparator32 = New System.Windows.Forms.ToolStripSeparator()
         Me.VerticalToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -829,7 +829,7 @@ Partial Public Class form_mainform
         '
         'EffekteToolStripMenuItem
         '
-        Me.EffekteToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.AutomOptimierenToolStripMenuItem, Me.ToolStripSeparator5, Me.FarbeToolStripMenuItem, Me.GammaToolStripMenuItem, Me.SchärfeToolStripMenuItem, Me.VerwischenToolStripMenuItem, Me.GrellesLichtToolStripMenuItem, Me.VerzerrenVerToolStripMenuItem, Me.SpezialToolStripMenuItem, Me.PrägenToolStripMenuItem, Me.EdgeDectectToolStripMenuItem, Me.ReflektionToolStripMenuItem, Me.ColorMatrixToolStripMenuItem, Me.ToolStripSeparator8, Me.ImportierenToolStripMenuItem1})
+        Me.EffekteToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.AutomOptimierenToolStripMenuItem, Me.ToolStripSeparator5, Me.FarbeToolStripMenuItem, Me.GammaToolStripMenuItem, Me.SchärfeToolStripMenuItem, Me.VerwischenToolStripMenuItem, Me.GrellesLichtToolStripMenuItem, Me.VerzerrenVerToolStripMenuItem, Me.SpezialToolStripMenuItem, Me.PrägenToolStripMenuItem, Me.EdgeDetectToolStripMenuItem, Me.ReflektionToolStripMenuItem, Me.ColorMatrixToolStripMenuItem, Me.ToolStripSeparator8, Me.ImportierenToolStripMenuItem1})
         Me.EffekteToolStripMenuItem.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.EffekteToolStripMenuItem.ForeColor = System.Drawing.Color.Black
         Me.EffekteToolStripMenuItem.Name = "EffekteToolStripMenuItem"
@@ -1113,13 +1113,13 @@ Partial Public Class form_mainform
         Me.GrauToolStripMenuItem.Size = New System.Drawing.Size(97, 22)
         Me.GrauToolStripMenuItem.Text = "Gray"
         '
-        'EdgeDectectToolStripMenuItem
+        'EdgeDetectToolStripMenuItem
         '
-        Me.EdgeDectectToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.HorizontalToolStripMenuItem, Me.ToolStripSeparator32, Me.VerticalToolStripMenuItem})
-        Me.EdgeDectectToolStripMenuItem.Enabled = False
-        Me.EdgeDectectToolStripMenuItem.Name = "EdgeDectectToolStripMenuItem"
-        Me.EdgeDectectToolStripMenuItem.Size = New System.Drawing.Size(161, 22)
-        Me.EdgeDectectToolStripMenuItem.Text = "Edge-Dectect"
+        Me.EdgeDetectToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.HorizontalToolStripMenuItem, Me.ToolStripSeparator32, Me.VerticalToolStripMenuItem})
+        Me.EdgeDetectToolStripMenuItem.Enabled = False
+        Me.EdgeDetectToolStripMenuItem.Name = "EdgeDetectToolStripMenuItem"
+        Me.EdgeDetectToolStripMenuItem.Size = New System.Drawing.Size(161, 22)
+        Me.EdgeDetectToolStripMenuItem.Text = "Edge-Dectect"
         '
         'HorizontalToolStripMenuItem
         '

@@ -36,7 +36,7 @@ Partial Public Class form_mainform
             VerzerrenVerToolStripMenuItem.Enabled = True
             GammaToolStripMenuItem.Enabled = True
             SpezialToolStripMenuItem.Enabled = True
-            EdgeDectectToolStripMenuItem.Enabled = True
+            EdgeDetectToolStripMenuItem.Enabled = True
             ReflektionToolStripMenuItem.Enabled = True
             ImportierenToolStripMenuItem1.Enabled = True
             HelligkeitToolStripMenuItem.Enabled = True
@@ -91,7 +91,7 @@ Partial Public Class form_mainform
             VerzerrenVerToolStripMenuItem.Enabled = False
             GammaToolStripMenuItem.Enabled = False
             SpezialToolStripMenuItem.Enabled = False
-            EdgeDectectToolStripMenuItem.Enabled = False
+            EdgeDetectToolStripMenuItem.Enabled = False
             ReflektionToolStripMenuItem.Enabled = False
             ImportierenToolStripMenuItem1.Enabled = False
             HelligkeitToolStripMenuItem.Enabled = False

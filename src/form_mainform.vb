@@ -8,7 +8,7 @@ Partial Public Class form_mainform
     Private components As System.ComponentModel.IContainer
 
     Friend WithEvents ToolStripSeparator31 As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents EdgeDectectToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents EdgeDetectToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents HorizontalToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents VerticalToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripSeparator32 As System.Windows.Forms.ToolStripSeparator
