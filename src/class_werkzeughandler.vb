@@ -44,7 +44,7 @@ Public Class class_werkzeughandler
             .messen = False
             .txteinf = False
             .kreisakt = False
-            .pimpetteakt = False
+            .pipetteakt = False
             .linieakt = False
             .rechteckgradient = False
             .kreisgradient = False
@@ -68,7 +68,7 @@ Public Class class_werkzeughandler
             .messen = False
             .txteinf = False
             .kreisakt = False
-            .pimpetteakt = False
+            .pipetteakt = False
             .linieakt = False
             .rechteckgradient = False
             .kreisgradient = False
@@ -101,7 +101,7 @@ Public Class class_werkzeughandler
             .messen = False
             .txteinf = False
             .kreisakt = False
-            .pimpetteakt = False
+            .pipetteakt = False
             .linieakt = False
             .rechteckgradient = False
             .kreisgradient = False
@@ -134,7 +134,7 @@ Public Class class_werkzeughandler
             .messen = True
             .txteinf = False
             .kreisakt = False
-            .pimpetteakt = False
+            .pipetteakt = False
             .linieakt = False
             .rechteckgradient = False
             .kreisgradient = False
@@ -162,7 +162,7 @@ Public Class class_werkzeughandler
             .messen = False
             .txteinf = False
             .kreisakt = False
-            .pimpetteakt = False
+            .pipetteakt = False
             .linieakt = False
             .rechteckgradient = False
             .kreisgradient = False
@@ -184,7 +184,7 @@ Public Class class_werkzeughandler
             .messen = False
             .txteinf = False
             .kreisakt = False
-            .pimpetteakt = False
+            .pipetteakt = False
             .linieakt = False
             .rechteckgradient = False
             .kreisgradient = False
@@ -196,7 +196,7 @@ Public Class class_werkzeughandler
             cursorhandler.SetDrawCursor(My.Resources.stock_tool_paintbrush_22)
         End With
     End Sub
-    Public Sub ToolPimpette()
+    Public Sub ToolPipette()
         Call Me.handlerdeaktivieren()
         With Foto_Editor.form_mainform
             .rechteckakt = False
@@ -208,7 +208,7 @@ Public Class class_werkzeughandler
             .messen = False
             .txteinf = False
             .kreisakt = False
-            .pimpetteakt = True
+            .pipetteakt = True
             .linieakt = False
             .ausschn = False
             .pinselakt = False
@@ -228,7 +228,7 @@ Public Class class_werkzeughandler
             .messen = False
             .txteinf = False
             .kreisakt = False
-            .pimpetteakt = False
+            .pipetteakt = False
             .linieakt = False
             .rechteckgradient = False
             .kreisgradient = False
@@ -250,7 +250,7 @@ Public Class class_werkzeughandler
             .messen = False
             .txteinf = False
             .kreisakt = False
-            .pimpetteakt = False
+            .pipetteakt = False
             .linieakt = True
             .rechteckgradient = False
             .kreisgradient = False
@@ -285,7 +285,7 @@ Public Class class_werkzeughandler
             .messen = False
             .txteinf = False
             .kreisakt = False
-            .pimpetteakt = False
+            .pipetteakt = False
             .linieakt = False
             .ausschn = False
             .pinselakt = False
@@ -314,7 +314,7 @@ Public Class class_werkzeughandler
             .messen = False
             .txteinf = False
             .kreisakt = False
-            .pimpetteakt = False
+            .pipetteakt = False
             .linieakt = False
             .ausschn = False
             .pinselakt = False
@@ -341,7 +341,7 @@ Public Class class_werkzeughandler
             .messen = False
             .txteinf = False
             .kreisakt = True
-            .pimpetteakt = False
+            .pipetteakt = False
             .linieakt = False
             .ausschn = False
             .pinselakt = False
@@ -370,7 +370,7 @@ Public Class class_werkzeughandler
             ' kreisakt is set together with kreisgradient, the same pairing as the rectangle
             ' gradient.
             .kreisakt = True
-            .pimpetteakt = False
+            .pipetteakt = False
             .linieakt = False
             .ausschn = False
             .pinselakt = False
@@ -399,7 +399,7 @@ Public Class class_werkzeughandler
             .messen = False
             .txteinf = False
             .kreisakt = False
-            .pimpetteakt = False
+            .pipetteakt = False
             .linieakt = False
             .rechteckgradient = False
             .kreisgradient = False
@@ -420,7 +420,7 @@ Public Class class_werkzeughandler
             .rechteckakt = False
             .messen = False
             .kreisakt = False
-            .pimpetteakt = False
+            .pipetteakt = False
             .linieakt = False
             .rechteckgradient = False
             .kreisgradient = False

@@ -294,7 +294,7 @@ Partial Public Class form_mainform
 
         ' farbepic1.BackColor holds the pixel last read in MouseMove. A left click copies it to
         ' the main colour and a right click to the second colour.
-        If pimpetteakt = True Then '*** Pimpetteklick ***
+        If pipetteakt = True Then '*** Pipetteklick ***
             If e.Button = Windows.Forms.MouseButtons.Left Then
                 'Haupt- oder Hintergrundfarbe setzen...
                 Usc_sidebar1.ColorPalette1.FarbenUpdateL(Usc_sidebar1.farbepic1.BackColor)
@@ -529,8 +529,8 @@ Partial Public Class form_mainform
         toolhandler.ToolPinsel()
     End Sub
 
-    Private Sub PimpetteToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PimpetteToolStripMenuItem.Click
-        toolhandler.ToolPimpette() 'Pimpette-Zeichen-Handler aufrufen...
+    Private Sub PipetteToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PipetteToolStripMenuItem.Click
+        toolhandler.ToolPipette() 'Pipette-Zeichen-Handler aufrufen...
     End Sub
 
     Private Sub FüllenToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FüllenToolStripMenuItem.Click

@@ -39,7 +39,7 @@ Partial Public Class form_mainform
         Me.ToolStripMenuItem3 = New System.Windows.Forms.ToolStripMenuItem()
         Me.StiftToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.PinselToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.PimpetteToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.PipetteToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.FüllenToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.LinieToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.RechteckToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -362,7 +362,7 @@ Partial Public Class form_mainform
         '
         'WerkzeugToolStripMenuItem
         '
-        Me.WerkzeugToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.MausToolStripMenuItem, Me.ToolStripSeparator29, Me.MarkierenToolStripMenuItem, Me.AusschneidenToolStripMenuItem, Me.ToolStripMenuItem3, Me.StiftToolStripMenuItem, Me.PinselToolStripMenuItem, Me.PimpetteToolStripMenuItem, Me.FüllenToolStripMenuItem, Me.LinieToolStripMenuItem, Me.RechteckToolStripMenuItem, Me.RechteckMitVerlaufToolStripMenuItem, Me.KreisToolStripMenuItem, Me.KreisMitVerlaufToolStripMenuItem, Me.LupeToolStripMenuItem, Me.TextEinfügenToolStripMenuItem})
+        Me.WerkzeugToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.MausToolStripMenuItem, Me.ToolStripSeparator29, Me.MarkierenToolStripMenuItem, Me.AusschneidenToolStripMenuItem, Me.ToolStripMenuItem3, Me.StiftToolStripMenuItem, Me.PinselToolStripMenuItem, Me.PipetteToolStripMenuItem, Me.FüllenToolStripMenuItem, Me.LinieToolStripMenuItem, Me.RechteckToolStripMenuItem, Me.RechteckMitVerlaufToolStripMenuItem, Me.KreisToolStripMenuItem, Me.KreisMitVerlaufToolStripMenuItem, Me.LupeToolStripMenuItem, Me.TextEinfügenToolStripMenuItem})
         Me.WerkzeugToolStripMenuItem.Name = "WerkzeugToolStripMenuItem"
         Me.WerkzeugToolStripMenuItem.Size = New System.Drawing.Size(133, 22)
         Me.WerkzeugToolStripMenuItem.Text = "Tools"
@@ -408,11 +408,11 @@ Partial Public Class form_mainform
         Me.PinselToolStripMenuItem.Size = New System.Drawing.Size(166, 22)
         Me.PinselToolStripMenuItem.Text = "Paintbrush"
         '
-        'PimpetteToolStripMenuItem
+        'PipetteToolStripMenuItem
         '
-        Me.PimpetteToolStripMenuItem.Name = "PimpetteToolStripMenuItem"
-        Me.PimpetteToolStripMenuItem.Size = New System.Drawing.Size(166, 22)
-        Me.PimpetteToolStripMenuItem.Text = "Color Chooser"
+        Me.PipetteToolStripMenuItem.Name = "PipetteToolStripMenuItem"
+        Me.PipetteToolStripMenuItem.Size = New System.Drawing.Size(166, 22)
+        Me.PipetteToolStripMenuItem.Text = "Color Chooser"
         '
         'FüllenToolStripMenuItem
         '

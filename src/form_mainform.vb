@@ -24,7 +24,7 @@ Partial Public Class form_mainform
     Friend WithEvents ToolStripMenuItem3 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents StiftToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents PinselToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents PimpetteToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PipetteToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents FüllenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents LinieToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents RechteckToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
@@ -199,7 +199,7 @@ Partial Public Class form_mainform
     Public txtfont As System.Drawing.Font
 
 
-    Public pimpetteakt As Boolean
+    Public pipetteakt As Boolean
 
     Public linieakt As Boolean
 

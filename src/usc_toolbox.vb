@@ -26,7 +26,7 @@ Public Class usc_toolbox
     End Sub
 
     Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
-        toolhandler.ToolPimpette() 'Color Chooser
+        toolhandler.ToolPipette() 'Color Chooser
     End Sub
 
     Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
