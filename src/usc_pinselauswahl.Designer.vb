@@ -97,7 +97,7 @@ Partial Class usc_pinselauswahl
         Me.Texturliste1.TransparentColor = System.Drawing.Color.Transparent
         Me.Texturliste1.Images.SetKeyName(0, "pinsel_normal.ico")
         Me.Texturliste1.Images.SetKeyName(1, "pinsel_opacity.ico")
-        Me.Texturliste1.Images.SetKeyName(2, "pinseol_chaos.ico")
+        Me.Texturliste1.Images.SetKeyName(2, "pinsel_chaos.ico")
         Me.Texturliste1.Images.SetKeyName(3, "textur_fog.ico")
         Me.Texturliste1.Images.SetKeyName(4, "textur_cross.ico")
         '

@@ -36,7 +36,7 @@ Public Class usc_pinselauswahl
             ElseIf ListView1.Items(1).Selected = True Then
                 SetPinsel(My.Resources.pinsel_opacity)
             ElseIf ListView1.Items(2).Selected = True Then
-                SetPinsel(My.Resources.pinseol_chaos)
+                SetPinsel(My.Resources.pinsel_chaos)
             ElseIf ListView1.Items(3).Selected = True Then
                 SetPinsel(My.Resources.textur_fog)
             ElseIf ListView1.Items(4).Selected = True Then

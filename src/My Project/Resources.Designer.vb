@@ -272,9 +272,9 @@ Namespace My.Resources
             End Get
         End Property
 
-        Friend ReadOnly Property pinseol_chaos() As System.Drawing.Icon
+        Friend ReadOnly Property pinsel_chaos() As System.Drawing.Icon
             Get
-                Return CType(ResourceManager.GetObject("pinseol_chaos"), System.Drawing.Icon)
+                Return CType(ResourceManager.GetObject("pinsel_chaos"), System.Drawing.Icon)
             End Get
         End Property
 
