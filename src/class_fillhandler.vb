@@ -10,7 +10,7 @@ Imports System
 ''' returns that same object.
 ''' </summary>
 Public Class class_fillhandler
-    Dim eventhandler As New class_ebenenhandler
+    Dim ebenenhandler As New class_ebenenhandler
     Dim fillbit As Bitmap
 
     Public Sub New(ByVal bit As Bitmap)
@@ -36,16 +36,16 @@ Public Class class_fillhandler
             ' does no harm.
             Dim PixXY As Point = CType(PixXYStack.Pop, Point)
             fillbit.SetPixel(PixXY.X, PixXY.Y, FillCol)
-            If UpPixelHaseSameColor(PixXY.X, PixXY.Y, PixCol) Then
+            If UpPixelHasSameColor(PixXY.X, PixXY.Y, PixCol) Then
                 PixXYStack.Push(New Point(PixXY.X, PixXY.Y - 1))
             End If
-            If DownPixelHaseSameColor(PixXY.X, PixXY.Y, PixCol) Then
+            If DownPixelHasSameColor(PixXY.X, PixXY.Y, PixCol) Then
                 PixXYStack.Push(New Point(PixXY.X, PixXY.Y + 1))
             End If
-            If RightPixelHaseSameColor(PixXY.X, PixXY.Y, PixCol) Then
+            If RightPixelHasSameColor(PixXY.X, PixXY.Y, PixCol) Then
                 PixXYStack.Push(New Point(PixXY.X + 1, PixXY.Y))
             End If
-            If LeftPixelHaseSameColor(PixXY.X, PixXY.Y, PixCol) Then
+            If LeftPixelHasSameColor(PixXY.X, PixXY.Y, PixCol) Then
                 PixXYStack.Push(New Point(PixXY.X - 1, PixXY.Y))
             End If
         Loop While PixXYStack.Count > 0
@@ -57,7 +57,7 @@ Public Class class_fillhandler
     ''' <summary>
     ''' Each neighbour check first tests the bitmap edge, so no pushed point lies outside the image.
     ''' </summary>
-    Public Function UpPixelHaseSameColor(ByVal X As Integer, ByVal Y As Integer, ByVal Col As Color) As Boolean
+    Public Function UpPixelHasSameColor(ByVal X As Integer, ByVal Y As Integer, ByVal Col As Color) As Boolean
         Dim TrueOrFalse As Boolean = False
         If Y > 0 Then
             If fillbit.GetPixel(X, Y - 1) = Col Then
@@ -66,7 +66,7 @@ Public Class class_fillhandler
         End If
         Return TrueOrFalse
     End Function
-    Public Function DownPixelHaseSameColor(ByVal X As Integer, ByVal Y As Integer, ByVal Col As Color) As Boolean
+    Public Function DownPixelHasSameColor(ByVal X As Integer, ByVal Y As Integer, ByVal Col As Color) As Boolean
         Dim TrueOrFalse As Boolean = False
         If Y < fillbit.Height - 1 Then
             If fillbit.GetPixel(X, Y + 1) = Col Then
@@ -77,7 +77,7 @@ Public Class class_fillhandler
 
 
     End Function
-    Public Function RightPixelHaseSameColor(ByVal X As Integer, ByVal Y As Integer, ByVal Col As Color) As Boolean
+    Public Function RightPixelHasSameColor(ByVal X As Integer, ByVal Y As Integer, ByVal Col As Color) As Boolean
         Dim TrueOrFalse As Boolean = False
         If X < fillbit.Width - 1 Then
             If fillbit.GetPixel(X + 1, Y) = Col Then
@@ -86,7 +86,7 @@ Public Class class_fillhandler
         End If
         Return TrueOrFalse
     End Function
-    Public Function LeftPixelHaseSameColor(ByVal X As Integer, ByVal Y As Integer, ByVal Col As Color) As Boolean
+    Public Function LeftPixelHasSameColor(ByVal X As Integer, ByVal Y As Integer, ByVal Col As Color) As Boolean
         Dim TrueOrFalse As Boolean = False
         If X > 0 Then
             If fillbit.GetPixel(X - 1, Y) = Col Then
