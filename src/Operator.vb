@@ -24,8 +24,8 @@ Public Class [Operator]
     ''' stretched to the box. For any other histoquality bmpimg is left as it was.
     ''' </summary>
     Public Sub setImage(ByVal bmp As Bitmap)
-        Dim ImgHeightMl As New System.Drawing.Size(240, 160)
-        Dim ImgHeightMax As New System.Drawing.Size(480, 320)
+        Dim ImgsizeMiddle As New System.Drawing.Size(240, 160)
+        Dim ImgsizeMax As New System.Drawing.Size(480, 320)
 
         Dim Imgsize As New Size(200, 100)
         Dim bildgröße As New Size(form_mainform.bild.Size)
@@ -43,21 +43,21 @@ Public Class [Operator]
             bmpimg = New Bitmap(bmp, Imgsize)
 
         ElseIf (form_mainform.histoquality = 1) Then
-            If bildgröße.Width < ImgHeightMl.Width Then
-                ImgHeightMl.Width = bildgröße.Width
+            If bildgröße.Width < ImgsizeMiddle.Width Then
+                ImgsizeMiddle.Width = bildgröße.Width
             End If
-            If bildgröße.Height < ImgHeightMl.Height Then
-                ImgHeightMl.Height = bildgröße.Height
+            If bildgröße.Height < ImgsizeMiddle.Height Then
+                ImgsizeMiddle.Height = bildgröße.Height
             End If
-            bmpimg = New Bitmap(bmp, ImgHeightMl)
+            bmpimg = New Bitmap(bmp, ImgsizeMiddle)
         ElseIf (form_mainform.histoquality = 2) Then
-            If bildgröße.Width < ImgHeightMax.Width Then
-                ImgHeightMax.Width = bildgröße.Width
+            If bildgröße.Width < ImgsizeMax.Width Then
+                ImgsizeMax.Width = bildgröße.Width
             End If
-            If bildgröße.Height < ImgHeightMax.Height Then
-                ImgHeightMax.Height = bildgröße.Height
+            If bildgröße.Height < ImgsizeMax.Height Then
+                ImgsizeMax.Height = bildgröße.Height
             End If
-            bmpimg = New Bitmap(bmp, ImgHeightMax)
+            bmpimg = New Bitmap(bmp, ImgsizeMax)
         End If
         'Die vorige Arbeitskopie freigeben, wenn sie ersetzt wurde
         If altesbild IsNot Nothing AndAlso altesbild IsNot bmpimg Then altesbild.Dispose()
@@ -79,16 +79,14 @@ Public Class [Operator]
     'Rechnet einen Wert aus dem Histogram aus
     Public Sub calcHisto()
         Dim val, i, j As Integer
-        Dim ds As Object
 
         For i = 0 To bmpimg.Size.Width - 1
             For j = 0 To bmpimg.Size.Height - 1
                 ' Brightness is parsed from the text form of the Color. Example: R=30, G=60, B=91
                 ' gives 181/3 = 60.33, stored as 60.
                 val = getPixelValue((bmpimg.GetPixel(i, j).ToString))
-                ds = CType(arrHist(val) + 1, Integer)
-                arrHist(val) = CType(ds, Integer)
-                If (maxVal < ds) Then maxVal = CType(ds, Integer)
+                arrHist(val) += 1
+                If (maxVal < arrHist(val)) Then maxVal = arrHist(val)
             Next
         Next
 
