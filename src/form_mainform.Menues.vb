@@ -188,12 +188,12 @@ Partial Public Class form_mainform
 
         'Pinseltextur festlegen
         Try
-            Pinseltextur = My.Resources.pinsel_normal
+            pinseltextur = My.Resources.pinsel_normal
         Catch : End Try
 
         'Grafikmodus festlegen
         Try
-            Grafikmodus = SmoothingMode.AntiAlias
+            grafikmodus = SmoothingMode.AntiAlias
         Catch : End Try
 
         'Farbleiste der Sidebar: Farbe wählen und anzeigen
@@ -694,7 +694,7 @@ Partial Public Class form_mainform
             'Bild updaten
             bildupdate(bild, True)
             'Bild optimieren
-            EffektHandler.AutoAdjust(bild)
+            effekthandler.AutoAdjust(bild)
             'Bild updaten
             bildupdate(bild, True)
         Catch : End Try
@@ -709,7 +709,7 @@ Partial Public Class form_mainform
             'Bild updaten
             bildupdate(bild, True)
             'Bild invertieren
-            EffektHandler.Invert(bild)
+            effekthandler.Invert(bild)
             'Bild updaten
             bildupdate(bild, True)
         Catch : End Try
@@ -720,7 +720,7 @@ Partial Public Class form_mainform
             'Bild updaten
             bildupdate(bild, True)
             'Graustufe 1 anwenden
-            EffektHandler.Graustufe1(bild, bildanzeige.ClientRectangle)
+            effekthandler.Graustufe1(bild, bildanzeige.ClientRectangle)
             'Bild updaten
             bildupdate(bild, True)
         Catch : End Try
@@ -731,7 +731,7 @@ Partial Public Class form_mainform
             'Bild updaten
             bildupdate(bild, True)
             'Graustufe Intensiv anwenden
-            EffektHandler.Graustufe2(bild, bildanzeige.ClientRectangle)
+            effekthandler.Graustufe2(bild, bildanzeige.ClientRectangle)
             'Bild updaten
             bildupdate(bild, True)
         Catch : End Try
@@ -742,7 +742,7 @@ Partial Public Class form_mainform
             'Bild updaten
             bildupdate(bild, True)
             'Sepia anwenden
-            EffektHandler.Sepia(bild, bildanzeige.ClientRectangle)
+            effekthandler.Sepia(bild, bildanzeige.ClientRectangle)
             'Bild updaten
             bildupdate(bild, True)
         Catch : End Try
@@ -753,7 +753,7 @@ Partial Public Class form_mainform
             'Bild updaten
             bildupdate(bild, True)
             'Farbfilter anwenden
-            EffektHandler.SetColor("red", bild, bildanzeige.ClientRectangle)
+            effekthandler.SetColor("red", bild, bildanzeige.ClientRectangle)
             'Bild updaten
             bildupdate(bild, True)
         Catch : End Try
@@ -764,7 +764,7 @@ Partial Public Class form_mainform
             'Bild updaten
             bildupdate(bild, True)
             'Farbfilter anwenden
-            EffektHandler.SetColor("green", bild, bildanzeige.ClientRectangle)
+            effekthandler.SetColor("green", bild, bildanzeige.ClientRectangle)
             'Bild updaten
             bildupdate(bild, True)
         Catch : End Try
@@ -775,7 +775,7 @@ Partial Public Class form_mainform
             'Bild updaten
             bildupdate(bild, True)
             'Farbfilter anwenden
-            EffektHandler.SetColor("blue", bild, bildanzeige.ClientRectangle)
+            effekthandler.SetColor("blue", bild, bildanzeige.ClientRectangle)
             'Bild updaten
             bildupdate(bild, True)
         Catch : End Try
@@ -790,7 +790,7 @@ Partial Public Class form_mainform
             'Bild updaten
             bildupdate(bild, True)
             'Schärfe anwenden
-            EffektHandler.Sharpen(bild)
+            effekthandler.Sharpen(bild)
             'Bild updaten
             bildupdate(bild, True)
         Catch ex As Exception
@@ -805,8 +805,8 @@ Partial Public Class form_mainform
             'Bild updaten
             bildupdate(bild, True)
             'Schärfe anwenden
-            EffektHandler.Sharpen(bild)
-            EffektHandler.Sharpen(bild)
+            effekthandler.Sharpen(bild)
+            effekthandler.Sharpen(bild)
             'Bild updaten
             bildupdate(bild, True)
         Catch ex As Exception
@@ -818,7 +818,7 @@ Partial Public Class form_mainform
             'Bild updaten
             bildupdate(bild, True)
             'Unschärfe anwenden
-            EffektHandler.Smoothing(bild)
+            effekthandler.Smoothing(bild)
             'Bild updaten
             bildupdate(bild, True)
         Catch ex As Exception
