@@ -88,11 +88,6 @@ Public Class class_Picture2AscII
             Dim width As Integer = myPicture.Width
             Dim height As Integer = myPicture.Height
 
-            ' Ja wir brauchen sogar das ganz simple Verhältnis zwischen Breite und Höhe um
-            ' im weiteren Verlauf des Algorithmuses dann zu wissen, ob wir in vertikale oder
-            ' eben in horizontale Richtung gehen müssen.
-            Dim proportion As Double = width / height
-
             ' Ist ein wenig wie Hexerei; aber gut; hier wird erstmal die Spaltenbreite nebst 
             ' Zeilenhöhe berechnet. Es geht also darum, dass wir quasi den 
             ' Bildschirminhalt rastern bzw. gleichmässig verteilen, bei einem Bild der Größe
@@ -215,11 +210,11 @@ Public Class class_Picture2AscII
             ' Squares take the Else branch. Each call returns a new bitmap for the caller to
             ' dispose.
             If myPicture.Width > myPicture.Height Then
-                proportion = CDbl(myPicture.Height / myPicture.Width)
+                proportion = myPicture.Height / myPicture.Width
                 width = 200
                 height = CInt((width * proportion))
             Else
-                proportion = CDbl(myPicture.Width / myPicture.Height)
+                proportion = myPicture.Width / myPicture.Height
                 height = 200
                 width = CInt((height * proportion))
             End If

@@ -6,10 +6,8 @@ Public Class class_settings
     Public Function GetValue(ByVal root As String, ByVal key As String, Optional ByVal pfad As String = ".\settings.ini")
         Dim Returnedstring As String
         Dim LengthOfReturnedstring As Int32
-        Dim Default_Renamed As String
         Returnedstring = Space(1024)
-        Default_Renamed = ""
-        LengthOfReturnedstring = GetPrivateProfileString(root, key, Default_Renamed, Returnedstring, Returnedstring.Length, pfad)
+        LengthOfReturnedstring = GetPrivateProfileString(root, key, "", Returnedstring, Returnedstring.Length, pfad)
         Return Returnedstring.Substring(0, LengthOfReturnedstring)
     End Function
 End Class

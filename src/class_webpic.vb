@@ -13,10 +13,7 @@ Public Class class_webpic
         Dim WebClient As New WebClient()
         Dim MemStream As New System.IO.MemoryStream( _
            WebClient.DownloadData(ImageURL))
-        Dim ReturnValue As System.Drawing.Bitmap
-        ReturnValue = System.Drawing.Image.FromStream(MemStream)
-
-        Return ReturnValue
+        Return System.Drawing.Image.FromStream(MemStream)
 
     End Function
 

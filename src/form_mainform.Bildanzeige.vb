@@ -380,9 +380,9 @@ Partial Public Class form_mainform
                 ' GetPixel throws, and the empty Catch keeps the last shown colour. The coordinate
                 ' label is updated regardless.
                 mauscolor = bild.GetPixel(e.X, e.Y)
-                ro = Convert.ToInt32(mauscolor.R)
-                gr = Convert.ToInt32(mauscolor.G)
-                bl = Convert.ToInt32(mauscolor.B)
+                ro = mauscolor.R
+                gr = mauscolor.G
+                bl = mauscolor.B
                 Usc_sidebar1.rgblbl1.Text = "RGB: " & ro & ", " & gr & ", " & bl
                 'Farbwert in der Palette anzeigen - für Erkennbarkeit nur mit BackColor....
 

@@ -12,12 +12,11 @@ Public Class usc_pinselauswahl
 
     Private Sub pic_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles titellabel1.MouseMove, MyBase.MouseMove
         If e.Button = Windows.Forms.MouseButtons.Left Then
-            Dim temp As Point = New Point(e.X, e.Y)
-            temp = Me.PointToScreen(temp)
+            Dim currentPoint As Point = Me.PointToScreen(New Point(e.X, e.Y))
             ' Screen coordinates are used because the panel moves under the cursor. For example,
             ' start (100,50), press at screen (300,200) and cursor now at (310,205) give location
             ' (110,55).
-            Me.Location = New Point(startlocation.X + temp.X - startdraglocation.X, startlocation.Y + temp.Y - startdraglocation.Y)
+            Me.Location = New Point(startlocation.X + currentPoint.X - startdraglocation.X, startlocation.Y + currentPoint.Y - startdraglocation.Y)
         End If
 
     End Sub
