@@ -1,12 +1,6 @@
 Partial Public Class form_mainform
     Inherits System.Windows.Forms.Form
 
-    'Objekte (Handler-Klassen)
-
-    'Klassenvariablen
-
-    'Steuerelemente
-
     Private Sub MehrUnschärfeToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MehrUnschärfeToolStripMenuItem.Click
         Try
             'Glättungsfilter anwenden
