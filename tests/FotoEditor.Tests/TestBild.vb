@@ -12,8 +12,10 @@ Module TestBild
     ''' The program's default instance of form_mainform, shown once so that its Load has run.
     ''' </summary>
     Function Haupt() As form_mainform
-        ' Without a message loop the test thread must keep xunit's own context.
+        ' As in the program, the histogram worker's end comes back to this thread (in Warte): on a
+        ' pool thread form_mainform would be another default instance, without a picture.
         WindowsFormsSynchronizationContext.AutoInstall = False
+        Threading.SynchronizationContext.SetSynchronizationContext(New WindowsFormsSynchronizationContext())
         Dim f As form_mainform = Foto_Editor.My.MyProject.Forms.form_mainform
         If Not f.Visible Then f.Show()
         Return f
